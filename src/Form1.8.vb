@@ -12,7 +12,7 @@ Partial Public Class Form1
             Timer_Main.Stop()
             Timer_Clock.Stop()
 
-            My.Settings.ipAddr = IP_Address
+            My.Settings.ipAddress = IP_Address
             My.Settings.ambientCounter = ambientAdjustCounter
 
             If myport.IsOpen = True Then
