@@ -4,7 +4,7 @@
 set -e
 cd "$(dirname "$0")"
 dotnet build src -v q -nologo
-gcc -shared -fPIC -o stubs/serialshim/ptyshim.so stubs/serialshim/ptyshim.c -ldl
+sh stubs/WeatherModule/start.sh
 if [ -z "$DISPLAY" ]; then
   Xvfb :99 -screen 0 1400x1000x24 >/dev/null 2>&1 &
   export DISPLAY=:99

@@ -10,6 +10,11 @@
  * ioctl to the real one and, only when one of those four fails with ENOTTY,
  * reports success instead (TIOCMGET reads back 0: no lines set).
  *
+ * That failing TIOCMGET comes from SerialPort.Open (the program reads no modem
+ * lines itself), so it also discards input left in the pseudo-terminal: socat
+ * holds the master open, so bytes nobody read before the last close would wait
+ * for the next open, where a real port starts empty.
+ *
  * Build: gcc -shared -fPIC -o ptyshim.so ptyshim.c -ldl
  * Use:   LD_PRELOAD=/path/ptyshim.so mono DalvaZo.exe
  */
@@ -38,8 +43,11 @@ int ioctl(int fd, unsigned long request, ...)
     if (rc == -1 && errno == ENOTTY &&
         (request == TIOCMGET || request == TIOCMSET ||
          request == TIOCMBIS || request == TIOCMBIC)) {
-        if (request == TIOCMGET && arg)
-            *(int *)arg = 0;
+        if (request == TIOCMGET) {
+            if (arg)
+                *(int *)arg = 0;
+            real_ioctl(fd, TCFLSH, TCIFLUSH);
+        }
         errno = saved;
         return 0;
     }
