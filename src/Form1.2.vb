@@ -172,7 +172,7 @@ Partial Public Class Form1
             'set upload timer
             UploadTimer.Interval = (Form5.UploadNumericUpDn.Value * 1000)
 
-            If Form4.Checkbox_ChartTopMost.Checked = True Then Me.TopMost = True
+            If Form4.Checkbox_ChartTopMost.Checked = True Then Form3.TopMost = True
 
             If Form4.Graph2AreaCkbx.Checked = True Then Form4.Graph2OpaqueCkbx.Enabled = True Else Form4.Graph2OpaqueCkbx.Enabled = False
 

@@ -40,6 +40,10 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            ' The designer has added the series by now: repaint whenever their points change.
+            For Each s As Series In Series
+                AddHandler s.Points.Changed, Sub() Invalidate()
+            Next
             Invalidate()
         End Sub
 

@@ -65,6 +65,24 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Return best
         End Function
 
+        ''' <summary>Raised when points are added, removed or cleared, so the chart holding the series repaints as the real one does.</summary>
+        Friend Event Changed As EventHandler
+
+        Protected Overrides Sub InsertItem(index As Integer, item As DataPoint)
+            MyBase.InsertItem(index, item)
+            RaiseEvent Changed(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub RemoveItem(index As Integer)
+            MyBase.RemoveItem(index)
+            RaiseEvent Changed(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            RaiseEvent Changed(Me, EventArgs.Empty)
+        End Sub
+
         Private Shared Function ToDouble(value As Object) As Double
             If TypeOf value Is Date Then Return DirectCast(value, Date).ToOADate()
             Return Convert.ToDouble(value, CultureInfo.InvariantCulture)
