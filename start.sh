@@ -10,5 +10,11 @@ if [ -z "$DISPLAY" ]; then
   export DISPLAY=:99
   sleep 1
 fi
+# FTP host for Ftp Settings (Form5): Debian's pyftpdlib on 127.0.0.1 port 21, user dalvazo, password
+# dalvazo, serving a folder made for this run; it stops when the program ends.
+FTPDIR=$(mktemp -d /tmp/dalvazo-ftp.XXXXXX)
+/usr/bin/python3 -m pyftpdlib -i 127.0.0.1 -p 21 -u dalvazo -P dalvazo -d "$FTPDIR" -w >"$FTPDIR.log" 2>&1 &
+FTPPID=$!; (while kill -0 $$ 2>/dev/null; do sleep 2; done; kill $FTPPID) &
+echo "FTP host 127.0.0.1 (user dalvazo, password dalvazo) serves $FTPDIR"
 export MONO_IOMAP=all LANG=en_US.UTF-8
 LD_PRELOAD=$PWD/stubs/serialshim/ptyshim.so exec mono src/bin/Debug/net48/DalvaZo.exe
