@@ -10,5 +10,5 @@ if [ -z "$DISPLAY" ]; then
   export DISPLAY=:99
   sleep 1
 fi
-export MONO_IOMAP=all LANG=en_US.UTF-8
+export MONO_IOMAP=all LANG=en_US.UTF-8 PATH=$PWD/stubs/hostprograms:$PATH
 LD_PRELOAD=$PWD/stubs/serialshim/ptyshim.so exec mono src/bin/Debug/net48/DalvaZo.exe
