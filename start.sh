@@ -16,5 +16,5 @@ FTPDIR=$(mktemp -d /tmp/dalvazo-ftp.XXXXXX)
 /usr/bin/python3 -m pyftpdlib -i 127.0.0.1 -p 21 -u dalvazo -P dalvazo -d "$FTPDIR" -w >"$FTPDIR.log" 2>&1 &
 FTPPID=$!; (while kill -0 $$ 2>/dev/null; do sleep 2; done; kill $FTPPID) &
 echo "FTP host 127.0.0.1 (user dalvazo, password dalvazo) serves $FTPDIR"
-export MONO_IOMAP=all LANG=en_US.UTF-8
+export MONO_IOMAP=all LANG=en_US.UTF-8 PATH=$PWD/stubs/hostprograms:$PATH
 LD_PRELOAD=$PWD/stubs/serialshim/ptyshim.so exec mono src/bin/Debug/net48/DalvaZo.exe
