@@ -56,6 +56,8 @@ Partial Public Class Form1
                 Form11.RbtnCelsius.Checked = True
                 Form11.RbtnFahrenheit.Checked = False
             End If
+            Form11.fClicked = My.Settings.rbtnF
+            Form11.cClicked = Not My.Settings.rbtnF
             If My.Settings.rbtn12hr = True Then
                 Form11.rbtn24.Checked = False
             Else
@@ -77,6 +79,7 @@ Partial Public Class Form1
             End If
             ''IF NOT DEFAULT VALUE TAKE SAVED VALUE
             If ambientAdjustCounter <> 360 Then ambientAdjustCounter = My.Settings.ambientCounter
+            autoZeroAdjust = My.Settings.autoZero
             ''--------end of added vr2.617
 
             Form11.Visible = True
@@ -94,9 +97,12 @@ Partial Public Class Form1
             If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Gallavex\DalvaZo" & "\daily.txt") = True Then My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Gallavex\DalvaZo" & "\daily.txt")
 
             ' Same show-and-hide step as for Form11, so Form4's Load runs before its radio buttons
-            ' and chart options are used.
+            ' and chart options are used. Form8 too, so its bound sensor settings keep what
+            ' Form4.ChangeMarker sets before the window is first opened.
             Form4.Visible = True
             Form4.Visible = False
+            Form8.Visible = True
+            Form8.Visible = False
             ' One tick per 1000 ms, so elapsedSeconds counts about one per second.
             Timer_Clock.Interval = 1000
             Timer_Clock.Enabled = True
