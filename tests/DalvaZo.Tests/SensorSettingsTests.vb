@@ -1,0 +1,109 @@
+Imports System.IO
+
+''' <summary>Reading passes from a remote data file (Settings > Program Settings > Remote),
+''' with the units and thresholds the settings start with.</summary>
+Friend Module RemotePass
+    ''' <summary>File lines after the header: ambient, sky, dampness, darkness, humidity, wind,
+    ''' power, firmware, external sensor, barometer (inHg).</summary>
+    Public ReadOnly Base As Double() = {4, -11, 1000, 100, 50, 575, 1, 1.9, 0, 29.92}
+    Private ReadOnly Form8Start As New Dictionary(Of String, Decimal) From {
+        {"TempCalNumUpDn", 0}, {"skyTempUpDown", 0}, {"HumidityCalUpDn", 0}, {"DryNumericUpDown", 990},
+        {"RainNumericUpDown", 970}, {"NumUpDnDay", 500}, {"NumUpDnDark", 250}, {"VeryCloudyOffsetUpDn", 4.4D},
+        {"WindSpeedCalNumericUpDown", 0}, {"NumUpDnBaroCal", 0}}
+
+    Public Function Find(Of T As Control)(name As String) As T
+        Return CType(Ui.Forms.Form8.Controls.Find(name, True).Concat(Ui.Forms.Form1.Controls.Find(name, True)) _
+            .Concat(Ui.Forms.Form3.Controls.Find(name, True)).First(), T)
+    End Function
+
+    ''' <summary>Celsius (clicked, as a person would), mph, inHg, 12 h; default limits.</summary>
+    Public Sub Defaults()
+        Ui.MainForm()
+        Ui.Run(Sub()
+                   With Ui.Forms
+                       .Form11.RbtnCelsius.PerformClick()
+                       .Form11.rbtnMph.Checked = True
+                       .Form11.rbtnInHg.Checked = True
+                       .Form11.rbtn12.Checked = True
+                       .Form4.CloudClearNumericUpDown.Value = -17
+                       .Form4.WindLimitNumericUpDown.Value = 20
+                       .Form4.NumericUpDownHumidityUnSafe.Value = 90
+                       .Form4.NumericUpDownTempUnSafe.Value = 0
+                       For Each s In Form8Start
+                           Find(Of NumericUpDown)(s.Key).Value = s.Value
+                       Next
+                   End With
+               End Sub)
+    End Sub
+
+    ''' <summary>Writes the remote file with these readings and runs Get_Data the given times.</summary>
+    Public Sub Run(readings As Double(), Optional passes As Integer = 4)
+        Dim file = Path.Combine(Path.GetTempPath(), "dalvazo-issue9-remote.txt")
+        System.IO.File.WriteAllLines(file, {"Data-" & readings(7)}.Concat(readings.Select(Function(v) v.ToString(Globalization.CultureInfo.InvariantCulture))))
+        Ui.Run(Sub()
+                   Ui.Forms.Form1.RemoteLogFilePath = file
+                   Ui.Forms.Form4.RemoteRadioButton.Checked = True
+                   For i = 1 To passes
+                       Ui.Forms.Form1.Get_Data()
+                   Next
+                   Ui.Forms.Form1.Timer_Main.Enabled = False
+               End Sub)
+    End Sub
+
+    Public Function [With](index As Integer, value As Double) As Double()
+        Dim r = CType(Base.Clone(), Double())
+        r(index) = value
+        Return r
+    End Function
+End Module
+
+Public Class SensorSettingsTests
+    ' Each Form8 value, set in the window opened from Settings > Calibrate Sensors, changes the
+    ' rating of the next passes; the value goes to My.Settings and Done hides the window.
+    <Theory>
+    <InlineData("TempCalNumUpDn", "TempCal", -2, "lblAmbient", "Warm", "Cold")>
+    <InlineData("skyTempUpDown", "_SkyTempCal", 5, "CloudyLabel", "Light Clouds", "Very Cloudy")>
+    <InlineData("VeryCloudyOffsetUpDn", "VCOffset", 1, "CloudyLabel", "Light Clouds", "Very Cloudy")>
+    <InlineData("HumidityCalUpDn", "HumidityCal", 40, "lblHumidity", "Dry", "Very Humid")>
+    <InlineData("DryNumericUpDown", "DryNumericValue", 1010, "RainLabel", "Dry", "Damp")>
+    <InlineData("NumUpDnDark", "DarknessValue", 50, "DayLabel", "Dark", "Dim")>
+    <InlineData("WindSpeedCalNumericUpDown", "windCalVal", 50, "lblWindy", "Calm", "Windy")>
+    <InlineData("NumUpDnBaroCal", "barocal", 0.5, "lblMerc", "29.92"" Hg", "30.42"" Hg")>
+    Public Sub SettingChangesTheRatingItFeeds(control As String, setting As String, value As Decimal, label As String, before As String, after As String)
+        RemotePass.Defaults()
+        RemotePass.Run(RemotePass.Base)
+        Assert.Equal(before, Ui.Run(Function() RemotePass.Find(Of Label)(label).Text))
+        Ui.Run(Sub()
+                   Ui.Forms.Form1.ToolStripMenuItem2.PerformClick()
+                   RemotePass.Find(Of NumericUpDown)(control).Value = value
+                   Ui.Forms.Form8.btnSave.PerformClick()
+                   Assert.False(Ui.Forms.Form8.Visible)
+                   Assert.Equal(value, CDec(DalvaZo.My.Settings(setting)))
+               End Sub)
+        RemotePass.Run(RemotePass.Base)
+        Assert.Equal(after, Ui.Run(Function() RemotePass.Find(Of Label)(label).Text))
+        RemotePass.Defaults()
+    End Sub
+
+    ' Calibrate takes the present wind reading as zero wind and saves it as autoZero.
+    <Fact>
+    Public Sub CalibrateZeroesTheWindAndSavesIt()
+        RemotePass.Defaults()
+        RemotePass.Run(RemotePass.With(5, 595), 1)
+        Assert.Equal("Windy", Ui.Run(Function() Ui.Forms.Form1.lblWindy.Text))
+        Ui.Run(Sub()
+                   Ui.Forms.Form1.ToolStripMenuItem2.PerformClick()
+                   Ui.Forms.Form8.btnCalibrate.PerformClick()
+                   Ui.Forms.Form8.btnSave.PerformClick()
+               End Sub)
+        RemotePass.Run(RemotePass.With(5, 595), 1)
+        Ui.Run(Sub()
+                   Dim main = Ui.Forms.Form1
+                   Assert.Equal("Calm", main.lblWindy.Text)
+                   Assert.NotEqual(0, main.autoZeroAdjust)
+                   Assert.Equal(main.autoZeroAdjust, DalvaZo.My.Settings.autoZero)
+                   main.autoZeroAdjust = 0
+                   DalvaZo.My.Settings.autoZero = 0
+               End Sub)
+    End Sub
+End Class
