@@ -1,11 +1,19 @@
 Imports System.Reflection
 
 Public Class BarometerTests
-    ''' <summary>The arrow Form3's forecast picture shows: up (green), down (red), steady (blue).</summary>
+    ''' <summary>The arrow Form3's forecast picture shows: up, down or steady. The art is one blank
+    ''' placeholder, so while the test runs My.Resources hands out images tagged with their name.</summary>
     Private Shared Function Arrow() As String
-        Dim c = Ui.Run(Function() CType(Ui.Forms.Form3.PicBoxForecast.Image, Drawing.Bitmap).GetPixel(8, 8))
-        Return If(c.G > 100, "up", If(c.R > 100, "down", If(c.B > 100, "steady", c.ToString())))
+        Dim name = Ui.Run(Function() CStr(Ui.Forms.Form3.PicBoxForecast.Image.Tag))
+        Return If(name = "arrow_up_grna2", "up", If(name = "arrow_dn_red2", "down", If(name = "arrow_rt_blu2", "steady", name)))
     End Function
+
+    Private Class NamedImages
+        Inherits Resources.ResourceManager
+        Public Overrides Function GetObject(name As String, culture As Globalization.CultureInfo) As Object
+            Return New Drawing.Bitmap(1, 1) With {.Tag = name}
+        End Function
+    End Class
 
     ''' <summary>A pass with this barometer reading, then an hourly tick of TimerHourlyBaroCheck.</summary>
     Private Shared Sub HourlyTick(baro As Double)
@@ -19,6 +27,17 @@ Public Class BarometerTests
     ' ticks before, and the 14-pass comparison stops.
     <Fact>
     Public Sub ArrowFollowsRisingAndFallingPressure()
+        Dim resources = GetType(DalvaZo.My.Resources.Resources).GetField("resourceMan", BindingFlags.NonPublic Or BindingFlags.Static)
+        Dim original = resources.GetValue(Nothing)
+        resources.SetValue(Nothing, New NamedImages())
+        Try
+            ArrowFollows()
+        Finally
+            resources.SetValue(Nothing, original)
+        End Try
+    End Sub
+
+    Private Sub ArrowFollows()
         RemotePass.Defaults()
         RemotePass.Run(RemotePass.Base, 3)
         Dim start = Ui.Run(Function() Ui.Forms.Form1.baroStart)

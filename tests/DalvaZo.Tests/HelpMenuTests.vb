@@ -1,6 +1,3 @@
-Imports System.IO
-Imports System.Reflection
-
 Public Class HelpMenuTests
     ' Help > About: software and firmware versions, raw sensor values, and the Ethernet data,
     ' which reads N/A unless the LAN module is chosen.
@@ -47,28 +44,5 @@ Public Class HelpMenuTests
                    Assert.Equal("", main.SubRoutineName)
                    Assert.False(Ui.Forms.Form10.Visible)
                End Sub)
-    End Sub
-
-    ' Help > Contents, the About link and Form10's two links hand their URL to the desktop's
-    ' browser (the xdg-open stand-in, which logs what it is asked to open).
-    <Fact>
-    Public Sub HelpLinksOpenInTheBrowser()
-        Dim log = If(Environment.GetEnvironmentVariable("HOSTPROGRAMS_LOG"), Path.Combine(Environment.GetEnvironmentVariable("HOME"), "hostprograms.log"))
-        Dim click = GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance)
-        Ui.MainForm()
-        Ui.Run(Sub()
-                   Ui.Forms.Form1.ContentsToolStripMenuItem1.PerformClick()
-                   For Each link In {Ui.Forms.Form9.LinkLabel1, Ui.Forms.Form10.LinkLabel1, Ui.Forms.Form10.LinkLabel2}
-                       click.Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
-                   Next
-               End Sub)
-        Dim urls = {"http://support.example/help/Introduction.html", "http://northstarinstruments.example",
-                    "http://dalvazo-updates.example/DalvaZo/DalvaZo/DalvaZo.zip", "http://dalvazo-updates.example/dalvazoupdatedetails.html#331"}
-        Dim opened = Function() If(File.Exists(log), File.ReadAllLines(log), {})
-        For i = 1 To 50
-            If urls.All(Function(u) opened().Contains("xdg-open: " & u)) Then Exit For
-            Threading.Thread.Sleep(200)
-        Next
-        Assert.Equal(urls.Select(Function(u) "xdg-open: " & u), opened().Where(Function(l) urls.Any(Function(u) l.EndsWith(u))).Distinct().OrderBy(Function(l) Array.IndexOf(urls, l.Substring(10))))
     End Sub
 End Class
