@@ -94,6 +94,7 @@ Public Class Form13
                     connected = True
 
 
+                    Form1.wanPort = ":" & tboxPort.Text
                     ' RunWorkerAsync throws if the worker is already running, so monitoring starts
                     ' only when it is idle.
                     If Form1.BackgroundWorker1.IsBusy = False Then Form1.BackgroundWorker1.RunWorkerAsync()

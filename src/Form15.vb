@@ -33,6 +33,7 @@ Public Class Form15
 
     Private Sub btnUSB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUSB.Click
         Dim ports() As String = SerialPort.GetPortNames
+        Com_connected = False
         For Each portName As String In ports
             Try
 

@@ -69,7 +69,7 @@ Public Class Form16
         Try
             ' ack holds the reply from the last port that answered, not necessarily the accepted
             ' one. The boxes can therefore be filled even when connected is False.
-            If ack.Trim <> String.Empty Then
+            If ack IsNot Nothing AndAlso ack.Trim <> String.Empty Then
                 ' Empty parts are packed to the front, so "10..0.0.5" still fills the four boxes
                 ' with 10, 0, 0, 5. A reply with fewer than four non-empty parts throws at the box
                 ' assignments, and the rest of this Try is skipped.
