@@ -1,0 +1,92 @@
+Imports System.IO
+
+' Runs the weather module and temperature probe stand-ins (stubs/WeatherModule/start.sh) on
+' /dev/ttyUSB7 and /dev/ttyUSB8, LAN ports 18080 and 18086, for the tests of the Local, LAN,
+' Ethernet-settings and external sensor jobs, with readings files written in a temporary folder.
+Public Class Devices
+    Implements IDisposable
+    Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "dalvazo-devices-" & Guid.NewGuid().ToString("N"))
+
+    Public Sub New()
+        Directory.CreateDirectory(Folder)
+        SetModule()
+        SetProbe()
+        StartSh("")
+    End Sub
+
+    ''' <summary>The module's readings file: these values, then the given key=value lines (the last wins).</summary>
+    Public Sub SetModule(ParamArray changes As String())
+        File.WriteAllLines(Path.Combine(Folder, "module.txt"), {"firmware=1.9", "ambient=18.4", "sky=-12.6", "dampness=800",
+            "darkness=160", "humidity=56", "wind=410", "power=1", "pressure=101325", "ip=127.0.0.1",
+            "mac=02-00-00-00-00-07", "lanport=18080"}.Concat(changes))
+    End Sub
+
+    Public Sub SetProbe(ParamArray changes As String())
+        File.WriteAllLines(Path.Combine(Folder, "probe.txt"), {"temperature=12.5", "ip=127.0.0.1", "mac=02-00-00-00-00-08", "lanport=18086"}.Concat(changes))
+    End Sub
+
+    Private Sub StartSh(arg As String)
+        Dim root = AppDomain.CurrentDomain.BaseDirectory
+        While Not Directory.Exists(Path.Combine(root, "stubs"))
+            root = Path.GetDirectoryName(root.TrimEnd("/"c))
+        End While
+        Dim info As New ProcessStartInfo("sh", "stubs/WeatherModule/start.sh " & arg) With {.WorkingDirectory = root, .UseShellExecute = False}
+        info.EnvironmentVariables("MODULE_READINGS") = Path.Combine(Folder, "module.txt")
+        info.EnvironmentVariables("PROBE_READINGS") = Path.Combine(Folder, "probe.txt")
+        info.EnvironmentVariables("STUB_RUN") = Folder
+        Using p = Process.Start(info)
+            p.WaitForExit()
+            If p.ExitCode <> 0 Then Throw New Exception("stubs/WeatherModule/start.sh " & arg & " failed")
+        End Using
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        StartSh("stop")
+        Directory.Delete(Folder, True)
+    End Sub
+
+    ''' <summary>Customize > Local, port /dev/ttyUSB7, Connect, as the user does; Timer_Main is
+    ''' stopped again (tests run the passes). The weather file goes to the temporary folder.</summary>
+    Public Function Connect() As DalvaZo.Form1
+        Dim main = Ui.MainForm()
+        Ui.Run(Sub()
+                   DalvaZo.Form1.WeatherFileName = Path.Combine(Folder, "wx.txt")
+                   Ui.Forms.Form4.ckbxBackup.Checked = False
+                   Ui.Forms.Form4.LocalRadioButton.Checked = True
+                   Ui.Forms.Form4.ComPortCombo.Text = "/dev/ttyUSB7"
+                   Ui.Forms.Form4.ConnectToModule()
+                   main.Timer_Main.Enabled = False
+               End Sub)
+        Return main
+    End Function
+
+    ''' <summary>Waits (up to 10 s) until the condition, checked on the UI thread, holds.</summary>
+    Public Shared Sub Until(condition As Func(Of Boolean))
+        For i = 1 To 100
+            If Ui.Run(condition) Then Return
+            Ui.Pump(100)
+        Next
+    End Sub
+
+    ''' <summary>Runs the action on the UI thread, closing each message box it shows; returns their captions.</summary>
+    Public Shared Function Boxes(action As Action) As String
+        Return Ui.Run(Function()
+                          Dim seen As String = ""
+                          Dim t As New Timer With {.Interval = 100}
+                          AddHandler t.Tick, Sub()
+                                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                                     If f.Modal Then seen &= f.Text : f.Close()
+                                                 Next
+                                             End Sub
+                          t.Start()
+                          action()
+                          t.Dispose()
+                          Return seen
+                      End Function)
+    End Function
+End Class
+
+<CollectionDefinition("Devices")>
+Public Class DevicesCollection
+    Implements ICollectionFixture(Of Devices)
+End Class
