@@ -234,7 +234,7 @@ Partial Public Class Form4
 
     End Sub
 
-    Private Sub LocalRadioButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LocalRadioButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LocalRadioButton.Click
         Try
             If Form1.myport.IsOpen Then
                 Form1.myport.Close()
@@ -249,7 +249,7 @@ Partial Public Class Form4
 
     End Sub
 
-    Private Sub RemoteRadioButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RemoteRadioButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoteRadioButton.Click
         Try
             If Form1.myport.IsOpen Then
                 Form1.myport.Close()

@@ -52,9 +52,15 @@ Public Class Devices
         Ui.Run(Sub()
                    DalvaZo.Form1.WeatherFileName = Path.Combine(Folder, "wx.txt")
                    Ui.Forms.Form4.ckbxBackup.Checked = False
-                   Ui.Forms.Form4.LocalRadioButton.Checked = True
+                   ' Customize > Local lists the ports; pick the module's and Connect.
+                   DalvaZo.My.Settings.ComPortComboBox = ""
+                   Ui.Forms.Form4.ComPortCombo.Items.Clear()
+                   main.CustomizeToolStripMenuItem.PerformClick()
+                   Ui.Forms.Form4.LocalRadioButton.PerformClick()
+                   Assert.Contains("/dev/ttyUSB7", Ui.Forms.Form4.ComPortCombo.Items.Cast(Of String)())
                    Ui.Forms.Form4.ComPortCombo.Text = "/dev/ttyUSB7"
-                   Ui.Forms.Form4.ConnectToModule()
+                   Ui.Forms.Form4.btnConnect.PerformClick()
+                   Ui.Forms.Form4.Visible = False
                    main.Timer_Main.Enabled = False
                End Sub)
         Return main
