@@ -73,23 +73,6 @@ Public Class Devices
             Ui.Pump(100)
         Next
     End Sub
-
-    ''' <summary>Runs the action on the UI thread, closing each message box it shows; returns their captions.</summary>
-    Public Shared Function Boxes(action As Action) As String
-        Return Ui.Run(Function()
-                          Dim seen As String = ""
-                          Dim t As New Timer With {.Interval = 100}
-                          AddHandler t.Tick, Sub()
-                                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                                     If f.Modal Then seen &= f.Text : f.Close()
-                                                 Next
-                                             End Sub
-                          t.Start()
-                          action()
-                          t.Dispose()
-                          Return seen
-                      End Function)
-    End Function
 End Class
 
 <CollectionDefinition("Devices")>

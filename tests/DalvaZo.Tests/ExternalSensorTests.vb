@@ -62,7 +62,7 @@ Public Class ExternalSensorTests
                    Assert.True(Ui.Forms.Form15.Com_connected)
                End Sub)
         dev.SetProbe("respond=no")
-        Assert.Equal("DalvaZo", Devices.Boxes(Sub() Ui.Forms.Form15.btnUSB.PerformClick()))
+        Assert.Equal({"DalvaZo"}, Ui.Answer(Sub() Ui.Forms.Form15.btnUSB.PerformClick()))
         Ui.Run(Sub()
                    Assert.Equal("", Ui.Forms.Form15.lblPort.Text)
                    Assert.Equal("/dev/ttyUSB8", DalvaZo.My.Settings.TempProbePortName)
@@ -126,10 +126,10 @@ Public Class ExternalSensorTests
         lanPass()
         Assert.Equal("Error", Ui.Run(Function() Ui.Forms.Form3.ScopeTemp.Text))
         Ui.Run(Sub() Ui.Forms.Form16.ack = Nothing) ' no probe found yet in this run
-        Assert.Equal("DalvaZo", Devices.Boxes(Sub()
-                                                  Ui.Forms.Form16.Visible = True
-                                                  Ui.Forms.Form16.btnFindIP.PerformClick()
-                                              End Sub))
+        Assert.Equal({"DalvaZo"}, Ui.Answer(Sub()
+                                                Ui.Forms.Form16.Visible = True
+                                                Ui.Forms.Form16.btnFindIP.PerformClick()
+                                            End Sub))
         Ui.Run(Sub()
                    Assert.Equal("Unable to acquire IP address", Ui.Forms.Form16.lblIP.Text)
                    Assert.Equal("Not Connected", Ui.Forms.Form15.lblEnet.Text)

@@ -1,6 +1,5 @@
 Imports System.Drawing
 Imports System.IO
-Imports System.Threading
 Imports System.Windows.Forms.DataVisualization.Charting
 
 ' The graph window jobs: Form3's charts filled each pass, Customize's graph options, reset graphs,
@@ -125,7 +124,7 @@ Public Class GraphTests
                    f4.Checkbox_ChartTopMost.Checked = True
                    f4.ColorDialog1.Color = Color.Red
                End Sub)
-        RunAndAnswer(Sub() f4.btnColor.PerformClick(), "OK")
+        Assert.NotEmpty(Ui.Answer(Sub() f4.btnColor.PerformClick(), "OK"))
         Ui.Run(Sub()
                    f4.Settings_Close_Button.PerformClick()
                    main.Timer_Main.Enabled = False
@@ -154,7 +153,7 @@ Public Class GraphTests
                        c.Series(c.Series.Count - 1).Points.AddXY(Now, 1.0)
                    Next
                End Sub)
-        RunAndAnswer(Sub() main.ToolStripResetGraph.PerformClick(), answer)
+        Assert.NotEmpty(Ui.Answer(Sub() main.ToolStripResetGraph.PerformClick(), answer))
         Ui.Run(Sub()
                    For Each c In charts
                        Assert.Equal(cleared, c.Series.All(Function(s) s.Points.Count = 0))
@@ -177,9 +176,11 @@ Public Class GraphTests
     End Sub
 
     ''' <summary>Empties Chart2 and ticks its ambient series, puts a point in Chart1's ambient and sky
-    ''' series (Graph reads their range), and starts the time line now.</summary>
+    ''' series (Graph reads their range), and starts the time line now. Solar compensation is off,
+    ''' so that daylight readings are not corrected by the hour and earlier passes.</summary>
     Private Shared Sub Prepare(main As DalvaZo.Form1)
         Dim f3 = Ui.Forms.Form3
+        Ui.Forms.Form8.NumUpDnSol.Value = 0
         f3.Clear_Chart2()
         Ui.Forms.Form4.Graph2_Ambient.Checked = True
         f3.Chart1.Series(0).Points.AddXY(Now, 10.0)
@@ -196,31 +197,4 @@ Public Class GraphTests
         Ui.Forms.Form4.CreateWxCheckBox.Checked = False
         Ui.Forms.Form4.RemoteRadioButton.Checked = True
     End Sub
-
-    ''' <summary>Runs the action on the UI thread and presses the named button of the dialog box it opens.</summary>
-    Private Shared Sub RunAndAnswer(action As Action, button As String)
-        Dim clicking = Tasks.Task.Run(Sub() Ui.Run(action))
-        Dim pressed = False
-        For i = 1 To 100
-            Thread.Sleep(100)
-            pressed = Ui.Run(Function()
-                                 For Each f As Form In Application.OpenForms
-                                     Dim b = If(f.Modal, FindButton(f, button), Nothing)
-                                     If b IsNot Nothing Then b.PerformClick() : Return True
-                                 Next
-                                 Return False
-                             End Function)
-            If pressed Then Exit For
-        Next
-        Assert.True(pressed, "no dialog box with " & button)
-        Assert.True(clicking.Wait(60000))
-    End Sub
-
-    Private Shared Function FindButton(parent As Control, text As String) As Button
-        For Each c As Control In parent.Controls
-            Dim b = If(TypeOf c Is Button AndAlso c.Text = text, CType(c, Button), FindButton(c, text))
-            If b IsNot Nothing Then Return b
-        Next
-        Return Nothing
-    End Function
 End Class

@@ -30,13 +30,7 @@ Friend Module Station
                    With Ui.Forms
                        .Form11.RbtnCelsius.Checked = True : .Form11.rbtnMph.Checked = True : .Form11.rbtnInHg.Checked = True
                        .Form4.CreateWxCheckBox.Checked = True : .Form4.ckbxBackup.Checked = False
-                       .Form4.WindLimitNumericUpDown.Value = 20 : .Form4.CloudClearNumericUpDown.Value = -17
-                       .Form4.NumericUpDownTempUnSafe.Value = 0 : .Form4.NumericUpDownHumidityUnSafe.Value = 90
-                       For Each n In {.Form8.WindSpeedCalNumericUpDown, .Form8.TempCalNumUpDn, .Form8.HumidityCalUpDn, .Form8.skyTempUpDown, .Form8.NumUpDnBaroCal}
-                           n.Value = 0
-                       Next
-                       .Form8.DryNumericUpDown.Value = 990 : .Form8.RainNumericUpDown.Value = 970 : .Form8.VeryCloudyOffsetUpDn.Value = 4.4D
-                       .Form8.NumUpDnDay.Value = 500 : .Form8.NumUpDnDark.Value = 250
+                       Limits()
                        .Form4.RemoteRadioButton.Checked = True
                        .Form7.Timer_Shutdown.Enabled = False : .Form7.Visible = False : .Form2.Visible = False
                    End With
@@ -47,6 +41,19 @@ Friend Module Station
                End Sub)
         Return f
     End Function
+
+    ''' <summary>The unsafe limits and sensor thresholds the settings start with.</summary>
+    Public Sub Limits()
+        With Ui.Forms
+            .Form4.WindLimitNumericUpDown.Value = 20 : .Form4.CloudClearNumericUpDown.Value = -17
+            .Form4.NumericUpDownTempUnSafe.Value = 0 : .Form4.NumericUpDownHumidityUnSafe.Value = 90
+            For Each n In {.Form8.WindSpeedCalNumericUpDown, .Form8.TempCalNumUpDn, .Form8.HumidityCalUpDn, .Form8.skyTempUpDown, .Form8.NumUpDnBaroCal}
+                n.Value = 0
+            Next
+            .Form8.DryNumericUpDown.Value = 990 : .Form8.RainNumericUpDown.Value = 970 : .Form8.VeryCloudyOffsetUpDn.Value = 4.4D
+            .Form8.NumUpDnDay.Value = 500 : .Form8.NumUpDnDark.Value = 250
+        End With
+    End Sub
 
     ''' <summary>One pass as Timer_Main's tick runs it, on the file as it is or as rewritten.</summary>
     Public Sub Pass(f As DalvaZo.Form1, Optional values As String = Nothing, Optional age As Integer = 0)

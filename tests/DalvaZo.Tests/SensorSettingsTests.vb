@@ -6,42 +6,33 @@ Friend Module RemotePass
     ''' <summary>File lines after the header: ambient, sky, dampness, darkness, humidity, wind,
     ''' power, firmware, external sensor, barometer (inHg).</summary>
     Public ReadOnly Base As Double() = {4, -11, 1000, 100, 50, 575, 1, 1.9, 0, 29.92}
-    Private ReadOnly Form8Start As New Dictionary(Of String, Decimal) From {
-        {"TempCalNumUpDn", 0}, {"skyTempUpDown", 0}, {"HumidityCalUpDn", 0}, {"DryNumericUpDown", 990},
-        {"RainNumericUpDown", 970}, {"NumUpDnDay", 500}, {"NumUpDnDark", 250}, {"VeryCloudyOffsetUpDn", 4.4D},
-        {"WindSpeedCalNumericUpDown", 0}, {"NumUpDnBaroCal", 0}}
 
     Public Function Find(Of T As Control)(name As String) As T
         Return CType(Ui.Forms.Form8.Controls.Find(name, True).Concat(Ui.Forms.Form1.Controls.Find(name, True)) _
             .Concat(Ui.Forms.Form3.Controls.Find(name, True)).First(), T)
     End Function
 
-    ''' <summary>Celsius (clicked, as a person would), mph, inHg, 12 h; default limits.</summary>
+    ''' <summary>Celsius (clicked, as a person would), mph, inHg, 12 h; default limits; no wind
+    ''' zero left from an earlier test.</summary>
     Public Sub Defaults()
-        Ui.MainForm()
+        Dim main = Ui.MainForm()
         Ui.Run(Sub()
+                   main.autoZeroAdjust = 0 : main.windCalSet = False
                    With Ui.Forms
                        .Form11.RbtnCelsius.PerformClick()
                        .Form11.rbtnMph.Checked = True
                        .Form11.rbtnInHg.Checked = True
                        .Form11.rbtn12.Checked = True
-                       .Form4.CloudClearNumericUpDown.Value = -17
-                       .Form4.WindLimitNumericUpDown.Value = 20
-                       .Form4.NumericUpDownHumidityUnSafe.Value = 90
-                       .Form4.NumericUpDownTempUnSafe.Value = 0
-                       For Each s In Form8Start
-                           Find(Of NumericUpDown)(s.Key).Value = s.Value
-                       Next
+                       Station.Limits()
                    End With
                End Sub)
     End Sub
 
     ''' <summary>Writes the remote file with these readings and runs Get_Data the given times.</summary>
     Public Sub Run(readings As Double(), Optional passes As Integer = 4)
-        Dim file = Path.Combine(Path.GetTempPath(), "dalvazo-issue9-remote.txt")
-        System.IO.File.WriteAllLines(file, {"Data-" & readings(7)}.Concat(readings.Select(Function(v) v.ToString(Globalization.CultureInfo.InvariantCulture))))
+        Station.Write(String.Join(" ", {"Data-" & readings(7)}.Concat(readings.Select(Function(v) v.ToString(Globalization.CultureInfo.InvariantCulture)))))
         Ui.Run(Sub()
-                   Ui.Forms.Form1.RemoteLogFilePath = file
+                   Ui.Forms.Form1.RemoteLogFilePath = Station.RemoteFile
                    Ui.Forms.Form4.RemoteRadioButton.Checked = True
                    For i = 1 To passes
                        Ui.Forms.Form1.Get_Data()

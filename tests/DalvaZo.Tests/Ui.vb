@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports System.Threading
 
 ' All tests touch the program's forms from one thread, as the program does: VB's default form
@@ -46,13 +47,54 @@ Friend Module Ui
         Run(Sub() Application.DoEvents())
     End Sub
 
-    ''' <summary>Makes and shows Form1 as My.Application does, once for the whole run.</summary>
-    Public Function MainForm() As DalvaZo.Form1
+    ''' <summary>Runs the action on the UI thread, answering each dialog box it shows with the
+    ''' named button (or, without one, closing the box); returns the captions of the boxes answered.</summary>
+    Public Function Answer(action As Action, Optional button As String = Nothing) As String()
         Return Run(Function()
-                       Dim f = Forms.Form1
-                       If Not f.Visible Then f.Show()
-                       Return f
+                       Dim seen As New List(Of String)
+                       Dim t As New Windows.Forms.Timer With {.Interval = 100}
+                       AddHandler t.Tick, Sub()
+                                              For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToArray()
+                                                  Dim b = If(button Is Nothing, Nothing, FindButton(box, button))
+                                                  If b IsNot Nothing Or button Is Nothing Then seen.Add(box.Text)
+                                                  If b IsNot Nothing Then b.PerformClick() Else box.Close()
+                                              Next
+                                          End Sub
+                       t.Start()
+                       action()
+                       t.Dispose()
+                       Return seen.ToArray()
                    End Function)
+    End Function
+
+    Private Function FindButton(parent As Control, text As String) As Button
+        For Each c As Control In parent.Controls
+            Dim b = If(TypeOf c Is Button AndAlso c.Text = text, CType(c, Button), FindButton(c, text))
+            If b IsNot Nothing Then Return b
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>Makes and shows Form1 as My.Application does, once for the whole run. A test
+    ''' starts with the timers and requests that tests before it left running stopped (all but the
+    ''' clock), so that none of them fires into it.</summary>
+    Public Function MainForm() As DalvaZo.Form1
+        Dim main = Run(Function()
+                           Dim f = Forms.Form1
+                           If Not f.Visible Then f.Show()
+                           For Each form In Application.OpenForms.Cast(Of Form)().ToArray()
+                               For Each member In form.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic)
+                                   Dim t = TryCast(member.GetValue(form), Windows.Forms.Timer)
+                                   If t IsNot Nothing AndAlso member.Name <> "_Timer_Clock" Then t.Enabled = False
+                               Next
+                           Next
+                           Return f
+                       End Function)
+        For i = 1 To 100
+            If Not Run(Function() main.BackgroundWorker1.IsBusy Or Forms.Form5.BackgroundWorker1.IsBusy) Then Exit For
+            Pump(100)
+        Next
+        Return main
     End Function
 
     Private Sub Start()

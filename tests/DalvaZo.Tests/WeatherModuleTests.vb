@@ -87,6 +87,7 @@ Public Class WeatherModuleTests
                    End Sub
         dev.SetModule("ambient=3.5")
         Ui.Run(Sub()
+                   DalvaZo.Form1.WeatherFileName = IO.Path.Combine(dev.Folder, "wx.txt")
                    Ui.Forms.Form4.ckbxBackup.Checked = False
                    Ui.Forms.Form4.LANRadioButton.Checked = True
                    Ui.Forms.Form13.Show()

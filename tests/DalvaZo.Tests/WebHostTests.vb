@@ -127,20 +127,8 @@ Public Class WebHostTests
         File.WriteAllText(Path.Combine(root, "gone.txt"), "x")
         File.WriteAllText(Path.Combine(root, "kept.txt"), "x")
         Dim f = Connect("secret")
-        Dim asked = 0
-        Ui.Run(Sub()
-                   Pick(f, "gone.txt")
-                   Dim answer As New Timer With {.Interval = 200}
-                   AddHandler answer.Tick, Sub()
-                                               For Each box In Application.OpenForms.Cast(Of Form).Where(Function(o) o.GetType().Name = "MessageBoxForm").ToList()
-                                                   asked += 1
-                                                   box.DialogResult = DialogResult.OK
-                                               Next
-                                           End Sub
-                   answer.Start()
-                   f.DeleteMenuItem.PerformClick()
-                   answer.Dispose()
-               End Sub)
+        Ui.Run(Sub() Pick(f, "gone.txt"))
+        Dim asked = Ui.Answer(Sub() f.DeleteMenuItem.PerformClick(), "OK").Length
         Settle(f)
         Assert.Equal(1, asked)
         Assert.False(File.Exists(Path.Combine(root, "gone.txt")))
