@@ -5,6 +5,7 @@ set -e
 cd "$(dirname "$0")"
 dotnet build src -v q -nologo
 sh stubs/WeatherModule/start.sh
+gcc -shared -fPIC -o stubs/urlshim/urlshim.so stubs/urlshim/urlshim.c -ldl
 if [ -z "$DISPLAY" ]; then
   Xvfb :99 -screen 0 1400x1000x24 >/dev/null 2>&1 &
   export DISPLAY=:99
@@ -17,4 +18,4 @@ FTPDIR=$(mktemp -d /tmp/dalvazo-ftp.XXXXXX)
 FTPPID=$!; (while kill -0 $$ 2>/dev/null; do sleep 2; done; kill $FTPPID) &
 echo "FTP host 127.0.0.1 (user dalvazo, password dalvazo) serves $FTPDIR"
 export MONO_IOMAP=all LANG=en_US.UTF-8 PATH=$PWD/stubs/hostprograms:$PATH
-LD_PRELOAD=$PWD/stubs/serialshim/ptyshim.so exec mono src/bin/Debug/net48/DalvaZo.exe
+LD_PRELOAD="$PWD/stubs/serialshim/ptyshim.so $PWD/stubs/urlshim/urlshim.so" exec mono src/bin/Debug/net48/DalvaZo.exe

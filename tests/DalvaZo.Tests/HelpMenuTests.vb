@@ -32,6 +32,23 @@ Public Class HelpMenuTests
         RemotePass.Run(RemotePass.Base, 0)
     End Sub
 
+    ' Help > Contents hands its URL to the desktop's browser (the xdg-open stand-in, which logs it).
+    <Fact>
+    Public Sub HelpContentsOpensInTheBrowser()
+        Dim shown = IO.Path.Combine(Station.Home, "hostprograms.log")
+        IO.File.Delete(shown)
+        Dim main = Ui.MainForm()
+        Dim boxes = Ui.Answer(Sub() main.ContentsToolStripMenuItem1.PerformClick())
+        Dim text = ""
+        For i = 1 To 50
+            Threading.Thread.Sleep(100)
+            If IO.File.Exists(shown) Then text = IO.File.ReadAllText(shown)
+            If text <> "" Then Exit For
+        Next
+        Assert.Empty(boxes)
+        Assert.Equal("xdg-open: http://support.example/help/Introduction.html" & vbLf, text)
+    End Sub
+
     ' Help > Check for Updates: the program is not network-deployed, so nothing is shown and no
     ' error is logged (Mono's own System.Deployment made this a TypeLoadException).
     <Fact>
