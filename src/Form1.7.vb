@@ -704,6 +704,7 @@ Partial Public Class Form1
                         MessageBox.Show("This application has detected a mandatory update from your current " &
                         "version to version " & info.MinimumRequiredVersion.ToString & ". The application will now install the update and restart.", "Update Available",
                         MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        doUpdate = True
                     End If
 
                     If doUpdate Then

@@ -49,17 +49,31 @@ Public Class HelpMenuTests
         Assert.Equal("xdg-open: http://support.example/help/Introduction.html" & vbLf, text)
     End Sub
 
-    ' Help > Check for Updates: the program is not network-deployed, so nothing is shown and no
-    ' error is logged (Mono's own System.Deployment made this a TypeLoadException).
+    ' Help > Check for Updates against an update folder (the ClickOnce stand-in's publish location):
+    ' the installed (the program's) version is up to date; a newer one opens Form14, and once its OK is
+    ' clicked the next check installs it, where published files that can't be copied bring up Form10.
     <Fact>
-    Public Sub CheckForUpdatesTakesItsNotDeployedPath()
+    Public Sub CheckForUpdatesComparesWithThePublishedVersion()
+        Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(Station.Home, "updates")).FullName
+        Dim check = Function(published As String)
+                        IO.File.WriteAllLines(IO.Path.Combine(folder, "version.txt"), {published, "0.1"})
+                        Return Ui.Answer(Sub() Ui.Forms.Form1.UpdateMenuItem.PerformClick())
+                    End Function
         Ui.MainForm()
-        Ui.Run(Sub()
-                   Dim main = Ui.Forms.Form1
-                   main.SubRoutineName = ""
-                   main.UpdateMenuItem.PerformClick()
-                   Assert.Equal("", main.SubRoutineName)
-                   Assert.False(Ui.Forms.Form10.Visible)
-               End Sub)
+        Environment.SetEnvironmentVariable("CLICKONCE_UPDATE_FOLDER", folder)
+        Try
+            Assert.Equal({"DalvaZo"}, check(GetType(DalvaZo.Form1).Assembly.GetName().Version.ToString()))
+            Assert.Empty(check("999.0"))
+            Assert.True(Ui.Run(Function() Ui.Forms.Form14.Visible And Not Ui.Forms.Form10.Visible))
+            Ui.Run(Sub() Ui.Forms.Form14.btnOK.PerformClick())
+            Assert.Empty(check("999.0"))
+            Assert.True(Ui.Run(Function() Ui.Forms.Form10.Visible))
+        Finally
+            Environment.SetEnvironmentVariable("CLICKONCE_UPDATE_FOLDER", Nothing)
+            Ui.Run(Sub()
+                       Ui.Forms.Form10.Visible = False
+                       Ui.Forms.Form14.Visible = False
+                   End Sub)
+        End Try
     End Sub
 End Class
