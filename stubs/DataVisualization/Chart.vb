@@ -4,7 +4,8 @@
 ' DalvaZo's Form3 and its designer use. It paints plainly: each chart area's plot background and
 ' frame, every series as a line (FastLine), a filled area (Area) or a filled band between its two
 ' Y values (Range), scaled between the axis bounds (or the data's range where a bound is NaN),
-' and the visible titles. No axis labels, grid or legend are drawn. It also paints itself when
+' the visible titles, each legend (its title and its series' names in their colours) and the Y axis
+' titles. No axis labels or grid are drawn. It also paints itself when
 ' its parent paints, so that the parent's DrawToBitmap under Mono shows it (see ParentPaint).
 
 Imports System.Collections.Generic
@@ -84,6 +85,32 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Next
             For Each t As Title In Titles
                 PaintTitle(g, bounds, t)
+            Next
+            For i As Integer = 0 To Legends.Count - 1
+                PaintLegend(g, bounds, Legends(i), i = 0)
+            Next
+        End Sub
+
+        ''' <summary>A legend at its Position: its title, then the names of the series shown in it, each in its colour.</summary>
+        Private Sub PaintLegend(g As Graphics, bounds As RectangleF, legend As Legend, isFirst As Boolean)
+            Dim rect As RectangleF? = legend.Position.ToRectangle(bounds)
+            If Not rect.HasValue Then Return
+            Dim lines As New List(Of KeyValuePair(Of String, Color)) From {New KeyValuePair(Of String, Color)(legend.Title, legend.TitleForeColor)}
+            For Each s As Series In Series
+                If s.IsVisibleInLegend AndAlso (s.Legend = legend.Name OrElse (isFirst AndAlso s.Legend = "")) Then
+                    lines.Add(New KeyValuePair(Of String, Color)(If(s.LegendText = "", s.Name, s.LegendText), If(s.Color.IsEmpty, Color.Black, s.Color)))
+                End If
+            Next
+            Using back As New SolidBrush(legend.BackColor)
+                g.FillRectangle(back, rect.Value)
+            End Using
+            Dim y As Single = rect.Value.Y + 2
+            For Each line In lines
+                Dim size As SizeF = g.MeasureString(line.Key, Font, CInt(rect.Value.Width) - 4)
+                Using b As New SolidBrush(line.Value)
+                    g.DrawString(line.Key, Font, b, New RectangleF(rect.Value.X + 2, y, rect.Value.Width - 4, size.Height))
+                End Using
+                y += size.Height + 2
             Next
         End Sub
 
@@ -168,6 +195,15 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                     g.DrawRectangle(pen, plot.X, plot.Y, plot.Width - 1, plot.Height - 1)
                 End Using
             End If
+
+            ' The Y axis title, turned upright, between the area's left edge and the plot.
+            Dim titleState = g.Save()
+            g.TranslateTransform(areaRect.Left, plot.Top + plot.Height / 2)
+            g.RotateTransform(-90)
+            Using b As New SolidBrush(ForeColor), format As New StringFormat() With {.Alignment = StringAlignment.Center}
+                g.DrawString(area.AxisY.Title, Font, b, 0, 0, format)
+            End Using
+            g.Restore(titleState)
         End Sub
 
         Private Sub PaintTitle(g As Graphics, bounds As RectangleF, t As Title)

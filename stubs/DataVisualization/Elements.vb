@@ -145,7 +145,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         End Sub
     End Class
 
-    ''' <summary>Stored only: the legend is not drawn.</summary>
+    ''' <summary>A legend, drawn at its Position in its BackColor: its Title in TitleForeColor, then its series' names.</summary>
     Public Class Legend
         Inherits ChartNamedElement
 
