@@ -52,18 +52,6 @@ Namespace My
             End Get
         End Property
 
-        'Mono writes a value that still comes from its DefaultSettingValue to user.config as an
-        'empty string. Loading each value and handing it back to its SettingsPropertyValue makes
-        'Save write the real value. No PropertyChanged events are raised by this.
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overrides Sub Save()
-            For Each setting As Global.System.Configuration.SettingsProperty In Me.Properties
-                Dim current As Object = Me(setting.Name)
-                Me.PropertyValues(setting.Name).PropertyValue = current
-            Next
-            MyBase.Save()
-        End Sub
-
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("True")>  _

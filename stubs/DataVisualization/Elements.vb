@@ -9,77 +9,14 @@ Imports System.Drawing
 
 Namespace System.Windows.Forms.DataVisualization.Charting
 
-    ''' <summary>An element with a name that is unique within the collection that holds it.</summary>
+    ''' <summary>An element with a name, which series use to name their chart area and legend.</summary>
     Public MustInherit Class ChartNamedElement
-        Private _name As String = ""
-        ''' <summary>The collection holding this element, if any; used to refuse duplicate names.</summary>
-        Friend Owner As IEnumerable
-
-        ''' <summary>Refuses (ArgumentException) a name another element of the same collection has.</summary>
-        Public Property Name As String
-            Get
-                Return _name
-            End Get
-            Set(value As String)
-                If value Is Nothing Then value = ""
-                If Owner IsNot Nothing Then
-                    For Each other As ChartNamedElement In Owner
-                        If other IsNot Me AndAlso String.Equals(other.Name, value, StringComparison.Ordinal) Then
-                            Throw New ArgumentException("A chart element with the name '" & value & "' already exists in the collection.", "value")
-                        End If
-                    Next
-                End If
-                _name = value
-            End Set
-        End Property
+        Public Property Name As String = ""
     End Class
 
-    ''' <summary>The chart's ChartAreas, Series, Legends and Titles: indexed by position or by name.</summary>
+    ''' <summary>The chart's ChartAreas, Series, Legends and Titles, in the order they were added.</summary>
     Public Class ChartNamedElementCollection(Of T As ChartNamedElement)
         Inherits Collection(Of T)
-
-        Default Public Overloads ReadOnly Property Item(name As String) As T
-            Get
-                For Each element As T In Me
-                    If String.Equals(element.Name, name, StringComparison.Ordinal) Then Return element
-                Next
-                Throw New ArgumentException("No chart element named '" & name & "'.", "name")
-            End Get
-        End Property
-
-        Protected Overrides Sub InsertItem(index As Integer, item As T)
-            CheckFree(item, -1)
-            MyBase.InsertItem(index, item)
-            item.Owner = Me
-        End Sub
-
-        Protected Overrides Sub SetItem(index As Integer, item As T)
-            CheckFree(item, index)
-            Me(index).Owner = Nothing
-            MyBase.SetItem(index, item)
-            item.Owner = Me
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            Me(index).Owner = Nothing
-            MyBase.RemoveItem(index)
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            For Each element As T In Me
-                element.Owner = Nothing
-            Next
-            MyBase.ClearItems()
-        End Sub
-
-        Private Sub CheckFree(item As T, replacedIndex As Integer)
-            If item Is Nothing Then Throw New ArgumentNullException("item")
-            For i As Integer = 0 To Count - 1
-                If i <> replacedIndex AndAlso String.Equals(Me(i).Name, item.Name, StringComparison.Ordinal) Then
-                    Throw New ArgumentException("A chart element with the name '" & item.Name & "' already exists in the collection.", "item")
-                End If
-            Next
-        End Sub
     End Class
 
     ''' <summary>A rectangle in percent of its container (the chart, or for InnerPlotPosition the chart area). Auto lets the chart place it.</summary>

@@ -1,7 +1,7 @@
 ' Stands in for the enumerations of the framework's chart library
 ' (System.Windows.Forms.DataVisualization.Charting): Mono's chart control is not implemented,
 ' so this stand-in assembly replaces it. Only the values that DalvaZo's Form3 and its designer
-' name are here (plus Auto as ChartValueType's default). Apart from SeriesChartType, which picks
+' name are here. Apart from SeriesChartType, which picks
 ' how a series is painted, they are stored and not acted on.
 
 Namespace System.Windows.Forms.DataVisualization.Charting
@@ -14,7 +14,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     End Enum
 
     Public Enum ChartValueType
-        Auto
         DateTime
         Int32
     End Enum

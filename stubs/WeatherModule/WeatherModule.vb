@@ -5,14 +5,14 @@
 ' reports comes from a readings file (key=value lines) that is read again for every request,
 ' so a tester changes what the devices report by editing that file. Nothing is hard-coded.
 '
-' Usage:  mono WeatherModule.exe <module|probe> <serial|http> <readings file> [port]
+' Usage:  mono WeatherModule.exe <module|probe> <serial|http> <readings file>
 '   serial  commands on standard input, replies on standard output. socat joins this to a
 '           pseudo-terminal linked as /dev/ttyUSBn (see start.sh), which the program opens as
 '           its serial port. Commands end at a line end or at "#".
-'   http    an HttpListener on 127.0.0.1 at [port] (default: the file's lanport key) that
+'   http    an HttpListener on 127.0.0.1 at the file's lanport that
 '           answers every request (the program POSTs a single space) with the device's reply.
 '
-' Serial replies (lines end with "\n", or "\r\n" with lineend=crlf; one write per reply):
+' Serial replies (lines end with "\n"; one write per reply):
 '   module  "send"      Data-<firmware>, ambient, sky, dampness, darkness, humidity, wind,
 '                       power, then pressure (Pa) when the firmware is 1.9 or later.
 '                       With format=short: Data, ambient, sky, dampness, darkness, humidity,
@@ -40,7 +40,7 @@ Module Program
 
     Function Main(args As String()) As Integer
         If args.Length < 3 Then
-            Console.Error.WriteLine("usage: WeatherModule.exe <module|probe> <serial|http> <readings file> [port]")
+            Console.Error.WriteLine("usage: WeatherModule.exe <module|probe> <serial|http> <readings file>")
             Return 2
         End If
         Dim device As String = args(0).ToLowerInvariant()
@@ -55,10 +55,10 @@ Module Program
                 RunSerial(device, readingsPath)
                 Return 0
             Case "http"
-                Dim portText As String = If(args.Length > 3, args(3), Value(ReadReadings(readingsPath), "lanport"))
+                Dim portText As String = Value(ReadReadings(readingsPath), "lanport")
                 Dim port As Integer
                 If Not Integer.TryParse(portText, NumberStyles.Integer, CultureInfo.InvariantCulture, port) Then
-                    Console.Error.WriteLine("no usable port (argument or lanport in " & readingsPath & "): '" & portText & "'")
+                    Console.Error.WriteLine("no usable port (lanport in " & readingsPath & "): '" & portText & "'")
                     Return 2
                 End If
                 Return RunHttp(device, readingsPath, port)
@@ -199,8 +199,7 @@ Module Program
                 Console.Error.WriteLine("ignored: " & command)
                 Return
             End If
-            Dim lineEnd As String = If(String.Equals(OptionalValue(r, "lineend", "lf"), "crlf", StringComparison.OrdinalIgnoreCase), vbCrLf, vbLf)
-            Dim bytes As Byte() = TextEncoding.GetBytes(String.Join(lineEnd, lines) & lineEnd)
+            Dim bytes As Byte() = TextEncoding.GetBytes(String.Join(vbLf, lines) & vbLf)
             ' One write, so a reader that checks BytesToRead after two lines finds the third.
             output.Write(bytes, 0, bytes.Length)
             output.Flush()

@@ -8,15 +8,15 @@
 #   start.sh        (re)start everything, building WeatherModule.exe first if needed
 #   start.sh stop   end what the last start started
 # Environment: MODULE_READINGS, PROBE_READINGS (default module.txt, probe.txt here),
-# MODULE_TTY, PROBE_TTY (default /dev/ttyUSB7, /dev/ttyUSB8), STUB_RUN (logs and pids;
-# default /tmp/dalvazo-stubs). Paths must not contain spaces, commas or colons (socat EXEC).
+# STUB_RUN (logs and pids; default /tmp/dalvazo-stubs). Paths must not contain spaces, commas
+# or colons (socat EXEC).
 set -e
 here=$(cd "$(dirname "$0")" && pwd)
 run=${STUB_RUN:-/tmp/dalvazo-stubs}
 module_readings=$(realpath "${MODULE_READINGS:-$here/module.txt}")
 probe_readings=$(realpath "${PROBE_READINGS:-$here/probe.txt}")
-module_tty=${MODULE_TTY:-/dev/ttyUSB7}
-probe_tty=${PROBE_TTY:-/dev/ttyUSB8}
+module_tty=/dev/ttyUSB7
+probe_tty=/dev/ttyUSB8
 exe=$here/bin/Release/net48/WeatherModule.exe
 mkdir -p "$run"
 
