@@ -95,6 +95,8 @@ Public Class GraphTests
         Ui.Run(Sub()
                    Dim f3 = Ui.Forms.Form3, f4 = Ui.Forms.Form4
                    f3.Clear_Chart1()
+                   f3.Chart1.ChartAreas(0).AxisY.Minimum = 1
+                   f3.Chart1.ChartAreas(0).AxisY.Maximum = 2
                    f3.Chart1.Series(0).Points.AddXY(Now, peak)
                    f3.Chart1.Series(2).Points.AddXY(Now, floor)
                    If autoscale Then f4.YAxisAutoscale1.Checked = True Else f4.MinMaxButton1.Checked = True
@@ -161,18 +163,17 @@ Public Class GraphTests
                End Sub)
     End Sub
 
-    <Theory>
-    <InlineData("saved.png", &H89)>
-    <InlineData("saved.jpg", &HFF)>
-    Public Sub SavedGraphImageIsPngOrJpegByItsExtension(name As String, firstByte As Integer)
+    ' The PNG case is the first test's; a .jpg name gives a JPEG.
+    <Fact>
+    Public Sub SavedGraphImageIsJpegByItsExtension()
         Dim main = Ui.MainForm()
-        Dim image = Path.Combine(Docs, name)
+        Dim image = Path.Combine(Docs, "saved.jpg")
         File.Delete(image)
         Ui.Run(Sub()
                    DalvaZo.Form1.Jpeg_Filename = image
                    main.Copy_Chart_To_Bitmap()
                End Sub)
-        Assert.Equal(firstByte, CInt(File.ReadAllBytes(image)(0)))
+        Assert.Equal(&HFF, CInt(File.ReadAllBytes(image)(0)))
     End Sub
 
     ''' <summary>Empties Chart2 and ticks its ambient series, puts a point in Chart1's ambient and sky

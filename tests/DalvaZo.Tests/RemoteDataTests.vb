@@ -103,15 +103,13 @@ Public Class RemoteDataTests
         Station.Done(f)
     End Sub
 
-    ''' <summary>An older file ends after the wind line (firmware 1.4, no barometer); a header
-    ''' without "Data" warns.</summary>
-    <Theory>
-    <InlineData("Data 15.2 -10.5 995 120 55 500", "1.4||Data link connected")>
-    <InlineData("Station 15.2 -10.5 995 120 55 500 1 1.9 0 29.92", "1.9|29.92"" Hg|Check remote data")>
-    Public Sub RemoteFileFormats(values As String, expected As String)
+    ''' <summary>An older file ends after the wind line (firmware 1.4, no barometer). A header
+    ''' without "Data" is AlertTests'.</summary>
+    <Fact>
+    Public Sub OlderRemoteFileEndsAfterTheWind()
         Dim f = Station.Ready()
-        Station.Pass(f, values)
+        Station.Pass(f, "Data 15.2 -10.5 995 120 55 500")
         Station.Done(f)
-        Assert.Equal(expected, Ui.Run(Function() String.Join("|", Ui.Forms.Form3.lblFirmware.Text, Ui.Forms.Form3.lblMerc.Text, f.lblError.Text)))
+        Assert.Equal("1.4||Data link connected", Ui.Run(Function() String.Join("|", Ui.Forms.Form3.lblFirmware.Text, Ui.Forms.Form3.lblMerc.Text, f.lblError.Text)))
     End Sub
 End Class

@@ -3,21 +3,17 @@ Imports System.IO
 Public Class WeatherFileTests
     ''' <summary>
     ''' A pass writes the one-line file with each field at its column, copies it to
-    ''' weatherfilecopy.txt and appends it, numbered, to weatherdatafiles.txt.
+    ''' weatherfilecopy.txt and appends it, numbered, to weatherdatafiles.txt (the F and K scale
+    ''' letters are UnitsTests').
     ''' </summary>
-    <Theory>
-    <InlineData(True, "C M -10.5 15.2 15 5 55 5.9 000 0 0")>
-    <InlineData(False, "F K 13.1 59.4 59 8 55 42.7 000 0 0")>
-    Public Sub PassWritesTheOneLineFileItsCopyAndLog(celsiusMph As Boolean, expected As String)
+    <Fact>
+    Public Sub PassWritesTheOneLineFileItsCopyAndLog()
         Dim f = Station.Ready()
-        Ui.Run(Sub()
-                   Ui.Forms.Form11.RbtnFahrenheit.Checked = Not celsiusMph : Ui.Forms.Form11.rbtnkph.Checked = Not celsiusMph
-               End Sub)
         Station.Pass(f, Station.Fair)
         Station.Done(f)
         Dim line = File.ReadAllText(Station.WeatherFile)
         Dim columns = {23, 25, 27, 34, 40, 48, 55, 59, 66, 70, 72}
-        Assert.Equal(expected, String.Join(" ", columns.Select(Function(c) Station.Field(line, c))))
+        Assert.Equal("C M -10.5 15.2 15 5 55 5.9 000 0 0", String.Join(" ", columns.Select(Function(c) Station.Field(line, c))))
         Assert.Equal(Now.ToString("yyyy-MM-dd HH:mm"), line.Substring(0, 16))
         Assert.Matches("^\d{5} 0\d{5}\.\d{5}$", line.Substring(74, 18))
         Assert.Equal("1 1 1 1 0 0", line.Substring(93))
