@@ -95,22 +95,22 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Private Sub PaintLegend(g As Graphics, bounds As RectangleF, legend As Legend, isFirst As Boolean)
             Dim rect As RectangleF? = legend.Position.ToRectangle(bounds)
             If Not rect.HasValue Then Return
-            Dim lines As New List(Of KeyValuePair(Of String, Color)) From {New KeyValuePair(Of String, Color)(legend.Title, legend.TitleForeColor)}
-            For Each s As Series In Series
-                If s.IsVisibleInLegend AndAlso (s.Legend = legend.Name OrElse (isFirst AndAlso s.Legend = "")) Then
-                    lines.Add(New KeyValuePair(Of String, Color)(If(s.LegendText = "", s.Name, s.LegendText), If(s.Color.IsEmpty, Color.Black, s.Color)))
-                End If
-            Next
             Using back As New SolidBrush(legend.BackColor)
                 g.FillRectangle(back, rect.Value)
             End Using
             Dim y As Single = rect.Value.Y + 2
-            For Each line In lines
-                Dim size As SizeF = g.MeasureString(line.Key, Font, CInt(rect.Value.Width) - 4)
-                Using b As New SolidBrush(line.Value)
-                    g.DrawString(line.Key, Font, b, New RectangleF(rect.Value.X + 2, y, rect.Value.Width - 4, size.Height))
-                End Using
-                y += size.Height + 2
+            Dim write = Sub(text As String, colour As Color)
+                            Dim size As SizeF = g.MeasureString(text, Font, CInt(rect.Value.Width) - 4)
+                            Using b As New SolidBrush(colour)
+                                g.DrawString(text, Font, b, New RectangleF(rect.Value.X + 2, y, rect.Value.Width - 4, size.Height))
+                            End Using
+                            y += size.Height + 2
+                        End Sub
+            write(legend.Title, legend.TitleForeColor)
+            For Each s As Series In Series
+                If s.IsVisibleInLegend AndAlso (s.Legend = legend.Name OrElse (isFirst AndAlso s.Legend = "")) Then
+                    write(If(s.LegendText = "", s.Name, s.LegendText), If(s.Color.IsEmpty, Color.Black, s.Color))
+                End If
             Next
         End Sub
 

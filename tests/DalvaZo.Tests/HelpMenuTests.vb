@@ -35,16 +35,10 @@ Public Class HelpMenuTests
     ' Help > Contents hands its URL to the desktop's browser (the xdg-open stand-in, which logs it).
     <Fact>
     Public Sub HelpContentsOpensInTheBrowser()
-        Dim shown = IO.Path.Combine(Station.Home, "hostprograms.log")
-        IO.File.Delete(shown)
+        IO.File.Delete(IO.Path.Combine(Station.Home, "hostprograms.log"))
         Dim main = Ui.MainForm()
         Dim boxes = Ui.Answer(Sub() main.ContentsToolStripMenuItem1.PerformClick())
-        Dim text = ""
-        For i = 1 To 50
-            Threading.Thread.Sleep(100)
-            If IO.File.Exists(shown) Then text = IO.File.ReadAllText(shown)
-            If text <> "" Then Exit For
-        Next
+        Dim text = Station.Shown("xdg-open: ")
         Assert.Empty(boxes)
         Assert.Equal("xdg-open: http://support.example/help/Introduction.html" & vbLf, text)
     End Sub

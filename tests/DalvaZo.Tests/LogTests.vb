@@ -20,8 +20,7 @@ Public Class LogTests
         Station.Pass(f, Station.Fair) ' within 10 minutes: nothing added
         Assert.Equal(block.Length, File.ReadAllText(daily).Split({"_______________________"}, StringSplitOptions.None).Length)
 
-        Dim shown = Path.Combine(Station.Home, "hostprograms.log")
-        File.Delete(shown)
+        File.Delete(Path.Combine(Station.Home, "hostprograms.log"))
         Ui.Run(Sub()
                    f.WeatherLogMenuItem.PerformClick() : f.WeatherLogsMenuItem.PerformClick()
                    f.WeatherFileLogItem.PerformClick() : f.WeatherArchiveItem.PerformClick()
@@ -29,12 +28,7 @@ Public Class LogTests
         Dim expected = {"notepad.exe: " & daily, "Ambient Temp.:", "explorer.exe: " & Path.GetDirectoryName(daily), "daily.txt",
                         "notepad.exe: " & Path.Combine(Station.Docs, "weatherdatafiles.txt"), ")  " & File.ReadAllText(Station.WeatherFile),
                         "explorer.exe: " & Path.Combine(Station.Docs, "Weatherdata Files")}
-        Dim text = ""
-        For i = 1 To 50
-            Threading.Thread.Sleep(100)
-            If File.Exists(shown) Then text = File.ReadAllText(shown)
-            If expected.All(Function(s) text.Contains(s)) Then Exit For
-        Next
+        Dim text = Station.Shown(expected)
         Station.Done(f)
         Assert.All(expected, Sub(s) Assert.Contains(s, text))
     End Sub

@@ -77,6 +77,18 @@ Friend Module Station
         Return Ui.Run(Function() f.Label_Alert.Text & "|" & Ui.Forms.Form3.lblAlertCause.Text)
     End Function
 
+    ''' <summary>What the host program stand-ins logged to ~/hostprograms.log, once it holds every
+    ''' expected text or 5 s have passed.</summary>
+    Public Function Shown(ParamArray expected As String()) As String
+        Dim log = Path.Combine(Home, "hostprograms.log"), text = ""
+        For i = 1 To 50
+            Threading.Thread.Sleep(100)
+            If File.Exists(log) Then text = File.ReadAllText(log)
+            If expected.All(Function(s) text.Contains(s)) Then Exit For
+        Next
+        Return text
+    End Function
+
     ''' <summary>The weather data file's field at a column, up to the next blank.</summary>
     Public Function Field(line As String, column As Integer) As String
         Return line.Substring(column).Split(" "c)(0)
