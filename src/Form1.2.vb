@@ -141,8 +141,6 @@ Partial Public Class Form1
                 If BackgroundWorker1.IsBusy <> True And IP_Address <> "" And IP_Address <> "" And IP_Address <> "192.168.1.177" And IP_Address.Contains(".") Then
 
                     If Not IP_Address.Trim() = String.Empty Then
-                        ' Any exception from here on skips the rest of the load steps and only
-                        ' shows the generic error box, so later form and timer setup does not run.
                         Dim ip() As String = IP_Address.Split(".")
                         Dim number As Integer = -1
                         For i = 0 To ip.Length - 1
@@ -152,9 +150,9 @@ Partial Public Class Form1
                             End If
                         Next
 
-                        ' Shrinks the array to the number+1 parts kept; fewer than four parts
-                        ' makes the ip(3) read throw into the outer handler.
-                        ReDim Preserve ip(number)
+                        ' Keeps four parts, one per box; an address with fewer leaves the last
+                        ' boxes empty.
+                        ReDim Preserve ip(3)
                         Form13.ip1.Text = ip(0)
                         Form13.ip2.Text = ip(1)
                         Form13.ip3.Text = ip(2)
@@ -218,6 +216,9 @@ Partial Public Class Form1
             Form3.Chart_Title.ForeColor = My.Settings.tColor
 
         Catch ex As Exception
+            ErrorMessage = ex.Message
+            SubRoutineName = "Form1_Load"
+            WriteErrorLog()
             MessageBox.Show("Error loading program")
         End Try
     End Sub

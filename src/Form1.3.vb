@@ -168,7 +168,7 @@ Partial Public Class Form1
             End If
             Try
                 If My.Computer.FileSystem.FileExists(RemoteLogFilePath) Then
-                    Dim readfile As New IO.StreamReader(RemoteLogFilePath)
+                    Using readfile As New IO.StreamReader(RemoteLogFilePath)
                     With readfile
                         dummy = .ReadLine()
                         Ambient_Temperature = Math.Round(Val(.ReadLine), 1)
@@ -217,6 +217,7 @@ Partial Public Class Form1
                         End If
                         .Close()
                     End With
+                    End Using
                     If firmwareVersion.Length > 3 Then
                         fwv = firmwareVersion.Substring(0, 3)
                     Else
@@ -348,25 +349,25 @@ Partial Public Class Form1
         UploadString("http://" + IP_Address + wanPort)
     End Sub
     ''' <summary>
-    ''' Runs on the worker thread from DoWork and on the UI thread from the retry timer. errCount
-    ''' counts consecutive failures and is cleared on success.
+    ''' Runs on the worker thread from DoWork, for each pass and each retry. errCount counts
+    ''' consecutive failures and is cleared on success.
     ''' </summary>
     Public Sub UploadString(ByVal address As String)
         Try
-            Dim client As WebClient = New WebClient()
-            client.Encoding = System.Text.Encoding.UTF8
-            Dim res As String = client.UploadString(address, uploadData)
-            wData = res
-            errCount = 0
-            reqError = False
+            Using client As WebClient = New WebClient()
+                client.Encoding = System.Text.Encoding.UTF8
+                Dim res As String = client.UploadString(address, uploadData)
+                wData = res
+                errCount = 0
+                reqError = False
+            End Using
         Catch ex As Exception
             errCount += 1
             reqError = True
         End Try
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
-        ' The retry timer calls UploadString directly, so its result is only parsed when a later
-        ' worker run completes.
+        ' The retry timer runs the worker again, so its result is parsed here too.
         If reqError = True And errCount <= 3 Then
             TimerEthernetRetry.Interval = 1000
             TimerEthernetRetry.Enabled = True
@@ -381,8 +382,10 @@ Partial Public Class Form1
             ' response received.
             GetEthernetData()
         Else
-            lblError.Text = "Ethernet Connected"
-            enetError = False
+            If reqError = False Then
+                lblError.Text = "Ethernet Connected"
+                enetError = False
+            End If
             GetEthernetData()
         End If
         If Form4.ckbxExtTemp.Checked Then
@@ -418,7 +421,7 @@ Partial Public Class Form1
     End Sub
     Private Sub TimerEthernetRetry_Tick(sender As System.Object, e As System.EventArgs) Handles TimerEthernetRetry.Tick
         TimerEthernetRetry.Enabled = False
-        UploadString("http://" + IP_Address + wanPort)
+        If BackgroundWorker1.IsBusy <> True Then BackgroundWorker1.RunWorkerAsync()
     End Sub
     Public Sub GetEthernetData()
         Try
@@ -453,10 +456,9 @@ Partial Public Class Form1
                     fwv = firmwareVersion
                 End If
                 If Val(fwv) >= 1.9 Then
-                    baro = Fields(8)
+                    baro = Math.Round(Val(Fields(8)) * 0.0002952998751, 2)
                 End If
             End If
-            baro = Math.Round(Val(baro) * 0.0002952998751, 2)
             Form3.lblFirmware.Text = firmwareVersion
             FirmwareCheck()
             AdjustAmbient()
@@ -483,7 +485,7 @@ Partial Public Class Form1
             Else
                 Form3.lblForecast.Text = ""
                 Form3.lblMerc.Text = ""
-                Form3.PicBoxForecast.Enabled = False
+                Form3.PicBoxForecast.Visible = False
                 Form4.G2ckbxBaro.Enabled = False
                 Form4.G3ckbxBaro.Enabled = False
                 Form4.G4ckbxBaro.Enabled = False

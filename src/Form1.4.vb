@@ -114,9 +114,10 @@ Partial Public Class Form1
             End If
 
             If Form11.RbtnFahrenheit.Checked = True Then
-                ' The offset is a percentage of the raw ambient. At 10% and 20 C it is 2.0. In
-                ' Fahrenheit it scales by 1.8 with no +32, so it is a temperature difference.
-                solaroffset = Form8.NumUpDnSol.Value * 0.01 * (rawAmbient * 1.8)  ' deg F
+                ' The offset is a percentage of the raw ambient. At 10% and 20 C it is 2.0. The
+                ' readings it corrects are still Celsius here (LabelScaleChange converts them
+                ' later), so it stays in Celsius in either unit.
+                solaroffset = Form8.NumUpDnSol.Value * 0.01 * rawAmbient
             Else
                 solaroffset = Form8.NumUpDnSol.Value * 0.01 * rawAmbient
             End If
@@ -213,9 +214,9 @@ Partial Public Class Form1
                         My.Settings.sunrise_ = sunrise
                     End If
                 End If
-                ' A stored time that formats as "12:00:00" counts as never learned, and the
-                ' default of 07:00 is used.
-                If My.Settings.sunrise_.ToLongTimeString = "12:00:00" Then
+                ' A stored time of midnight counts as never learned, and the default of 07:00 is
+                ' used.
+                If My.Settings.sunrise_.ToString("HH:mm:ss") = "00:00:00" Then
                     sunrise = Now.ToShortDateString & " 07:00:00"
                     My.Settings.sunrise_ = sunrise
                 Else
@@ -237,7 +238,7 @@ Partial Public Class Form1
                     End If
                 End If
 
-                If My.Settings.sunset_.ToLongTimeString = "12:00:00" Then
+                If My.Settings.sunset_.ToString("HH:mm:ss") = "00:00:00" Then
                     sunset = Now.ToShortDateString & " 18:30:00"
                     My.Settings.sunset_ = sunset
                 Else
@@ -257,7 +258,7 @@ Partial Public Class Form1
                         My.Settings.sunrise_ = sunrise
                     End If
                 End If
-                If My.Settings.sunrise_.ToLongTimeString = "12:00:00 AM" Then
+                If My.Settings.sunrise_.ToString("HH:mm:ss") = "00:00:00" Then
                     sunrise = Now.ToShortDateString & " 7:00:00 AM"
                     My.Settings.sunrise_ = sunrise
                 Else
@@ -275,7 +276,7 @@ Partial Public Class Form1
                         End If
                     End If
                 End If
-                If My.Settings.sunset_.ToLongTimeString = "12:00:00 AM" Then
+                If My.Settings.sunset_.ToString("HH:mm:ss") = "00:00:00" Then
                     sunset = Now.ToShortDateString & " 6:30:00 PM"
                     My.Settings.sunset_ = sunset
                 Else

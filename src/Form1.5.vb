@@ -276,7 +276,7 @@ Partial Public Class Form1
                     End If
                 End If
 
-                zeroWindOffset = Math.Round(windspeedReading - zerowindvolts, 3)
+                zeroWindOffset = Math.Round(windSpeedVolts - zerowindvolts, 3)
                 Form9.Label14.Text = "Zero Wind Volts=" & zerowindvolts
                 Form9.Label6.Text = "Wind Speed Volts=" & windSpeedVolts
                 Form9.Label15.Text = "Wind Sensor Zero Volts=" & Math.Round(zerowindvolts / (5 / 1024), 3)

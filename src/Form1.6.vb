@@ -321,13 +321,13 @@ Partial Public Class Form1
 
         Try
 
-            ' Example: 70 gives 88 * 0.71 = 62.48, so width 62. The same formula is used whether
-            ' the value is in C or F, and anything above about 122.8 fills the bar.
-            PBarAmbient.Width = ((Ambient_Temperature + 18) * 0.71) 'Fills up bar at 0 to 100 scale.. which is -18 to 120 farenheit
+            ' Example: 70 F gives 88 * 0.71 = 62.48, so width 62. Celsius values are taken in
+            ' Fahrenheit first, and anything above about 122.8 F fills the bar.
+            PBarAmbient.Width = ((If(Form11.RbtnCelsius.Checked, CtoF(Ambient_Temperature), Ambient_Temperature) + 18) * 0.71) 'Fills up bar at 0 to 100 scale.. which is -18 to 120 farenheit
             If PBarAmbient.Width > 100 Then PBarAmbient.Width = 100
             If PBarAmbient.Width < 1 Then PBarAmbient.Width = 1
 
-            PbarSky.Width = ((Sky_Temperature + 18) * 0.71) 'Fills up bar at 0 to 100 scale.. which is -18 to 120 farenheit
+            PbarSky.Width = ((If(Form11.RbtnCelsius.Checked, CtoF(Sky_Temperature), Sky_Temperature) + 18) * 0.71) 'Fills up bar at 0 to 100 scale.. which is -18 to 120 farenheit
             If PbarSky.Width > 100 Then PbarSky.Width = 100
             If PbarSky.Width < 1 Then PbarSky.Width = 1
             ' 1 is LimeGreen
@@ -339,7 +339,7 @@ Partial Public Class Form1
             ' 3 is Gray
             If CloudClear = 3 Then PbarSky.BackColor = Color.Gray
 
-            PbarDew.Width = ((dewPoint + 18) * 0.71) 'Fills up bar at 0 to 100 scale
+            PbarDew.Width = ((If(Form11.RbtnCelsius.Checked, CtoF(dewPoint), dewPoint) + 18) * 0.71) 'Fills up bar at 0 to 100 scale
             If PbarDew.Width > 100 Then PbarDew.Width = 100
             If PbarDew.Width < 1 Then PbarDew.Width = 1
 
@@ -363,9 +363,8 @@ Partial Public Class Form1
             If PbarWind.Width < 1 Then PbarWind.Width = 1
 
             ' Example: a reading of 800 gives (1000/800 - 1) * 100 = 25 %, and 500 gives 100 %. A
-            ' reading of 0 divides to infinity, the conversion to Integer throws, and the empty
-            ' Catch skips every bar after this one.
-            DampPercent = Math.Round((1000 / dampnessReading - 1) * 100)
+            ' reading of 0 is taken as 1, which shows as 100 %.
+            DampPercent = Math.Round((1000 / Math.Max(dampnessReading, 1) - 1) * 100)
             PbarMoisture.Width = DampPercent
             lblMoisture.Text = " " & DampPercent & " %"
             If DampPercent < 1 Then lblMoisture.Text = " 0 %"
@@ -447,11 +446,8 @@ Partial Public Class Form1
         Try
             'dispose of bitmap when finished using to release memory!
             If Jpeg_Filename <> "" Then
-                ' Takes the four characters from the last dot. "chart.jpg" gives ".jpg" and saves
-                ' JPEG, while ".jpeg" gives ".jpe" and ".JPG" fails the case-sensitive match, so
-                ' both save as PNG. A name with no dot, or fewer than three characters after it,
-                ' makes Substring throw and the error is logged.
-                If Jpeg_Filename.Substring(Jpeg_Filename.LastIndexOfAny("."), 4).Contains("jpg") Then
+                ' A .jpg or .jpeg name, in either case, saves JPEG; any other saves PNG.
+                If {".jpg", ".jpeg"}.Contains(IO.Path.GetExtension(Jpeg_Filename).ToLower()) Then
                     bitmapcopy.Save(Form1.Jpeg_Filename, Imaging.ImageFormat.Jpeg)
                 Else
                     bitmapcopy.Save(Form1.Jpeg_Filename, Imaging.ImageFormat.Png)

@@ -73,7 +73,7 @@ Partial Public Class Form1
             '**********************************************************************************************************************
             Try
                 WxTimeDouble = DateAndTime.Now.ToOADate 'Format it as an Ascom file time
-                wxTime = Math.Round(WxTimeDouble, 5).ToString
+                wxTime = Math.Round(WxTimeDouble, 5).ToString(Globalization.CultureInfo.InvariantCulture)
 
                 ' Pads the rounded OLE date to five decimals. For example, 45123.25 rounds to
                 ' "45123.25" (8 characters) and becomes "45123.25000", and a whole number of 5
@@ -112,8 +112,8 @@ Partial Public Class Form1
                 weatherString = weatherString.Insert(0, wxDate)
                 weatherString = weatherString.Insert(23, weatherScale)
                 weatherString = weatherString.Insert(25, windScale)
-                weatherString = weatherString.Insert(27, Math.Round(Sky_Temperature, 1).ToString)
-                weatherString = weatherString.Insert(34, Math.Round(Ambient_Temperature, 1).ToString)
+                weatherString = weatherString.Insert(27, Math.Round(Sky_Temperature, 1).ToString(Globalization.CultureInfo.InvariantCulture))
+                weatherString = weatherString.Insert(34, Math.Round(Ambient_Temperature, 1).ToString(Globalization.CultureInfo.InvariantCulture))
                 ' Math.Round with no digits uses banker's rounding, so 12.5 becomes 12 and 13.5
                 ' becomes 14.
                 weatherString = weatherString.Insert(40, Math.Round((Ambient_Temperature)).ToString)
@@ -126,7 +126,7 @@ Partial Public Class Form1
                     weatherString = weatherString.Insert(48, Math.Round((wind_speed) * 1.609).ToString)
                 End If
                 weatherString = weatherString.Insert(55, Math.Round(humidity).ToString)
-                weatherString = weatherString.Insert(59, Math.Round(dewPoint, 1).ToString)
+                weatherString = weatherString.Insert(59, Math.Round(dewPoint, 1).ToString(Globalization.CultureInfo.InvariantCulture))
                 weatherString = weatherString.Insert(66, extendedClarity)
                 weatherString = weatherString.Insert(70, rainFall.ToString)
                 weatherString = weatherString.Insert(72, dampness.ToString)
@@ -172,13 +172,15 @@ Partial Public Class Form1
 
                 Else
                     writeErrorCounter = 0
+                    writeError = True
                     ErrorMessage = ex.Message
                     SubRoutineName = "WriteWeatherFile"
                     WriteErrorLog()
                     lblError.Text = "Error writing weather data file"
 
                     ' The two-minute alert is skipped while a hardware alert is already set or the
-                    ' user has cancelled it. ErrorCheck still runs after Exit Try.
+                    ' user has cancelled it. ErrorCheck still runs after Exit Try, and writeError
+                    ' keeps it from clearing the alert until a write succeeds.
                     If hdwAlert <> 1 And Not cancelAlert Then
                         'issue shutdown alert after 2 minutes
 
@@ -645,19 +647,18 @@ Partial Public Class Form1
         Dim date1 As DateTime
         Dim date2 As DateTime
 
-        ' An empty folder throws here. GetFiles gives no sort order, so only whichever file comes
-        ' first is checked, and at most one file is deleted per call. daily.txt also matches
-        ' *.txt.
-        fi1 = aryFi(0)
+        ' An empty folder throws here. GetFiles gives no sort order, so every file is checked.
+        ' daily.txt also matches *.txt.
         fi2 = aryFi(aryFi.Length - 1)
-        date1 = fi1.LastWriteTime
         date2 = fi2.LastWriteTime
+        For Each fi1 In aryFi
+            date1 = fi1.LastWriteTime
 
+            If (Date.Now > date1.AddDays(365) = True) Then
 
-        If (Date.Now > date1.AddDays(365) = True) Then
-
-            My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Gallavex\DalvaZo\Weather Logs\" & fi1.ToString)
-        End If
+                My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Gallavex\DalvaZo\Weather Logs\" & fi1.ToString)
+            End If
+        Next
     End Sub
 
     Private Sub Log_Label_MouseMove(sender As Object, e As MouseEventArgs)
@@ -692,9 +693,8 @@ Partial Public Class Form1
                     Dim doUpdate As Boolean = False
 
                     If Not info.IsUpdateRequired Then
-                        ' Setting Visible does not wait for the user, so OKbtnClicked holds
-                        ' whatever it was when this line runs.
-                        Form14.Visible = True
+                        ' Shown modally, so OKbtnClicked holds the user's answer.
+                        Form14.ShowDialog()
                         If Form14.OKbtnClicked = True Then
                             Form14.OKbtnClicked = False
                             doUpdate = True

@@ -59,9 +59,12 @@ Public Class Form13
                 myport.WriteLine("req#")
                 ack = myport.ReadLine()
                 macID = myport.ReadLine()
-                ' This sees only bytes already received, so a third line that arrives later is
-                ' missed and the LAN port falls back to "80".
-                If myport.BytesToRead > 0 Then lanPort = myport.ReadLine Else lanPort = "80"
+                ' A third line that does not come within the timeout leaves the LAN port at "80".
+                Try
+                    lanPort = myport.ReadLine
+                Catch ex As TimeoutException
+                    lanPort = "80"
+                End Try
 
                 If (ack.Contains(".") = True) And (ack.Contains("192.168.1.177") = False) And (ack <> "") Then
                     Form1.IP_Address = ack
@@ -69,12 +72,12 @@ Public Class Form13
                     ' whitespace such as a trailing carriage return.
                     Form1.IP_Address = Form1.IP_Address.Trim
                     My.Settings.mycomport = myport.PortName
-                    My.Settings.ipAddress = ack
+                    My.Settings.ipAddress = Form1.IP_Address
                     My.Settings.Save()
                     lblCOM.Visible = True
                     lblMAC.Visible = True
                     lblPORT.Visible = True
-                    macID = macID.Replace("-", ":")
+                    macID = macID.Trim.Replace("-", ":")
                     macID = macID.Insert(0, "")
                     lblMAC.Text = "MAC ID: " & macID
                     ' The MAC is saved only once it holds colons; "00-1A-2B" becomes "00:1A:2B".
@@ -111,10 +114,11 @@ Public Class Form13
 
         Try
 
-            If ack IsNot Nothing AndAlso ack.Trim <> String.Empty Then
-                ' Empty parts are packed to the front and the array is cut to the kept count;
-                ' "10..0.5" gives 10, 0, 5.
-                Dim ipArray() As String = ack.Split(".")
+            ' Only a detected address fills the boxes, not a rejected or earlier reply.
+            If connected AndAlso ack.Trim <> String.Empty Then
+                ' Empty parts are packed to the front and the array is kept at four parts, one per
+                ' box; "10..0.5" gives 10, 0, 5 and an empty fourth box.
+                Dim ipArray() As String = Form1.IP_Address.Split(".")
                 Dim count As Integer = -1
 
                 For i = 0 To ipArray.Length - 1
@@ -124,7 +128,7 @@ Public Class Form13
                     End If
                 Next
 
-                ReDim Preserve ipArray(count)
+                ReDim Preserve ipArray(3)
 
                 ip1.Text = ipArray(0)
                 ip2.Text = ipArray(1)

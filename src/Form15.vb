@@ -72,6 +72,8 @@ Public Class Form15
             My.Settings.TempProbePortName = portNumber
             My.Settings.Save()
         Else
+            ' The last port tried is closed, so the next reading opens the saved port.
+            myPort.Close()
             MessageBox.Show("Unable to detect sensor. Check connections and try again.", "DalvaZo", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End If
 

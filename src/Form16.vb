@@ -68,11 +68,11 @@ Public Class Form16
 
         Try
             ' ack holds the reply from the last port that answered, not necessarily the accepted
-            ' one. The boxes can therefore be filled even when connected is False.
-            If ack IsNot Nothing AndAlso ack.Trim <> String.Empty Then
+            ' one, so only a detected address fills the boxes.
+            If connected AndAlso ack.Trim <> String.Empty Then
                 ' Empty parts are packed to the front, so "10..0.0.5" still fills the four boxes
-                ' with 10, 0, 0, 5. A reply with fewer than four non-empty parts throws at the box
-                ' assignments, and the rest of this Try is skipped.
+                ' with 10, 0, 0, 5. A reply with fewer than four non-empty parts leaves the last
+                ' boxes empty.
                 myARRAY = ack.Split(".")
                 Dim non As Integer = -1
                 For i = 0 To myARRAY.Length - 1
@@ -82,7 +82,7 @@ Public Class Form16
                     End If
                 Next
 
-                ReDim Preserve myARRAY(non)
+                ReDim Preserve myARRAY(3)
 
                 tBoxIP1.Text = myARRAY(0)
                 tBoxIP2.Text = myARRAY(1)
@@ -139,10 +139,12 @@ Public Class Form16
         Try
             Dim myParameters As String = " "
             myWebRequest = New WebClient()
-            myWebRequest.Encoding = System.Text.Encoding.UTF8
-            reply = myWebRequest.UploadString(address, myParameters)
-            wDataE = reply
-            reqError = False
+            Using myWebRequest
+                myWebRequest.Encoding = System.Text.Encoding.UTF8
+                reply = myWebRequest.UploadString(address, myParameters)
+                wDataE = reply
+                reqError = False
+            End Using
         Catch ex As Exception
             reqError = True
         End Try

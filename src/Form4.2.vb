@@ -39,7 +39,8 @@ Partial Public Class Form4
     Private Sub Settings_Close_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Settings_Close_Button.Click
 
         ' Order matters: redraw, save settings, then reconnect and restart Timer_Main. Any
-        ' exception skips the remaining steps without a message.
+        ' exception skips the remaining steps; it is logged and Timer_Main is restarted, so the
+        ' passes go on and report the port's state.
         Try
             Form3.Graph()
             Form3.Chart_Title.Text = Chart_Title_Textbox.Text
@@ -65,7 +66,10 @@ Partial Public Class Form4
             Form1.Timer_Main.Enabled = True
 
         Catch ex As Exception
-
+            Form1.SubRoutineName = "Settings_Close"
+            Form1.ErrorMessage = ex.Message
+            Form1.WriteErrorLog()
+            Form1.Timer_Main.Enabled = True
         End Try
     End Sub
 
@@ -74,7 +78,8 @@ Partial Public Class Form4
     End Sub
 
     ''' <summary>
-    ''' Timer_Main is stopped so polling does not run while the dialog is open.
+    ''' Timer_Main is stopped so polling does not run while the dialog is open, and started again
+    ''' however the dialog closes.
     ''' </summary>
     Public Sub SaveJpegDialog()
         Form1.Timer_Main.Enabled = False
@@ -89,6 +94,7 @@ Partial Public Class Form4
 
         SaveFileDialog_Graph.Title = ("Choose a file name and file type to save the weather graph image.")
         SaveFileDialog_Graph.ShowDialog()
+        Form1.Timer_Main.Enabled = True
     End Sub
 
     Private Sub SaveFileDialog_Graph_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog_Graph.FileOk
@@ -303,8 +309,8 @@ Partial Public Class Form4
 
     Public Sub ConnectToModule()
 
+        Dim port As Global.System.IO.Ports.SerialPort = Nothing
         Try
-            Dim port As Global.System.IO.Ports.SerialPort
             lblComResult.Text = "Connecting"
             ' This pauses the UI thread for 400 ms before the port is touched.
             Thread.Sleep(400)
@@ -341,6 +347,8 @@ Partial Public Class Form4
             Form1.Timer_Main.Enabled = True
 
         Catch ex As Exception
+            ' The port of a failed handshake is closed, so the retry can open it again.
+            If port IsNot Nothing Then port.Close()
             ' Each failed attempt bumps the counter. With the counter starting at zero, attempts
             ' one to three schedule a retry and the fourth failure stops, so there are four tries
             ' in total.

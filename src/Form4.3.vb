@@ -13,8 +13,8 @@ Partial Public Class Form4
             Form1.CloudClearValue = CloudClearNumericUpDown.Value
 
             If Form11.RbtnFahrenheit.Checked = True Then
-                ' Multiplies by 1.81 and keeps one decimal, so an offset of 10 becomes 18.1.
-                Form8.VeryCloudyOffsetUpDn.Value = Math.Round(Form8.VeryCloudyOffsetUpDn.Value * (1.8 + 0.01), 1)
+                ' Multiplies by 1.8 and keeps one decimal, so an offset of 10 becomes 18.0.
+                Form8.VeryCloudyOffsetUpDn.Value = Math.Round(Form8.VeryCloudyOffsetUpDn.Value * 1.8, 1)
                 ' Rounds to a whole number, so 10 becomes 18.
                 CloudClearNumericUpDown.Value = Math.Round(CloudClearNumericUpDown.Value * 1.8)
                 ' The bold marker is -31 on this scale and -17 on the other.
@@ -31,7 +31,7 @@ Partial Public Class Form4
             ' The unit is read again here rather than with Else, so this test runs even after the
             ' block above.
             If Form11.RbtnFahrenheit.Checked = False Then
-                ' Multiplies by 0.555 and keeps one decimal, so 18.1 becomes 10.0.
+                ' Multiplies by 0.555 and keeps one decimal, so 18.0 becomes 10.0.
                 Form8.VeryCloudyOffsetUpDn.Value = Math.Round(Form8.VeryCloudyOffsetUpDn.Value * 0.555, 1)
                 ' 18 * 0.555 = 9.99, which rounds to 10.
                 CloudClearNumericUpDown.Value = Math.Round(CloudClearNumericUpDown.Value * 0.555)
@@ -186,12 +186,14 @@ Partial Public Class Form4
     End Sub
 
     ''' <summary>
-    ''' The chosen colour goes on the chart title and is also saved in My.Settings.tColor.
+    ''' The chosen colour goes on the chart title and is also saved in My.Settings.tColor; Cancel
+    ''' leaves both as they are.
     ''' </summary>
     Private Sub btnColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnColor.Click
-        ColorDialog1.ShowDialog()
-        Form3.Chart_Title.ForeColor = ColorDialog1.Color
-        My.Settings.tColor = ColorDialog1.Color
+        If ColorDialog1.ShowDialog() = DialogResult.OK Then
+            Form3.Chart_Title.ForeColor = ColorDialog1.Color
+            My.Settings.tColor = ColorDialog1.Color
+        End If
     End Sub
 
     ''' <summary>
@@ -215,8 +217,8 @@ Partial Public Class Form4
 
     Private Sub ckbxExtTemp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckbxExtTemp.Click
 
-        ' Only the checked case calls CheckExtSensors. The unchecked case hides the button and
-        ' blanks Form3's labels directly.
+        ' Both cases call CheckExtSensors. The unchecked case also hides the button and blanks
+        ' Form3's labels.
         If (ckbxExtTemp.Checked = True) Then
             btnExternalSensor.Visible = True
             CheckExtSensors()
@@ -224,6 +226,7 @@ Partial Public Class Form4
 
         If (ckbxExtTemp.Checked = False) Then
             btnExternalSensor.Visible = False
+            CheckExtSensors()
             Form3.SensorLabel.Text = ""
             Form3.ScopeTemp.Text = ""
         End If

@@ -123,6 +123,7 @@ Public Class Form5
                         MessageBox.Show("Unable to connect to host.", "DalvaZo", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     End If
                     errorMessageDisplayed = True
+                    HostConnected = False
                     Exit Sub
                 End If
             End If
@@ -223,7 +224,7 @@ Public Class Form5
                 ' Names of 70 characters or fewer are padded with spaces to 70. Every reader of
                 ' item text calls TrimEnd to get the real name back.
                 If Line.Length > 70 Then
-                    Line.Remove(67)
+                    Line = Line.Remove(67)
                     Line = Line & "---"
                 Else
                     Line = Line.PadRight(70)
@@ -391,8 +392,8 @@ Public Class Form5
     End Sub
     ''' <summary>
     ''' Runs on the worker thread. It reads the Shared TargetPath, Username and Password and uploads
-    ''' the image, then the weather file. All exceptions are caught here, so no error reaches
-    ''' RunWorkerCompleted through e.Error.
+    ''' the image, then the weather file. All exceptions are caught here and their message is left
+    ''' in ErrorMessage for RunWorkerCompleted, so no error reaches it through e.Error.
     ''' </summary>
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Try
@@ -436,8 +437,11 @@ Public Class Form5
             BackgroundWorker1.ReportProgress(100)
 
         Catch ex As WebException
+            ErrorMessage = ex.Message
         Catch ex As System.IO.FileNotFoundException
+            ErrorMessage = ex.Message
         Catch ex As Exception
+            ErrorMessage = ex.Message
         End Try
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
@@ -489,12 +493,14 @@ Public Class Form5
                 ServerResponseLabel.Text = (Response.StatusDescription.Remove(0, 3))
 
                 Request = Nothing
+                ' Me.Text is the new folder, so this returns the view to the folder it was
+                ' created in.
+                UpOneLevel()
             Catch ex As WebException
-                ServerResponseLabel.Text = (CType(ex.Response, System.Net.FtpWebResponse).StatusDescription.Remove(0, 3))
+                ' Without a server reply (a timeout, an unknown host) the exception's message is
+                ' shown instead of the reply.
+                ServerResponseLabel.Text = If(ex.Status = WebExceptionStatus.ProtocolError, CType(ex.Response, System.Net.FtpWebResponse).StatusDescription.Remove(0, 3), ex.Message)
             End Try
-            ' Runs after both success and failure. On success Me.Text is the new folder, so this
-            ' returns the view to the folder it was created in.
-            UpOneLevel()
         End If
 
     End Sub
@@ -560,7 +566,7 @@ Public Class Form5
                     ServerResponseLabel.Text = (Response.StatusDescription.Remove(0, 3))
                     Request = Nothing
                 Catch ex As WebException
-                    ServerResponseLabel.Text = (CType(ex.Response, System.Net.FtpWebResponse).StatusDescription.Remove(0, 3))
+                    ServerResponseLabel.Text = If(ex.Status = WebExceptionStatus.ProtocolError, CType(ex.Response, System.Net.FtpWebResponse).StatusDescription.Remove(0, 3), ex.Message)
                 End Try
                 Get_Directory_List()
             End If
@@ -581,7 +587,7 @@ Public Class Form5
                     ServerResponseLabel.Text = (Response.StatusDescription.Remove(0, 3))
                     Request = Nothing
                 Catch ex As WebException
-                    ServerResponseLabel.Text = (CType(ex.Response, System.Net.FtpWebResponse).StatusDescription.Remove(0, 3))
+                    ServerResponseLabel.Text = If(ex.Status = WebExceptionStatus.ProtocolError, CType(ex.Response, System.Net.FtpWebResponse).StatusDescription.Remove(0, 3), ex.Message)
                 End Try
                 Get_Directory_List()
             End If
@@ -711,7 +717,7 @@ Public Class Form5
                     Request = Nothing
                 Catch ex As WebException
                     WebserverResponseLabel.Text = "Network error"
-                    ServerResponseLabel.Text = (CType(ex.Response, System.Net.FtpWebResponse).StatusDescription)
+                    ServerResponseLabel.Text = If(ex.Status = WebExceptionStatus.ProtocolError, CType(ex.Response, System.Net.FtpWebResponse).StatusDescription, ex.Message)
                 End Try
             End If
 
@@ -723,7 +729,8 @@ Public Class Form5
             Else
                 Selected_TextBox.Text = SelectedString
                 If Selected_TextBox.Text.Contains(".") = False Then
-                    If Form1.Jpeg_Filename.Substring(Form1.Jpeg_Filename.LastIndexOfAny("."), 4).Contains("jpg") Then
+                    ' No local image name (or no extension) gives png, the default image type.
+                    If Path.GetExtension(Form1.Jpeg_Filename).Contains("jpg") Then
                         Selected_TextBox.Text = Selected_TextBox.Text + ".jpg"
                     Else
                         Selected_TextBox.Text = Selected_TextBox.Text + ".png"

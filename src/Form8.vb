@@ -161,7 +161,7 @@ Public Class Form8
             ' Scales AD units to volts over 1024 steps of a 5 V span, then removes the adjustment:
             ' 512 units with an adjustment of 0.1 gives 2.5 - 0.1 = 2.4 V.
             Form1.zerowindvolts = (Form1.ZeroWind_ADunits * (5.0 / 1024.0)) - Form1.autoZeroAdjust
-            Form1.zeroWindOffset = Math.Round(Form1.windspeedReading - Form1.zerowindvolts, 3)
+            Form1.zeroWindOffset = Math.Round(Form1.windSpeedVolts - Form1.zerowindvolts, 3)
             ' The zero is saved at once, so it persists even if the user never presses Done.
             My.Settings.autoZero = Form1.autoZeroAdjust
             My.Settings.Save()

@@ -12,7 +12,7 @@
 '   http    an HttpListener on 127.0.0.1 at the file's lanport that
 '           answers every request (the program POSTs a single space) with the device's reply.
 '
-' Serial replies (lines end with "\n"; one write per reply):
+' Serial replies (lines end with "\n", or "\r\n" with lineend=crlf; one write per reply):
 '   module  "send"      Data-<firmware>, ambient, sky, dampness, darkness, humidity, wind,
 '                       power, then pressure (Pa) when the firmware is 1.9 or later.
 '                       With format=short: Data, ambient, sky, dampness, darkness, humidity,
@@ -199,7 +199,8 @@ Module Program
                 Console.Error.WriteLine("ignored: " & command)
                 Return
             End If
-            Dim bytes As Byte() = TextEncoding.GetBytes(String.Join(vbLf, lines) & vbLf)
+            Dim lineEnd As String = If(String.Equals(OptionalValue(r, "lineend", "lf"), "crlf", StringComparison.OrdinalIgnoreCase), vbCrLf, vbLf)
+            Dim bytes As Byte() = TextEncoding.GetBytes(String.Join(lineEnd, lines) & lineEnd)
             ' One write, so a reader that checks BytesToRead after two lines finds the third.
             output.Write(bytes, 0, bytes.Length)
             output.Flush()

@@ -53,6 +53,20 @@ Public Class AlertTests
         Station.Done(f)
     End Sub
 
+    ''' <summary>A weather data file that can't be written eleven times in a row raises the alert,
+    ''' and it stays up.</summary>
+    <Fact>
+    Public Sub UnwritableWeatherFileRaisesTheAlert()
+        Dim f = Station.Ready()
+        Ui.Run(Sub()
+                   DalvaZo.Form1.WeatherFileName = Path.Combine(Station.Home, "no such folder", "weatherdata.txt")
+                   f.localError = False : f.remoteError = False : f.powerError = False : f.enetError = False
+               End Sub)
+        Station.Pass(f, Station.Fair)
+        Assert.Equal("Unable to write weather data file. 120000", Alert())
+        Station.Done(f)
+    End Sub
+
     ''' <summary>More than 10 passes without the file force the unsafe state and the alert flag.</summary>
     <Fact>
     Public Sub MissingRemoteFileCountsUpToForcedUnsafe()

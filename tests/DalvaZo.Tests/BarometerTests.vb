@@ -15,6 +15,23 @@ Public Class BarometerTests
         End Function
     End Class
 
+    ''' <summary>A LAN reply without a barometer field (blank, or firmware before 1.9) keeps the
+    ''' last reading.</summary>
+    <Fact>
+    Public Sub LanReplyWithoutBarometerKeepsTheLastReading()
+        Dim main = Station.Ready()
+        Ui.Run(Sub()
+                   For Each reply In {" ", "Data-1.8 4 -11 1000 100 50 575 1"}
+                       main.wData = "Data-1.9 4 -11 1000 100 50 575 1 101325"
+                       main.GetEthernetData()
+                       main.wData = reply
+                       main.GetEthernetData()
+                       Assert.Equal(29.92, main.baro)
+                   Next
+               End Sub)
+        Station.Done(main)
+    End Sub
+
     ''' <summary>A pass with this barometer reading, then an hourly tick of TimerHourlyBaroCheck.</summary>
     Private Shared Sub HourlyTick(baro As Double)
         RemotePass.Run(RemotePass.With(9, baro), 1)

@@ -66,6 +66,20 @@ Public Class Devices
         Return main
     End Function
 
+    Private Declare Function readlink Lib "libc" (path As String, buffer As Byte(), size As Integer) As Integer
+
+    ''' <summary>How many of this process's open files are the one the path (or the link it is) names.</summary>
+    Public Shared Function OpenCount(path As String) As Integer
+        Dim target = Resolve(path)
+        Return Directory.GetFiles("/proc/self/fd").Count(Function(fd) Resolve(fd) = target)
+    End Function
+
+    Private Shared Function Resolve(link As String) As String
+        Dim buffer(4095) As Byte
+        Dim n = readlink(link, buffer, buffer.Length)
+        Return If(n > 0, Text.Encoding.UTF8.GetString(buffer, 0, n), link)
+    End Function
+
     ''' <summary>Waits (up to 10 s) until the condition, checked on the UI thread, holds.</summary>
     Public Shared Sub Until(condition As Func(Of Boolean))
         For i = 1 To 100

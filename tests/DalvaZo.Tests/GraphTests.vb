@@ -176,6 +176,21 @@ Public Class GraphTests
         Assert.Equal(&HFF, CInt(File.ReadAllBytes(image)(0)))
     End Sub
 
+    ' Cancel on the graph image's save dialog (Customize) starts the passes again, as OK does.
+    <Fact>
+    Public Sub CancelledImageDialogRestartsThePasses()
+        Dim main = Ui.MainForm()
+        Assert.NotEmpty(Ui.Answer(Sub()
+                                      main.CustomizeToolStripMenuItem.PerformClick()
+                                      Ui.Forms.Form4.Button_Save_Jpeg_Dialog.PerformClick()
+                                  End Sub, "Cancel"))
+        Assert.True(Ui.Run(Function() main.Timer_Main.Enabled))
+        Ui.Run(Sub()
+                   main.Timer_Main.Enabled = False
+                   Ui.Forms.Form4.Visible = False
+               End Sub)
+    End Sub
+
     ''' <summary>Empties Chart2 and ticks its ambient series, puts a point in Chart1's ambient and sky
     ''' series (Graph reads their range), and starts the time line now. Solar compensation is off,
     ''' so that daylight readings are not corrected by the hour and earlier passes.</summary>

@@ -44,24 +44,24 @@ Public Class HelpMenuTests
     End Sub
 
     ' Help > Check for Updates against an update folder (the ClickOnce stand-in's publish location):
-    ' the installed (the program's) version is up to date; a newer one opens Form14, and once its OK is
-    ' clicked the next check installs it, where published files that can't be copied bring up Form10.
+    ' the installed (the program's) version is up to date; a newer one asks in Form14 and installs
+    ' once its OK is clicked, a mandatory one installs after its message; published files that
+    ' can't be copied bring up Form10.
     <Fact>
     Public Sub CheckForUpdatesComparesWithThePublishedVersion()
         Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(Station.Home, "updates")).FullName
-        Dim check = Function(published As String)
-                        IO.File.WriteAllLines(IO.Path.Combine(folder, "version.txt"), {published, "0.1"})
-                        Return Ui.Answer(Sub() Ui.Forms.Form1.UpdateMenuItem.PerformClick())
+        Dim check = Function(published As String, minimum As String)
+                        IO.File.WriteAllLines(IO.Path.Combine(folder, "version.txt"), {published, minimum})
+                        Ui.Run(Sub() Ui.Forms.Form10.Visible = False)
+                        Dim boxes = Ui.Answer(Sub() Ui.Forms.Form1.UpdateMenuItem.PerformClick(), "OK")
+                        Return String.Join("|", boxes) & "|" & Ui.Run(Function() Ui.Forms.Form10.Visible)
                     End Function
         Ui.MainForm()
         Environment.SetEnvironmentVariable("CLICKONCE_UPDATE_FOLDER", folder)
         Try
-            Assert.Equal({"DalvaZo"}, check(GetType(DalvaZo.Form1).Assembly.GetName().Version.ToString()))
-            Assert.Empty(check("999.0"))
-            Assert.True(Ui.Run(Function() Ui.Forms.Form14.Visible And Not Ui.Forms.Form10.Visible))
-            Ui.Run(Sub() Ui.Forms.Form14.btnOK.PerformClick())
-            Assert.Empty(check("999.0"))
-            Assert.True(Ui.Run(Function() Ui.Forms.Form10.Visible))
+            Assert.Equal("DalvaZo|False", check(GetType(DalvaZo.Form1).Assembly.GetName().Version.ToString(), "0.1"))
+            Assert.Equal("DalvaZo|True", check("999.0", "0.1"))
+            Assert.Equal("Update Available|True", check("999.0", "999.0"))
         Finally
             Environment.SetEnvironmentVariable("CLICKONCE_UPDATE_FOLDER", Nothing)
             Ui.Run(Sub()

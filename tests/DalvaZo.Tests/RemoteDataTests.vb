@@ -115,6 +115,17 @@ Public Class RemoteDataTests
         Station.Done(f)
     End Sub
 
+    ''' <summary>A file cut short after the power line fails the pass, and is not left open: the
+    ''' station can write it again and the next pass reads it.</summary>
+    <Fact>
+    Public Sub ShortRemoteFileIsNotLeftOpen()
+        Dim f = Station.Ready()
+        Station.Pass(f, "Data 15.2 -10.5 995 120 55 500 1")
+        Station.Pass(f, Station.Fair)
+        Station.Done(f)
+        Assert.Equal("1.9|Data link connected", Ui.Run(Function() Ui.Forms.Form3.lblFirmware.Text & "|" & f.lblError.Text))
+    End Sub
+
     ''' <summary>An older file ends after the wind line (firmware 1.4, no barometer). A header
     ''' without "Data" is AlertTests'.</summary>
     <Fact>

@@ -76,6 +76,31 @@ Public Class SensorSettingsTests
         RemotePass.Defaults()
     End Sub
 
+    ' Solar compensation: at 10 % and half the count (180 of 360) ambient and sky drop by half the
+    ' offset, 1.0 for 20 C, in either unit (the readings are still Celsius here) and either clock
+    ' (a stored midnight sunset is the unset one, 18:30 is taken).
+    <Theory>
+    <InlineData(True, False)>
+    <InlineData(False, True)>
+    Public Sub SolarCompensationTakesHalfTheOffsetAtHalfTheCount(twentyFourHour As Boolean, fahrenheit As Boolean)
+        RemotePass.Defaults()
+        Ui.Run(Sub()
+                   Dim main = Ui.Forms.Form1
+                   With Ui.Forms.Form11
+                       .rbtn24.Checked = twentyFourHour : .rbtn12.Checked = Not twentyFourHour
+                       .RbtnFahrenheit.Checked = fahrenheit : .RbtnCelsius.Checked = Not fahrenheit
+                   End With
+                   DalvaZo.My.Settings.sunrise_ = New Date(2000, 1, 1) : DalvaZo.My.Settings.sunset_ = New Date(2000, 1, 1)
+                   Ui.Forms.Form8.NumUpDnSol.Value = 10
+                   main.CloudClear = 0 : main.adjustedAmbient = 100 : main.darknessReading = 400 : main.ambientAdjustCounter = 180
+                   main.Ambient_Temperature = 20 : main.Sky_Temperature = -10
+                   main.AdjustAmbient()
+                   Ui.Forms.Form8.NumUpDnSol.Value = 0
+                   Assert.Equal({19.0, -11.0}, {Math.Round(main.Ambient_Temperature, 6), Math.Round(main.Sky_Temperature, 6)})
+               End Sub)
+        RemotePass.Defaults()
+    End Sub
+
     ' Calibrate takes the present wind reading as zero wind and saves it as autoZero.
     <Fact>
     Public Sub CalibrateZeroesTheWindAndSavesIt()

@@ -77,23 +77,26 @@ Friend Module Ui
 
     ''' <summary>Makes and shows Form1 as My.Application does, once for the whole run. A test
     ''' starts with the timers and requests that tests before it left running stopped (all but the
-    ''' clock), so that none of them fires into it.</summary>
+    ''' clock), so that none of them fires into it; the timers are stopped again once the requests
+    ''' are done, since a request's end can start a retry.</summary>
     Public Function MainForm() As DalvaZo.Form1
-        Dim main = Run(Function()
-                           Dim f = Forms.Form1
-                           If Not f.Visible Then f.Show()
-                           For Each form In Application.OpenForms.Cast(Of Form)().ToArray()
-                               For Each member In form.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic)
-                                   Dim t = TryCast(member.GetValue(form), Windows.Forms.Timer)
-                                   If t IsNot Nothing AndAlso member.Name <> "_Timer_Clock" Then t.Enabled = False
-                               Next
-                           Next
-                           Return f
-                       End Function)
+        Dim stopTimers = Function()
+                             Dim f = Forms.Form1
+                             If Not f.Visible Then f.Show()
+                             For Each form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                 For Each member In form.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic)
+                                     Dim t = TryCast(member.GetValue(form), Windows.Forms.Timer)
+                                     If t IsNot Nothing AndAlso member.Name <> "_Timer_Clock" Then t.Enabled = False
+                                 Next
+                             Next
+                             Return f
+                         End Function
+        Dim main = Run(stopTimers)
         For i = 1 To 100
             If Not Run(Function() main.BackgroundWorker1.IsBusy Or Forms.Form5.BackgroundWorker1.IsBusy) Then Exit For
             Pump(100)
         Next
+        Run(stopTimers)
         Return main
     End Function
 

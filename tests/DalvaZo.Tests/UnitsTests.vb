@@ -43,7 +43,7 @@ Public Class UnitsTests
                        Assert.False(.Visible)
                    End With
                End Sub)
-        Assert.Equal("-31 8", cloud(True))
+        Assert.Equal("-31 7.9", cloud(True))
         Assert.Equal(" 39.2° F| 18 km/h|1013.2 hPa|° F|24 h|F K", shown())
         RemotePass.Defaults()
         Assert.Equal("-17 4.4", cloud(True))

@@ -4,12 +4,24 @@ Public Class WeatherFileTests
     ''' <summary>
     ''' A pass writes the one-line file with each field at its column, copies it to
     ''' weatherfilecopy.txt and appends it, numbered, to weatherdatafiles.txt (the F and K scale
-    ''' letters are UnitsTests').
+    ''' letters are UnitsTests'), with decimal points also where the locale writes a decimal comma.
     ''' </summary>
-    <Fact>
-    Public Sub PassWritesTheOneLineFileItsCopyAndLog()
+    <Theory>
+    <InlineData("en-US")>
+    <InlineData("de-DE")>
+    Public Sub PassWritesTheOneLineFileItsCopyAndLog(culture As String)
         Dim f = Station.Ready()
-        Station.Pass(f, Station.Fair)
+        File.Delete(Station.WeatherFile)
+        Station.Write(Station.Fair)
+        Ui.Run(Sub()
+                   Dim before = Threading.Thread.CurrentThread.CurrentCulture
+                   Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(culture)
+                   Try
+                       f.Get_Data()
+                   Finally
+                       Threading.Thread.CurrentThread.CurrentCulture = before
+                   End Try
+               End Sub)
         Station.Done(f)
         Dim line = File.ReadAllText(Station.WeatherFile)
         Dim columns = {23, 25, 27, 34, 40, 48, 55, 59, 66, 70, 72}

@@ -76,6 +76,26 @@ Public Class WeatherModuleTests
                End Sub)
     End Sub
 
+    ' A module that does not answer the handshake: Connect fails and leaves the port closed for
+    ' its retry; closing Program Settings with a port that can't be opened still restarts the passes.
+    <Fact>
+    Public Sub FailedConnectClosesThePortAndClosingSettingsKeepsPolling()
+        Dim main = dev.Connect()
+        dev.SetModule("respond=no")
+        Ui.Run(Sub()
+                   Ui.Forms.Form4.ConnectToModule()
+                   Ui.Forms.Form4.TimerComRetry.Enabled = False
+               End Sub)
+        Assert.Equal(0, Devices.OpenCount("/dev/ttyUSB7"))
+        Ui.Run(Sub()
+                   main.CustomizeToolStripMenuItem.PerformClick()
+                   Ui.Forms.Form4.ComPortCombo.Text = "/dev/ttyDalvaZoNone"
+                   Ui.Forms.Form4.Settings_Close_Button.PerformClick()
+                   Assert.True(main.Timer_Main.Enabled)
+                   main.Timer_Main.Enabled = False
+               End Sub)
+    End Sub
+
     ' Customize > LAN with the address typed in Ethernet settings: a pass POSTs to the module and
     ' parses its reply; a module that stops answering gives the network error after the retries.
     <Fact>
@@ -115,11 +135,39 @@ Public Class WeatherModuleTests
         Assert.Equal(0, DalvaZo.Form1.errCount)
     End Sub
 
-    ' Ethernet settings, Get IP: the module found on a serial port gives address, MAC and LAN
-    ' port; the first request goes to that port; OK saves the address.
+    ' The retry of a request the module does not answer runs off the UI thread: the window goes on.
+    <Fact>
+    Public Sub LanRetryDoesNotHoldTheWindow()
+        Dim main = Ui.MainForm()
+        Dim silent As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        silent.Start()
+        Dim watch As Stopwatch
+        Try
+            Ui.Run(Sub()
+                       DalvaZo.Form1.WeatherFileName = IO.Path.Combine(dev.Folder, "wx.txt")
+                       DalvaZo.Form1.IP_Address = "127.0.0.1"
+                       DalvaZo.Form1.wanPort = ":" & CType(silent.LocalEndpoint, Net.IPEndPoint).Port
+                   End Sub)
+            watch = Stopwatch.StartNew()
+            Ui.Run(Sub() GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+                       .Invoke(main.TimerEthernetRetry, {EventArgs.Empty}))
+            watch.Stop()
+            Assert.True(Ui.Run(Function() main.BackgroundWorker1.IsBusy))
+        Finally
+            silent.Stop()
+        End Try
+        Devices.Until(Function() Not main.BackgroundWorker1.IsBusy)
+        Ui.Run(Sub() main.TimerEthernetRetry.Enabled = False)
+        Assert.InRange(watch.ElapsedMilliseconds, 0, 2000)
+    End Sub
+
+    ' Ethernet settings, Get IP: the module found on a serial port (its lines ending in CR LF) gives
+    ' address, MAC and LAN port, and the address is saved; the first request goes to that port; OK
+    ' saves the address.
     <Fact>
     Public Sub GetIPFillsBoxesAsksTheModuleAndSaves()
         Dim main = Ui.MainForm()
+        dev.SetModule("lineend=crlf")
         Ui.Run(Sub()
                    Ui.Forms.Form13.Show()
                    Ui.Forms.Form13.ip1.Text = "" : Ui.Forms.Form13.ip4.Text = ""
@@ -131,6 +179,7 @@ Public Class WeatherModuleTests
                    Assert.Equal("18080", Ui.Forms.Form13.tboxPort.Text)
                    Assert.Equal("MAC ID: 02:00:00:00:00:07", Ui.Forms.Form13.lblMAC.Text)
                    Assert.Equal("02:00:00:00:00:07", DalvaZo.My.Settings.macId)
+                   Assert.Equal("127.0.0.1", DalvaZo.My.Settings.ipAddress)
                End Sub)
         Devices.Until(Function() Not main.BackgroundWorker1.IsBusy)
         Ui.Run(Sub()
@@ -140,5 +189,20 @@ Public Class WeatherModuleTests
                    Assert.Equal("127.0.0.1", DalvaZo.My.Settings.ipAddress)
                    Assert.False(Ui.Forms.Form13.Visible)
                End Sub)
+    End Sub
+
+    ' A reply that is no address: Get IP says it found nothing and leaves the boxes as they were.
+    <Fact>
+    Public Sub GetIPWithoutAnAddressSaysItFailed()
+        Ui.MainForm()
+        dev.SetModule("ip=none")
+        Dim boxes = Ui.Answer(Sub()
+                                  Ui.Forms.Form13.Show()
+                                  Ui.Forms.Form13.ip1.Text = "127"
+                                  Ui.Forms.Form13.btnGetIP.PerformClick()
+                              End Sub)
+        Assert.Equal({"DalvaZo"}, boxes)
+        Assert.Equal("Unable to acquire IP address|127", Ui.Run(Function() Ui.Forms.Form13.lblIP.Text & "|" & Ui.Forms.Form13.ip1.Text))
+        Ui.Run(Sub() Ui.Forms.Form13.Visible = False)
     End Sub
 End Class

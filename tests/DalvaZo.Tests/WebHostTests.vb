@@ -33,7 +33,7 @@ Public Class WebHostTests
                    If f.WebHostTestbtn.Text = "Disconnect" Then f.WebHostTestbtn.PerformClick()
                    Ui.Forms.Form4.CheckBox_Savejpeg.Checked = False
                End Sub)
-        server.Kill()
+        If Not server.HasExited Then server.Kill()
         server.WaitForExit()
         Directory.Delete(root, True)
         Directory.Delete(local, True)
@@ -159,6 +159,54 @@ Public Class WebHostTests
         Ui.Run(Sub() main.UploadTimer.Enabled = False)
         Assert.Equal(File.ReadAllBytes(DalvaZo.Form1.Jpeg_Filename), File.ReadAllBytes(Path.Combine(root, "sky.png")))
         Assert.Equal(File.ReadAllBytes(DalvaZo.Form1.weatherFileCopy), File.ReadAllBytes(weather))
+    End Sub
+
+    ' A typed target name without an extension, with no graph image named yet, takes png.
+    <Fact>
+    Public Sub SelectedNameWithoutExtensionTakesPng()
+        Dim f = Connect("secret")
+        Ui.Run(Sub()
+                   DalvaZo.Form1.Jpeg_Filename = ""
+                   f.Selected_TextBox.Text = "sky"
+                   f.SelectButton.PerformClick()
+                   Assert.Equal("ftp://" & Host & "/sky.png", f.ServerPathTextBox.Text)
+               End Sub)
+    End Sub
+
+    ' An upload that fails (here the graph image is missing) is reported, not taken for success.
+    <Fact>
+    Public Sub FailedUploadShowsNetworkError()
+        Dim f = Connect("secret")
+        Ui.Run(Sub()
+                   DalvaZo.Form5.TargetPath = "ftp://" & Host & "/sky.png"
+                   DalvaZo.Form1.Jpeg_Filename = Path.Combine(local, "missing.png")
+                   f.BackgroundWorker1.RunWorkerAsync()
+               End Sub)
+        Devices.Until(Function() Not f.BackgroundWorker1.IsBusy)
+        Ui.Pump(200)
+        Ui.Run(Sub()
+                   Assert.Equal("Network Error|Network Error", Ui.Forms.Form1.lblError.Text & "|" & f.ServerResponseLabel.Text)
+                   Assert.Contains("missing.png", f.WebserverResponseLabel.Text)
+               End Sub)
+    End Sub
+
+    ' New folder and Delete with the server gone get no reply: the error's message is shown.
+    <Fact>
+    Public Sub NewFolderAndDeleteWithoutServerReplyShowTheError()
+        File.WriteAllText(Path.Combine(root, "gone.txt"), "x")
+        Dim f = Connect("secret")
+        Ui.Run(Sub() Pick(f, "gone.txt"))
+        server.Kill()
+        server.WaitForExit()
+        Dim shown = Ui.Run(Function()
+                               f.NewFolderMenuItem.PerformClick()
+                               Ui.Forms.Form6.Newfoldernametextbox.Text = "images"
+                               Ui.Forms.Form6.SaveFolderNameButton.PerformClick()
+                               Return f.ServerResponseLabel.Text
+                           End Function)
+        Assert.Equal(1, Ui.Answer(Sub() f.DeleteMenuItem.PerformClick(), "OK").Length)
+        Dim deleting = Ui.Run(Function() f.ServerResponseLabel.Text)
+        Assert.Equal("Unable to connect to the remote server|Unable to connect to the remote server", shown & "|" & deleting)
     End Sub
 
     <Fact>
