@@ -42,13 +42,13 @@ Public Class Form16
                 myport.WriteLine("request#")
                 ack = myport.ReadLine
                 macID = myport.ReadLine
-                ' The port line is read only if it has already arrived in the buffer. Otherwise
-                ' the port defaults to "86", the same value shown in the tooltip.
-                If myport.BytesToRead > 0 Then
+                ' A port line that does not come within the timeout leaves the port at "86", the
+                ' same value shown in the tooltip.
+                Try
                     lanPort = myport.ReadLine
-                Else
+                Catch ex As TimeoutException
                     lanPort = "86"
-                End If
+                End Try
                 If ack.Contains(".") And Not (ack.Contains("192.168.1.177")) And (ack <> "") Then
                     IP_Address = ack
                     IP_Address = IP_Address.Trim

@@ -201,7 +201,7 @@ Module Program
             End If
             Dim lineEnd As String = If(String.Equals(OptionalValue(r, "lineend", "lf"), "crlf", StringComparison.OrdinalIgnoreCase), vbCrLf, vbLf)
             Dim bytes As Byte() = TextEncoding.GetBytes(String.Join(lineEnd, lines) & lineEnd)
-            ' One write, so a reader that checks BytesToRead after two lines finds the third.
+            ' One write per reply.
             output.Write(bytes, 0, bytes.Length)
             output.Flush()
             Console.Error.WriteLine(command & " -> " & String.Join(" | ", lines))
