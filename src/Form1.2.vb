@@ -150,8 +150,9 @@ Partial Public Class Form1
                             End If
                         Next
 
-                        ' Keeps four parts, one per box; an address with fewer leaves the last
-                        ' boxes empty.
+                        ' Shrinks the array to the number+1 parts kept, then makes it four, one per
+                        ' box, so an address with fewer parts leaves the last boxes empty.
+                        ReDim Preserve ip(number)
                         ReDim Preserve ip(3)
                         Form13.ip1.Text = ip(0)
                         Form13.ip2.Text = ip(1)

@@ -116,8 +116,8 @@ Public Class Form13
 
             ' Only a detected address fills the boxes, not a rejected or earlier reply.
             If connected AndAlso ack.Trim <> String.Empty Then
-                ' Empty parts are packed to the front and the array is kept at four parts, one per
-                ' box; "10..0.5" gives 10, 0, 5 and an empty fourth box.
+                ' Empty parts are packed to the front, the array is cut to the kept count and then
+                ' made four, one per box; "10..0.5" gives 10, 0, 5 and an empty fourth box.
                 Dim ipArray() As String = Form1.IP_Address.Split(".")
                 Dim count As Integer = -1
 
@@ -128,6 +128,7 @@ Public Class Form13
                     End If
                 Next
 
+                ReDim Preserve ipArray(count)
                 ReDim Preserve ipArray(3)
 
                 ip1.Text = ipArray(0)

@@ -82,6 +82,7 @@ Public Class Form16
                     End If
                 Next
 
+                ReDim Preserve myARRAY(non)
                 ReDim Preserve myARRAY(3)
 
                 tBoxIP1.Text = myARRAY(0)
