@@ -411,10 +411,10 @@ Partial Public Class Form1
             ' wind_speed stays in mph. km/h, at 1.609 per mph, is only for display and for
             ' comparing against the limit.
             If Form11.rbtnMph.Checked = True Then
-                Form3.lblWindAlert.Text = "v= " & Math.Round(wind_speed, 1) & " mph"
+                Form3.lblWindValue.Text = "v= " & Math.Round(wind_speed, 1) & " mph"
                 Form8.lblAdaWind.Text = Math.Round(wind_speed, 1) & " mph"
             Else
-                Form3.lblWindAlert.Text = "v= " & (Math.Round(wind_speed * 1.609, 1)) & " km/h"
+                Form3.lblWindValue.Text = "v= " & (Math.Round(wind_speed * 1.609, 1)) & " km/h"
                 Form8.lblAdaWind.Text = (Math.Round(wind_speed * 1.609, 1)) & " km/h"
             End If
 

@@ -179,11 +179,11 @@ Partial Public Class Form1
 
             If Form4.Checkbox_ChartTopMost.Checked = True Then Form3.TopMost = True
 
-            If Form4.Graph2AreaCkbx.Checked = True Then Form4.Graph2OpaqueCkbx.Enabled = True Else Form4.Graph2OpaqueCkbx.Enabled = False
+            If Form4.Graph2AreaCkbx.Checked = True Then Form4.Graph2TransparentCkbx.Enabled = True Else Form4.Graph2TransparentCkbx.Enabled = False
 
-            If Form4.Graph3AreaCkbx.Checked = True Then Form4.Graph3OpaqueCkbx.Enabled = True Else Form4.Graph3OpaqueCkbx.Enabled = False
-            If Form4.Graph4AreaCkbx.Checked = True Then Form4.Graph4OpaqueCkbx.Enabled = True Else Form4.Graph4OpaqueCkbx.Enabled = False
-            If Form4.Graph5AreaCkbx.Checked = True Then Form4.Graph5OpaqueCkbx.Enabled = True Else Form4.Graph5OpaqueCkbx.Enabled = False
+            If Form4.Graph3AreaCkbx.Checked = True Then Form4.Graph3TransparentCkbx.Enabled = True Else Form4.Graph3TransparentCkbx.Enabled = False
+            If Form4.Graph4AreaCkbx.Checked = True Then Form4.Graph4TransparentCkbx.Enabled = True Else Form4.Graph4TransparentCkbx.Enabled = False
+            If Form4.Graph5AreaCkbx.Checked = True Then Form4.Graph5TransparentCkbx.Enabled = True Else Form4.Graph5TransparentCkbx.Enabled = False
 
             If Form4.YAxisAutoscale1.Checked = False Then Form4.MinMaxButton1.Checked = True
 

@@ -114,7 +114,7 @@ Partial Class Form3
         Me.lblRainValue = New System.Windows.Forms.Label()
         Me.lblLightValue = New System.Windows.Forms.Label()
         Me.lblAlertCause = New System.Windows.Forms.Label()
-        Me.lblWindAlert = New System.Windows.Forms.Label()
+        Me.lblWindValue = New System.Windows.Forms.Label()
         Me.lblWindChart = New System.Windows.Forms.Label()
         Me.SensorLabel = New System.Windows.Forms.Label()
         Me.ScopeTemp = New System.Windows.Forms.Label()
@@ -866,16 +866,16 @@ Partial Class Form3
         Me.lblAlertCause.TabIndex = 38
         Me.lblAlertCause.Text = "No Data"
         '
-        'lblWindAlert
+        'lblWindValue
         '
-        Me.lblWindAlert.AutoSize = True
-        Me.lblWindAlert.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblWindAlert.ForeColor = System.Drawing.Color.DimGray
-        Me.lblWindAlert.Location = New System.Drawing.Point(191, 58)
-        Me.lblWindAlert.Name = "lblWindAlert"
-        Me.lblWindAlert.Size = New System.Drawing.Size(46, 13)
-        Me.lblWindAlert.TabIndex = 40
-        Me.lblWindAlert.Text = "No Data"
+        Me.lblWindValue.AutoSize = True
+        Me.lblWindValue.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblWindValue.ForeColor = System.Drawing.Color.DimGray
+        Me.lblWindValue.Location = New System.Drawing.Point(191, 58)
+        Me.lblWindValue.Name = "lblWindValue"
+        Me.lblWindValue.Size = New System.Drawing.Size(46, 13)
+        Me.lblWindValue.TabIndex = 40
+        Me.lblWindValue.Text = "No Data"
         '
         'lblWindChart
         '
@@ -1108,7 +1108,7 @@ Partial Class Form3
         Me.Controls.Add(Me.PicBoxForecast)
         Me.Controls.Add(Me.lblForecast)
         Me.Controls.Add(Me.lblFirmware)
-        Me.Controls.Add(Me.lblWindAlert)
+        Me.Controls.Add(Me.lblWindValue)
         Me.Controls.Add(Me.lblWindChart)
         Me.Controls.Add(Me.ScopeTemp)
         Me.Controls.Add(Me.lblRainValue)
@@ -1181,7 +1181,7 @@ Partial Class Form3
     Friend WithEvents lblRainValue As System.Windows.Forms.Label
     Friend WithEvents lblLightValue As System.Windows.Forms.Label
     Friend WithEvents lblAlertCause As System.Windows.Forms.Label
-    Friend WithEvents lblWindAlert As System.Windows.Forms.Label
+    Friend WithEvents lblWindValue As System.Windows.Forms.Label
     Friend WithEvents lblWindChart As System.Windows.Forms.Label
     Friend WithEvents SensorLabel As System.Windows.Forms.Label
     Friend WithEvents ScopeTemp As System.Windows.Forms.Label

@@ -303,7 +303,7 @@ Public Class Form3
             If Form4.Graph2_Ambient.Checked = True Then
                 With Chart2.Series(0) ' This array number represents which series to adjust ( up to 12 )
                     .IsXValueIndexed = False
-                    If Form4.Graph2OpaqueCkbx.Checked = True Then
+                    If Form4.Graph2TransparentCkbx.Checked = True Then
                         ' Alpha 180 of 255 keeps filled areas partly transparent so overlapping
                         ' series stay visible.
                         .Color = Color.FromArgb(180, Color.Blue)
@@ -351,7 +351,7 @@ Public Class Form3
             If Form4.Graph2_Humidity.Checked = True Then
                 With Chart2.Series(3) ' This array number represents which series to adjust ( up to 12 )
                     .IsXValueIndexed = False
-                    If Form4.Graph2OpaqueCkbx.Checked = True Then
+                    If Form4.Graph2TransparentCkbx.Checked = True Then
                         .Color = Color.FromArgb(180, Color.ForestGreen)
                     Else
                         .Color = Color.ForestGreen
@@ -368,7 +368,7 @@ Public Class Form3
             If Form4.Graph2_Wind.Checked = True Then
                 With Chart2.Series(4) ' This array number represents which series to adjust ( up to 12 )
                     .IsXValueIndexed = False
-                    If Form4.Graph2OpaqueCkbx.Checked = True Then
+                    If Form4.Graph2TransparentCkbx.Checked = True Then
                         .Color = Color.FromArgb(180, Color.Firebrick)
                     Else
                         .Color = Color.Firebrick
@@ -386,7 +386,7 @@ Public Class Form3
             If Form4.Graph2_Dew.Checked = True Then
                 With Chart2.Series(5)
                     .IsXValueIndexed = False
-                    If Form4.Graph2OpaqueCkbx.Checked = True Then
+                    If Form4.Graph2TransparentCkbx.Checked = True Then
                         .Color = Color.FromArgb(180, Color.DarkViolet)
                     Else
                         .Color = Color.DarkViolet
@@ -408,7 +408,7 @@ Public Class Form3
             If Form4.Graph2_Rain.Checked = True Then
                 With Chart2.Series(7) ' This array number represents which series to adjust ( up to 12 )
                     .IsXValueIndexed = False
-                    If Form4.Graph2OpaqueCkbx.Checked = True Then
+                    If Form4.Graph2TransparentCkbx.Checked = True Then
                         .Color = Color.FromArgb(180, Color.DarkCyan)
                     Else
                         .Color = Color.DarkCyan
@@ -425,7 +425,7 @@ Public Class Form3
             If Form4.Graph2DuskDawn.Checked = True Then
                 With Chart2.Series(8)
                     .IsXValueIndexed = False
-                    If Form4.Graph2OpaqueCkbx.Checked = True Then
+                    If Form4.Graph2TransparentCkbx.Checked = True Then
                         .Color = Color.FromArgb(180, 235, 203, 52)
                     Else
                         .Color = Color.FromArgb(235, 203, 52)
@@ -448,7 +448,7 @@ Public Class Form3
                 With Chart2.Series(9)
                     .IsXValueIndexed = False
                     .YValueType = DataVisualization.Charting.ChartValueType.Int32
-                    If Form4.Graph2OpaqueCkbx.Checked = True Then
+                    If Form4.Graph2TransparentCkbx.Checked = True Then
                         .Color = Color.RoyalBlue
                     Else
                         .Color = Color.RoyalBlue
@@ -493,7 +493,7 @@ Public Class Form3
             If Form4.Graph3_Ambient.Checked = True Then
                 With Chart3.Series(0) ' This array number represents which series to adjust ( up to 12 )
                     .IsXValueIndexed = False
-                    If Form4.Graph3OpaqueCkbx.Checked = True Then
+                    If Form4.Graph3TransparentCkbx.Checked = True Then
                         .Color = Color.FromArgb(180, Color.Blue)
                     Else
                         .Color = Color.Blue
@@ -538,7 +538,7 @@ Public Class Form3
             If Form4.Graph3_Humidity.Checked = True Then
                 With Chart3.Series(3)
                     .IsXValueIndexed = False
-                    If Form4.Graph3OpaqueCkbx.Checked = True Then
+                    If Form4.Graph3TransparentCkbx.Checked = True Then
                         .Color = Color.FromArgb(180, Color.ForestGreen)
                     Else
                         .Color = Color.ForestGreen
@@ -556,7 +556,7 @@ Public Class Form3
                 With Chart3.Series(4)
                     .IsXValueIndexed = False
                     .YValueType = DataVisualization.Charting.ChartValueType.Int32
-                    If Form4.Graph3OpaqueCkbx.Checked = True Then
+                    If Form4.Graph3TransparentCkbx.Checked = True Then
                         .Color = Color.FromArgb(180, Color.Firebrick)
                     Else
                         .Color = Color.Firebrick
@@ -579,7 +579,7 @@ Public Class Form3
                 With Chart3.Series(5)
                     .IsXValueIndexed = False
                     .YValueType = DataVisualization.Charting.ChartValueType.Int32
-                    If Form4.Graph3OpaqueCkbx.Checked = True Then
+                    If Form4.Graph3TransparentCkbx.Checked = True Then
                         .Color = Color.FromArgb(180, Color.DarkViolet)
                     Else
                         .Color = Color.DarkViolet
@@ -601,7 +601,7 @@ Public Class Form3
                 With Chart3.Series(7)
                     .IsXValueIndexed = False
                     .YValueType = DataVisualization.Charting.ChartValueType.Int32
-                    If Form4.Graph3OpaqueCkbx.Checked = True Then
+                    If Form4.Graph3TransparentCkbx.Checked = True Then
                         .Color = Color.FromArgb(180, Color.DarkCyan)
                     Else
                         .Color = Color.DarkCyan
@@ -623,7 +623,7 @@ Public Class Form3
                 With Chart3.Series(8)
                     .IsXValueIndexed = False
                     .YValueType = DataVisualization.Charting.ChartValueType.Int32
-                    If Form4.Graph3OpaqueCkbx.Checked = True Then
+                    If Form4.Graph3TransparentCkbx.Checked = True Then
                         .Color = Color.FromArgb(180, 235, 203, 52)
 
                     Else
@@ -642,7 +642,7 @@ Public Class Form3
                 With Chart3.Series(9)
                     .IsXValueIndexed = False
                     .YValueType = DataVisualization.Charting.ChartValueType.Int32
-                    If Form4.Graph3OpaqueCkbx.Checked = True Then
+                    If Form4.Graph3TransparentCkbx.Checked = True Then
                         .Color = Color.RoyalBlue
                     Else
                         .Color = Color.RoyalBlue
@@ -687,7 +687,7 @@ Public Class Form3
                 With Chart4.Series(0) ' This array number represents which series to adjust ( up to 12 )
                     .IsXValueIndexed = False
                     .YValueType = DataVisualization.Charting.ChartValueType.Int32
-                    If Form4.Graph4OpaqueCkbx.Checked = True Then
+                    If Form4.Graph4TransparentCkbx.Checked = True Then
                         .Color = Color.FromArgb(180, Color.Blue)
                     Else
                         .Color = Color.Blue
@@ -728,7 +728,7 @@ Public Class Form3
                 With Chart4.Series(3)
                     .IsXValueIndexed = False
                     .YValueType = DataVisualization.Charting.ChartValueType.Int32
-                    If Form4.Graph4OpaqueCkbx.Checked = True Then
+                    If Form4.Graph4TransparentCkbx.Checked = True Then
                         .Color = Color.FromArgb(180, Color.ForestGreen)
                     Else
                         .Color = Color.ForestGreen
@@ -750,7 +750,7 @@ Public Class Form3
                 With Chart4.Series(4)
                     .IsXValueIndexed = False
                     .YValueType = DataVisualization.Charting.ChartValueType.Int32
-                    If Form4.Graph4OpaqueCkbx.Checked = True Then
+                    If Form4.Graph4TransparentCkbx.Checked = True Then
                         .Color = Color.FromArgb(180, Color.Firebrick)
                     Else
                         .Color = Color.Firebrick
@@ -772,7 +772,7 @@ Public Class Form3
                 With Chart4.Series(5)
                     .IsXValueIndexed = False
                     .YValueType = DataVisualization.Charting.ChartValueType.Int32
-                    If Form4.Graph4OpaqueCkbx.Checked = True Then
+                    If Form4.Graph4TransparentCkbx.Checked = True Then
                         .Color = Color.FromArgb(180, Color.DarkViolet)
                     Else
                         .Color = Color.DarkViolet
@@ -794,7 +794,7 @@ Public Class Form3
                 With Chart4.Series(7)
                     .IsXValueIndexed = False
                     .YValueType = DataVisualization.Charting.ChartValueType.Int32
-                    If Form4.Graph4OpaqueCkbx.Checked = True Then
+                    If Form4.Graph4TransparentCkbx.Checked = True Then
                         .Color = Color.FromArgb(180, Color.DarkCyan)
                     Else
                         .Color = Color.DarkCyan
@@ -811,7 +811,7 @@ Public Class Form3
                 With Chart4.Series(8)
                     .IsXValueIndexed = False
                     .YValueType = DataVisualization.Charting.ChartValueType.Int32
-                    If Form4.Graph4OpaqueCkbx.Checked = True Then
+                    If Form4.Graph4TransparentCkbx.Checked = True Then
                         .Color = Color.FromArgb(180, 235, 203, 52)
                     Else
                         .Color = Color.FromArgb(235, 203, 52)
@@ -829,7 +829,7 @@ Public Class Form3
                 With Chart4.Series(9)
                     .IsXValueIndexed = False
                     .YValueType = DataVisualization.Charting.ChartValueType.Int32
-                    If Form4.Graph4OpaqueCkbx.Checked = True Then
+                    If Form4.Graph4TransparentCkbx.Checked = True Then
                         .Color = Color.RoyalBlue
                     Else
                         .Color = Color.RoyalBlue
@@ -875,7 +875,7 @@ Public Class Form3
                 With Chart5.Series(0) ' This array number represents which series to adjust ( up to 12 )
                     .IsXValueIndexed = False
                     .YValueType = DataVisualization.Charting.ChartValueType.Int32
-                    If Form4.Graph5OpaqueCkbx.Checked = True Then
+                    If Form4.Graph5TransparentCkbx.Checked = True Then
                         .Color = Color.FromArgb(180, Color.Blue)
                     Else
                         .Color = Color.Blue
@@ -916,7 +916,7 @@ Public Class Form3
                 With Chart5.Series(3)
                     .IsXValueIndexed = False
                     .YValueType = DataVisualization.Charting.ChartValueType.Int32
-                    If Form4.Graph5OpaqueCkbx.Checked = True Then
+                    If Form4.Graph5TransparentCkbx.Checked = True Then
                         .Color = Color.FromArgb(180, Color.ForestGreen)
                     Else
                         .Color = Color.ForestGreen
@@ -938,7 +938,7 @@ Public Class Form3
                 With Chart5.Series(4)
                     .IsXValueIndexed = False
                     .YValueType = DataVisualization.Charting.ChartValueType.Int32
-                    If Form4.Graph5OpaqueCkbx.Checked = True Then
+                    If Form4.Graph5TransparentCkbx.Checked = True Then
                         .Color = Color.FromArgb(180, Color.Firebrick)
                     Else
                         .Color = Color.Firebrick
@@ -960,7 +960,7 @@ Public Class Form3
                 With Chart5.Series(5)
                     .IsXValueIndexed = False
                     .YValueType = DataVisualization.Charting.ChartValueType.Int32
-                    If Form4.Graph5OpaqueCkbx.Checked = True Then
+                    If Form4.Graph5TransparentCkbx.Checked = True Then
                         .Color = Color.FromArgb(180, Color.DarkViolet)
                     Else
                         .Color = Color.DarkViolet
@@ -983,7 +983,7 @@ Public Class Form3
                 With Chart5.Series(7)
                     .IsXValueIndexed = False
                     .YValueType = DataVisualization.Charting.ChartValueType.Int32
-                    If Form4.Graph5OpaqueCkbx.Checked = True Then
+                    If Form4.Graph5TransparentCkbx.Checked = True Then
                         .Color = Color.FromArgb(180, Color.DarkCyan)
                     Else
                         .Color = Color.DarkCyan
@@ -1000,7 +1000,7 @@ Public Class Form3
                 With Chart5.Series(8)
                     .IsXValueIndexed = False
                     .YValueType = DataVisualization.Charting.ChartValueType.Int32
-                    If Form4.Graph5OpaqueCkbx.Checked = True Then
+                    If Form4.Graph5TransparentCkbx.Checked = True Then
                         .Color = Color.FromArgb(180, 235, 203, 52)
                     Else
                         .Color = Color.FromArgb(235, 203, 52)
@@ -1017,7 +1017,7 @@ Public Class Form3
                 With Chart5.Series(9)
                     .IsXValueIndexed = False
                     .YValueType = DataVisualization.Charting.ChartValueType.Int32
-                    If Form4.Graph5OpaqueCkbx.Checked = True Then
+                    If Form4.Graph5TransparentCkbx.Checked = True Then
                         .Color = Color.RoyalBlue
                     Else
                         .Color = Color.RoyalBlue

@@ -115,15 +115,15 @@ Partial Class Form4
     Friend WithEvents IntervalNumericUpDown As System.Windows.Forms.NumericUpDown
     Friend WithEvents TimeLineNumericUpDown As System.Windows.Forms.NumericUpDown
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
-    Friend WithEvents Graph4OpaqueCkbx As System.Windows.Forms.CheckBox
+    Friend WithEvents Graph4TransparentCkbx As System.Windows.Forms.CheckBox
     Friend WithEvents Graph1DuskDawn As System.Windows.Forms.CheckBox
     Friend WithEvents Graph2DuskDawn As System.Windows.Forms.CheckBox
     Friend WithEvents Graph3DuskDawn As System.Windows.Forms.CheckBox
     Friend WithEvents Graph4AreaCkbx As System.Windows.Forms.CheckBox
     Friend WithEvents Graph3AreaCkbx As System.Windows.Forms.CheckBox
-    Friend WithEvents Graph3OpaqueCkbx As System.Windows.Forms.CheckBox
+    Friend WithEvents Graph3TransparentCkbx As System.Windows.Forms.CheckBox
     Friend WithEvents Graph2AreaCkbx As System.Windows.Forms.CheckBox
-    Friend WithEvents Graph2OpaqueCkbx As System.Windows.Forms.CheckBox
+    Friend WithEvents Graph2TransparentCkbx As System.Windows.Forms.CheckBox
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
@@ -161,7 +161,7 @@ Partial Class Form4
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Graph5AreaCkbx As System.Windows.Forms.CheckBox
     Friend WithEvents Graph5DuskDawn As System.Windows.Forms.CheckBox
-    Friend WithEvents Graph5OpaqueCkbx As System.Windows.Forms.CheckBox
+    Friend WithEvents Graph5TransparentCkbx As System.Windows.Forms.CheckBox
     Friend WithEvents YaxisTitle5 As System.Windows.Forms.TextBox
     Friend WithEvents Label27 As System.Windows.Forms.Label
     Friend WithEvents Label28 As System.Windows.Forms.Label

@@ -55,11 +55,11 @@ Partial Public Class Form4
         ' only in area style.
         If sender.checked Then
             GroupBox5.Text = "Graph 2 (Area Graph)"
-            Graph2OpaqueCkbx.Enabled = True
+            Graph2TransparentCkbx.Enabled = True
         Else
             GroupBox5.Text = "Graph 2 (Line Graph)"
 
-            Graph2OpaqueCkbx.Enabled = False
+            Graph2TransparentCkbx.Enabled = False
 
         End If
     End Sub
@@ -67,11 +67,11 @@ Partial Public Class Form4
     Private Sub Graph3AreaCkbx_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Graph3AreaCkbx.CheckedChanged
         If sender.checked Then
             GroupBox6.Text = "Graph 3 (Area Graph)"
-            Graph3OpaqueCkbx.Enabled = True
+            Graph3TransparentCkbx.Enabled = True
         Else
             GroupBox6.Text = "Graph 3 (Line Graph)"
 
-            Graph3OpaqueCkbx.Enabled = False
+            Graph3TransparentCkbx.Enabled = False
 
         End If
     End Sub
@@ -79,11 +79,11 @@ Partial Public Class Form4
     Private Sub Graph4AreaCkbx_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Graph4AreaCkbx.CheckedChanged
         If sender.checked Then
             GroupBox3.Text = "Graph 4 (Area Graph)"
-            Graph4OpaqueCkbx.Enabled = True
+            Graph4TransparentCkbx.Enabled = True
         Else
             GroupBox3.Text = "Graph 4 (Line Graph)"
 
-            Graph4OpaqueCkbx.Enabled = False
+            Graph4TransparentCkbx.Enabled = False
 
         End If
     End Sub
@@ -91,11 +91,11 @@ Partial Public Class Form4
     Private Sub Graph5AreaCkbx_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Graph5AreaCkbx.CheckedChanged
         If sender.checked Then
             GroupBox9.Text = "Graph 5 (Area Graph)"
-            Graph5OpaqueCkbx.Enabled = True
+            Graph5TransparentCkbx.Enabled = True
         Else
             GroupBox9.Text = "Graph 5 (Line Graph)"
 
-            Graph5OpaqueCkbx.Enabled = False
+            Graph5TransparentCkbx.Enabled = False
 
         End If
     End Sub

@@ -41,7 +41,7 @@ Partial Class Form4
         Me.Panel4 = New System.Windows.Forms.Panel()
         Me.Graph4AreaCkbx = New System.Windows.Forms.CheckBox()
         Me.Graph4DuskDawnCheckbox = New System.Windows.Forms.CheckBox()
-        Me.Graph4OpaqueCkbx = New System.Windows.Forms.CheckBox()
+        Me.Graph4TransparentCkbx = New System.Windows.Forms.CheckBox()
         Me.YaxisTitle4 = New System.Windows.Forms.TextBox()
         Me.Label19 = New System.Windows.Forms.Label()
         Me.Label15 = New System.Windows.Forms.Label()
@@ -73,7 +73,7 @@ Partial Class Form4
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.Graph2AreaCkbx = New System.Windows.Forms.CheckBox()
         Me.Graph2DuskDawn = New System.Windows.Forms.CheckBox()
-        Me.Graph2OpaqueCkbx = New System.Windows.Forms.CheckBox()
+        Me.Graph2TransparentCkbx = New System.Windows.Forms.CheckBox()
         Me.Graph2_Rain = New System.Windows.Forms.CheckBox()
         Me.Graph2_Dew = New System.Windows.Forms.CheckBox()
         Me.Graph2_Wind = New System.Windows.Forms.CheckBox()
@@ -96,7 +96,7 @@ Partial Class Form4
         Me.Panel3 = New System.Windows.Forms.Panel()
         Me.Graph3AreaCkbx = New System.Windows.Forms.CheckBox()
         Me.Graph3DuskDawn = New System.Windows.Forms.CheckBox()
-        Me.Graph3OpaqueCkbx = New System.Windows.Forms.CheckBox()
+        Me.Graph3TransparentCkbx = New System.Windows.Forms.CheckBox()
         Me.Graph3_Rain = New System.Windows.Forms.CheckBox()
         Me.Graph3_Dew = New System.Windows.Forms.CheckBox()
         Me.Graph3_Wind = New System.Windows.Forms.CheckBox()
@@ -131,7 +131,7 @@ Partial Class Form4
         Me.Scope_Graph5 = New System.Windows.Forms.CheckBox()
         Me.Graph5AreaCkbx = New System.Windows.Forms.CheckBox()
         Me.Graph5DuskDawn = New System.Windows.Forms.CheckBox()
-        Me.Graph5OpaqueCkbx = New System.Windows.Forms.CheckBox()
+        Me.Graph5TransparentCkbx = New System.Windows.Forms.CheckBox()
         Me.YaxisTitle5 = New System.Windows.Forms.TextBox()
         Me.GraphTitle5 = New System.Windows.Forms.TextBox()
         Me.Graph5_Maximum = New System.Windows.Forms.TextBox()
@@ -541,7 +541,7 @@ Partial Class Form4
         Me.GroupBox3.Controls.Add(Me.Panel4)
         Me.GroupBox3.Controls.Add(Me.Graph4AreaCkbx)
         Me.GroupBox3.Controls.Add(Me.Graph4DuskDawnCheckbox)
-        Me.GroupBox3.Controls.Add(Me.Graph4OpaqueCkbx)
+        Me.GroupBox3.Controls.Add(Me.Graph4TransparentCkbx)
         Me.GroupBox3.Controls.Add(Me.YaxisTitle4)
         Me.GroupBox3.Controls.Add(Me.Label19)
         Me.GroupBox3.Controls.Add(Me.Label15)
@@ -646,21 +646,21 @@ Partial Class Form4
         Me.ToolTip1.SetToolTip(Me.Graph4DuskDawnCheckbox, "Plot brightness data.")
         Me.Graph4DuskDawnCheckbox.UseVisualStyleBackColor = True
         '
-        'Graph4OpaqueCkbx
+        'Graph4TransparentCkbx
         '
-        Me.Graph4OpaqueCkbx.AutoSize = True
-        Me.Graph4OpaqueCkbx.Checked = My.MySettings.Default.ckbkTrans
-        Me.Graph4OpaqueCkbx.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.Graph4OpaqueCkbx.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "ckbkTrans", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.Graph4OpaqueCkbx.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Graph4OpaqueCkbx.ForeColor = System.Drawing.Color.Black
-        Me.Graph4OpaqueCkbx.Location = New System.Drawing.Point(105, 52)
-        Me.Graph4OpaqueCkbx.Name = "Graph4OpaqueCkbx"
-        Me.Graph4OpaqueCkbx.Size = New System.Drawing.Size(89, 17)
-        Me.Graph4OpaqueCkbx.TabIndex = 37
-        Me.Graph4OpaqueCkbx.Text = "[Transparent]"
-        Me.ToolTip1.SetToolTip(Me.Graph4OpaqueCkbx, "If checked, area graph color will be semi-transparent." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "If un-checked, graph color will be solid.")
-        Me.Graph4OpaqueCkbx.UseVisualStyleBackColor = True
+        Me.Graph4TransparentCkbx.AutoSize = True
+        Me.Graph4TransparentCkbx.Checked = My.MySettings.Default.ckbkTrans
+        Me.Graph4TransparentCkbx.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.Graph4TransparentCkbx.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "ckbkTrans", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.Graph4TransparentCkbx.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Graph4TransparentCkbx.ForeColor = System.Drawing.Color.Black
+        Me.Graph4TransparentCkbx.Location = New System.Drawing.Point(105, 52)
+        Me.Graph4TransparentCkbx.Name = "Graph4TransparentCkbx"
+        Me.Graph4TransparentCkbx.Size = New System.Drawing.Size(89, 17)
+        Me.Graph4TransparentCkbx.TabIndex = 37
+        Me.Graph4TransparentCkbx.Text = "[Transparent]"
+        Me.ToolTip1.SetToolTip(Me.Graph4TransparentCkbx, "If checked, area graph color will be semi-transparent." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "If un-checked, graph color will be solid.")
+        Me.Graph4TransparentCkbx.UseVisualStyleBackColor = True
         '
         'YaxisTitle4
         '
@@ -980,7 +980,7 @@ Partial Class Form4
         Me.GroupBox5.Controls.Add(Me.Panel2)
         Me.GroupBox5.Controls.Add(Me.Graph2AreaCkbx)
         Me.GroupBox5.Controls.Add(Me.Graph2DuskDawn)
-        Me.GroupBox5.Controls.Add(Me.Graph2OpaqueCkbx)
+        Me.GroupBox5.Controls.Add(Me.Graph2TransparentCkbx)
         Me.GroupBox5.Controls.Add(Me.Graph2_Rain)
         Me.GroupBox5.Controls.Add(Me.Graph2_Dew)
         Me.GroupBox5.Controls.Add(Me.Graph2_Wind)
@@ -1085,20 +1085,20 @@ Partial Class Form4
         Me.ToolTip1.SetToolTip(Me.Graph2DuskDawn, "Plot brightness data.")
         Me.Graph2DuskDawn.UseVisualStyleBackColor = True
         '
-        'Graph2OpaqueCkbx
+        'Graph2TransparentCkbx
         '
-        Me.Graph2OpaqueCkbx.AutoSize = True
-        Me.Graph2OpaqueCkbx.Checked = My.MySettings.Default.G2Overlay
-        Me.Graph2OpaqueCkbx.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "G2Overlay", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.Graph2OpaqueCkbx.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Graph2OpaqueCkbx.ForeColor = System.Drawing.Color.Black
-        Me.Graph2OpaqueCkbx.Location = New System.Drawing.Point(105, 52)
-        Me.Graph2OpaqueCkbx.Name = "Graph2OpaqueCkbx"
-        Me.Graph2OpaqueCkbx.Size = New System.Drawing.Size(89, 17)
-        Me.Graph2OpaqueCkbx.TabIndex = 39
-        Me.Graph2OpaqueCkbx.Text = "[Transparent]"
-        Me.ToolTip1.SetToolTip(Me.Graph2OpaqueCkbx, "If checked, area graph color will be semi-transparent." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "If un-checked, area graph will be solid color.")
-        Me.Graph2OpaqueCkbx.UseVisualStyleBackColor = True
+        Me.Graph2TransparentCkbx.AutoSize = True
+        Me.Graph2TransparentCkbx.Checked = My.MySettings.Default.G2Overlay
+        Me.Graph2TransparentCkbx.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "G2Overlay", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.Graph2TransparentCkbx.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Graph2TransparentCkbx.ForeColor = System.Drawing.Color.Black
+        Me.Graph2TransparentCkbx.Location = New System.Drawing.Point(105, 52)
+        Me.Graph2TransparentCkbx.Name = "Graph2TransparentCkbx"
+        Me.Graph2TransparentCkbx.Size = New System.Drawing.Size(89, 17)
+        Me.Graph2TransparentCkbx.TabIndex = 39
+        Me.Graph2TransparentCkbx.Text = "[Transparent]"
+        Me.ToolTip1.SetToolTip(Me.Graph2TransparentCkbx, "If checked, area graph color will be semi-transparent." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "If un-checked, area graph will be solid color.")
+        Me.Graph2TransparentCkbx.UseVisualStyleBackColor = True
         '
         'Graph2_Rain
         '
@@ -1303,7 +1303,7 @@ Partial Class Form4
         Me.GroupBox6.Controls.Add(Me.Panel3)
         Me.GroupBox6.Controls.Add(Me.Graph3AreaCkbx)
         Me.GroupBox6.Controls.Add(Me.Graph3DuskDawn)
-        Me.GroupBox6.Controls.Add(Me.Graph3OpaqueCkbx)
+        Me.GroupBox6.Controls.Add(Me.Graph3TransparentCkbx)
         Me.GroupBox6.Controls.Add(Me.Graph3_Rain)
         Me.GroupBox6.Controls.Add(Me.Graph3_Dew)
         Me.GroupBox6.Controls.Add(Me.Graph3_Wind)
@@ -1408,20 +1408,20 @@ Partial Class Form4
         Me.ToolTip1.SetToolTip(Me.Graph3DuskDawn, "Plot brightness data.")
         Me.Graph3DuskDawn.UseVisualStyleBackColor = True
         '
-        'Graph3OpaqueCkbx
+        'Graph3TransparentCkbx
         '
-        Me.Graph3OpaqueCkbx.AutoSize = True
-        Me.Graph3OpaqueCkbx.Checked = My.MySettings.Default.G3Overlay
-        Me.Graph3OpaqueCkbx.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "G3Overlay", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.Graph3OpaqueCkbx.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Graph3OpaqueCkbx.ForeColor = System.Drawing.Color.Black
-        Me.Graph3OpaqueCkbx.Location = New System.Drawing.Point(105, 52)
-        Me.Graph3OpaqueCkbx.Name = "Graph3OpaqueCkbx"
-        Me.Graph3OpaqueCkbx.Size = New System.Drawing.Size(89, 17)
-        Me.Graph3OpaqueCkbx.TabIndex = 35
-        Me.Graph3OpaqueCkbx.Text = "[Transparent]"
-        Me.ToolTip1.SetToolTip(Me.Graph3OpaqueCkbx, "If checked, area graph color will be semi-transparent." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "If un-checked, graph color will be solid.")
-        Me.Graph3OpaqueCkbx.UseVisualStyleBackColor = True
+        Me.Graph3TransparentCkbx.AutoSize = True
+        Me.Graph3TransparentCkbx.Checked = My.MySettings.Default.G3Overlay
+        Me.Graph3TransparentCkbx.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "G3Overlay", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.Graph3TransparentCkbx.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Graph3TransparentCkbx.ForeColor = System.Drawing.Color.Black
+        Me.Graph3TransparentCkbx.Location = New System.Drawing.Point(105, 52)
+        Me.Graph3TransparentCkbx.Name = "Graph3TransparentCkbx"
+        Me.Graph3TransparentCkbx.Size = New System.Drawing.Size(89, 17)
+        Me.Graph3TransparentCkbx.TabIndex = 35
+        Me.Graph3TransparentCkbx.Text = "[Transparent]"
+        Me.ToolTip1.SetToolTip(Me.Graph3TransparentCkbx, "If checked, area graph color will be semi-transparent." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "If un-checked, graph color will be solid.")
+        Me.Graph3TransparentCkbx.UseVisualStyleBackColor = True
         '
         'Graph3_Rain
         '
@@ -1836,20 +1836,20 @@ Partial Class Form4
         Me.ToolTip1.SetToolTip(Me.Graph5DuskDawn, "Plot brightness data.")
         Me.Graph5DuskDawn.UseVisualStyleBackColor = True
         '
-        'Graph5OpaqueCkbx
+        'Graph5TransparentCkbx
         '
-        Me.Graph5OpaqueCkbx.AutoSize = True
-        Me.Graph5OpaqueCkbx.Checked = My.MySettings.Default.G5Overlay
-        Me.Graph5OpaqueCkbx.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "G5Overlay", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.Graph5OpaqueCkbx.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Graph5OpaqueCkbx.ForeColor = System.Drawing.Color.Black
-        Me.Graph5OpaqueCkbx.Location = New System.Drawing.Point(105, 52)
-        Me.Graph5OpaqueCkbx.Name = "Graph5OpaqueCkbx"
-        Me.Graph5OpaqueCkbx.Size = New System.Drawing.Size(89, 17)
-        Me.Graph5OpaqueCkbx.TabIndex = 37
-        Me.Graph5OpaqueCkbx.Text = "[Transparent]"
-        Me.ToolTip1.SetToolTip(Me.Graph5OpaqueCkbx, "If checked, area graph color will be semi-transparent." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "If un-checked, graph color will be solid.")
-        Me.Graph5OpaqueCkbx.UseVisualStyleBackColor = True
+        Me.Graph5TransparentCkbx.AutoSize = True
+        Me.Graph5TransparentCkbx.Checked = My.MySettings.Default.G5Overlay
+        Me.Graph5TransparentCkbx.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "G5Overlay", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.Graph5TransparentCkbx.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Graph5TransparentCkbx.ForeColor = System.Drawing.Color.Black
+        Me.Graph5TransparentCkbx.Location = New System.Drawing.Point(105, 52)
+        Me.Graph5TransparentCkbx.Name = "Graph5TransparentCkbx"
+        Me.Graph5TransparentCkbx.Size = New System.Drawing.Size(89, 17)
+        Me.Graph5TransparentCkbx.TabIndex = 37
+        Me.Graph5TransparentCkbx.Text = "[Transparent]"
+        Me.ToolTip1.SetToolTip(Me.Graph5TransparentCkbx, "If checked, area graph color will be semi-transparent." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "If un-checked, graph color will be solid.")
+        Me.Graph5TransparentCkbx.UseVisualStyleBackColor = True
         '
         'YaxisTitle5
         '
@@ -2224,7 +2224,7 @@ Partial Class Form4
         Me.GroupBox9.Controls.Add(Me.Panel1)
         Me.GroupBox9.Controls.Add(Me.Graph5AreaCkbx)
         Me.GroupBox9.Controls.Add(Me.Graph5DuskDawn)
-        Me.GroupBox9.Controls.Add(Me.Graph5OpaqueCkbx)
+        Me.GroupBox9.Controls.Add(Me.Graph5TransparentCkbx)
         Me.GroupBox9.Controls.Add(Me.YaxisTitle5)
         Me.GroupBox9.Controls.Add(Me.Label27)
         Me.GroupBox9.Controls.Add(Me.Label28)

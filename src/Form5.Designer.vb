@@ -58,7 +58,7 @@ Partial Class Form5
         Me.Label37 = New System.Windows.Forms.Label()
         Me.Label38 = New System.Windows.Forms.Label()
         Me.Label39 = New System.Windows.Forms.Label()
-        Me.MovieProgressBar = New System.Windows.Forms.ProgressBar()
+        Me.UploadProgressBar = New System.Windows.Forms.ProgressBar()
         Me.Label40 = New System.Windows.Forms.Label()
         Me.Label41 = New System.Windows.Forms.Label()
         Me.WebserverResponseLabel = New System.Windows.Forms.Label()
@@ -302,7 +302,7 @@ Partial Class Form5
         Me.GroupBox7.Controls.Add(Me.Label37)
         Me.GroupBox7.Controls.Add(Me.Label38)
         Me.GroupBox7.Controls.Add(Me.Label39)
-        Me.GroupBox7.Controls.Add(Me.MovieProgressBar)
+        Me.GroupBox7.Controls.Add(Me.UploadProgressBar)
         Me.GroupBox7.Controls.Add(Me.Label40)
         Me.GroupBox7.Controls.Add(Me.Label41)
         Me.GroupBox7.Controls.Add(Me.HostnameTextBox)
@@ -362,13 +362,13 @@ Partial Class Form5
         Me.Label39.TabIndex = 89
         Me.Label39.Text = "Target Path:"
         '
-        'MovieProgressBar
+        'UploadProgressBar
         '
-        Me.MovieProgressBar.Location = New System.Drawing.Point(97, 226)
-        Me.MovieProgressBar.Name = "MovieProgressBar"
-        Me.MovieProgressBar.Size = New System.Drawing.Size(90, 10)
-        Me.MovieProgressBar.Style = System.Windows.Forms.ProgressBarStyle.Continuous
-        Me.MovieProgressBar.TabIndex = 90
+        Me.UploadProgressBar.Location = New System.Drawing.Point(97, 226)
+        Me.UploadProgressBar.Name = "UploadProgressBar"
+        Me.UploadProgressBar.Size = New System.Drawing.Size(90, 10)
+        Me.UploadProgressBar.Style = System.Windows.Forms.ProgressBarStyle.Continuous
+        Me.UploadProgressBar.TabIndex = 90
         '
         'Label40
         '
@@ -529,7 +529,7 @@ Partial Class Form5
     Friend WithEvents Label37 As System.Windows.Forms.Label
     Friend WithEvents Label38 As System.Windows.Forms.Label
     Friend WithEvents Label39 As System.Windows.Forms.Label
-    Friend WithEvents MovieProgressBar As System.Windows.Forms.ProgressBar
+    Friend WithEvents UploadProgressBar As System.Windows.Forms.ProgressBar
     Friend WithEvents Label40 As System.Windows.Forms.Label
     Friend WithEvents Label41 As System.Windows.Forms.Label
     Friend WithEvents HostnameTextBox As System.Windows.Forms.TextBox

@@ -388,7 +388,7 @@ Public Class Form5
     End Sub
     Private Sub BackgroundWorker1_ProgressChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
         ' Runs on the UI thread, so the control can be updated here.
-        MovieProgressBar.Value = e.ProgressPercentage
+        UploadProgressBar.Value = e.ProgressPercentage
     End Sub
     ''' <summary>
     ''' Runs on the worker thread. It reads the Shared TargetPath, Username and Password and uploads
@@ -459,7 +459,7 @@ Public Class Form5
     End Sub
     Private Sub TimerProgressBar_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerProgressBar.Tick
         TimerProgressBar.Enabled = False
-        MovieProgressBar.Value = 0
+        UploadProgressBar.Value = 0
     End Sub
     Private Sub NewFolderMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewFolderMenuItem.Click
 
