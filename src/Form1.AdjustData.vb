@@ -77,32 +77,32 @@ Partial Public Class Form1
             Ambient_Temperature = Ambient_Temperature + Convert.ToDouble(Form8.TempCalNumUpDn.Value)
             ' Assigning a Double to an Integer rounds to the nearest whole number, with halves
             ' going to even. The dew point therefore uses a whole-degree temperature.
-            Dim parseInt As Integer = Ambient_Temperature
-            Dim F_Ambient_Temp As Double
-            Dim F_TemperatureUnsafe As Double
+            Dim wholeAmbientTemp As Integer = Ambient_Temperature
+            Dim displayAmbientTemp As Double
+            Dim warmThreshold As Double
 
             ' The temperature is rated in the display unit, with a Cold band 5 F or 3 C wide above
             ' the unsafe limit. Example: with a limit of 0 C, Very Cold is at 0 or below, Cold is
             ' above 0 and under 3, and Warm is 3 or above.
             If Form11.RbtnFahrenheit.Checked = True Then
-                F_Ambient_Temp = Math.Round((Ambient_Temperature * 1.8) + 32, 1)
-                F_TemperatureUnsafe = Convert.ToDouble(Form4.NumericUpDownTempUnSafe.Value + 5)
+                displayAmbientTemp = Math.Round((Ambient_Temperature * 1.8) + 32, 1)
+                warmThreshold = Convert.ToDouble(Form4.NumericUpDownTempUnSafe.Value + 5)
             Else
-                F_Ambient_Temp = Math.Round(Ambient_Temperature, 1)
-                F_TemperatureUnsafe = Convert.ToDouble(Form4.NumericUpDownTempUnSafe.Value + 3)
+                displayAmbientTemp = Math.Round(Ambient_Temperature, 1)
+                warmThreshold = Convert.ToDouble(Form4.NumericUpDownTempUnSafe.Value + 3)
             End If
 
-            If F_Ambient_Temp <= Convert.ToDouble(Form4.NumericUpDownTempUnSafe.Value) Then
+            If displayAmbientTemp <= Convert.ToDouble(Form4.NumericUpDownTempUnSafe.Value) Then
                 lblAmbient.Text = "Very Cold"
                 lblAmbient.ForeColor = Color.Red
                 PBarAmbient.BackColor = Color.DeepSkyBlue
             End If
-            If F_Ambient_Temp > Convert.ToDouble(Form4.NumericUpDownTempUnSafe.Value) And F_Ambient_Temp < F_TemperatureUnsafe Then
+            If displayAmbientTemp > Convert.ToDouble(Form4.NumericUpDownTempUnSafe.Value) And displayAmbientTemp < warmThreshold Then
                 lblAmbient.Text = "Cold"
                 lblAmbient.ForeColor = Color.Yellow
                 PBarAmbient.BackColor = Color.Yellow
             End If
-            If F_Ambient_Temp >= F_TemperatureUnsafe Then
+            If displayAmbientTemp >= warmThreshold Then
                 lblAmbient.Text = "Warm"
                 lblAmbient.ForeColor = Color.Green
                 PBarAmbient.BackColor = Color.LimeGreen
@@ -192,7 +192,7 @@ Partial Public Class Form1
             ' This is the Magnus dew point in Celsius, using the whole-degree temperature.
             ' Example: 20 C and 50% gives gamma = ln 0.5 + 17*20/257 = 0.630, so the dew point is
             ' 237*0.630/(17-0.630) = 9.12.
-            dewPoint = Math.Round(d * (Math.Log(humidity / 100) + (a * parseInt / (d + parseInt))) / (a - Math.Log(humidity / 100) - (a * parseInt / (d + parseInt))), 3)
+            dewPoint = Math.Round(d * (Math.Log(humidity / 100) + (a * wholeAmbientTemp / (d + wholeAmbientTemp))) / (a - Math.Log(humidity / 100) - (a * wholeAmbientTemp / (d + wholeAmbientTemp))), 3)
 
             If dewPoint + 3 < Ambient_Temperature Then
                 lblDew.Text = "Dry"
@@ -321,8 +321,8 @@ Partial Public Class Form1
 
 
                 If newAnemometerType = False Then
-                    Dim refreshLowVolts As Double = 2.0
-                    Dim refreshHighVolts As Double = 32.0
+                    Dim fullScaleVolts As Double = 2.0
+                    Dim fullScaleSpeed As Double = 32.0
                     ' 0.004882814 is 5/1024 volts per AD count. voltageMin tracks the lowest
                     ' voltage seen between 0.3 and 0.5 V. The hourly +0.01 bump runs once per hour
                     ' through windCalSet.
@@ -352,7 +352,7 @@ Partial Public Class Form1
                         ' The result is in m/s, and 2.2369 converts it to mph. Example: min 0.4 V,
                         ' reading 1.2 V gives 0.8*32/1.6 = 16 m/s = 35.8 mph, which becomes 44.7
                         ' after the 1.25 factor.
-                        wind_speed = (((sensorVoltage - voltageMin) * refreshHighVolts) / (refreshLowVolts - voltageMin))
+                        wind_speed = (((sensorVoltage - voltageMin) * fullScaleSpeed) / (fullScaleVolts - voltageMin))
                     End If
                     wind_speed = wind_speed * 2.2369
 
@@ -369,8 +369,8 @@ Partial Public Class Form1
                     ' below 0.09 V. Example: 1.0 V gives 1.0*32.4/5 = 6.48 m/s = 14.5 mph, with no
                     ' 1.25 factor.
                     voltageMin = 0
-                    Dim refreshLowVolts As Double = 5.0
-                    Dim refreshHighVolts As Double = 32.4
+                    Dim fullScaleVolts As Double = 5.0
+                    Dim fullScaleSpeed As Double = 32.4
                     sensorVoltage = (windspeedReading * 0.004882814)
                     If sensorVoltage > 0 And sensorVoltage < 0.09 Then
                         voltageMin = sensorVoltage
@@ -393,7 +393,7 @@ Partial Public Class Form1
                     If windspeedReading <= voltageMin Then
                         wind_speed = 0
                     Else
-                        wind_speed = ((sensorVoltage - voltageMin) * refreshHighVolts) / (refreshLowVolts - voltageMin)
+                        wind_speed = ((sensorVoltage - voltageMin) * fullScaleSpeed) / (fullScaleVolts - voltageMin)
 
                     End If
                     wind_speed = wind_speed * 2.2369
@@ -428,11 +428,11 @@ Partial Public Class Form1
             End If
 
             ' Above 70% of the limit is Windy, and at or above the limit, Very Windy overrides it.
-            ' Example: limit 30 gives Windy above 21 and Very Windy at 30. windLimit becomes 2 or
+            ' Example: limit 30 gives Windy above 21 and Very Windy at 30. windCondition becomes 2 or
             ' 3 only when the wind check box is ticked, but Calm always sets it to 1.
             If displayWindspeed > Convert.ToDouble(Form4.WindLimitNumericUpDown.Value) * 0.7 Then
                 If Form4.ckbxWind.Checked = True Then
-                    windLimit = 2
+                    windCondition = 2
                 End If
                 Form3.lblWindChart.Text = "Windy"
                 Form3.lblWindChart.ForeColor = Color.DarkOrange
@@ -442,7 +442,7 @@ Partial Public Class Form1
 
             If displayWindspeed >= Convert.ToDouble(Form4.WindLimitNumericUpDown.Value) Then
                 If Form4.ckbxWind.Checked = True Then
-                    windLimit = 3
+                    windCondition = 3
                 End If
                 Form3.lblWindChart.Text = "V. Windy"
                 Form3.lblWindChart.ForeColor = Color.Red
@@ -455,7 +455,7 @@ Partial Public Class Form1
             End If
 
             If displayWindspeed <= Convert.ToDouble(Form4.WindLimitNumericUpDown.Value) * 0.7 Then
-                windLimit = 1
+                windCondition = 1
                 Form3.lblWindChart.Text = "Calm"
                 Form3.lblWindChart.ForeColor = Color.Green
                 lblWindy.Text = "Calm"

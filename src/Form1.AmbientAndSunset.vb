@@ -71,20 +71,10 @@ Partial Public Class Form1
             ' of 0 it closes 61 minutes before sunset.
             num = Form8.NumUpDnStopOffset.Value + 61
 
-            Dim twentyFourHour As Boolean
-            Dim raw_temp As Double
-            If Form11.rbtn24.Checked = True Then
-                twentyFourHour = True
-            Else
-                twentyFourHour = False
-            End If
-
-
             rawAmbient = Ambient_Temperature
 
             If Form11.RbtnFahrenheit.Checked = True Then
-                raw_temp = Math.Round((rawAmbient * 1.8) + 32, 1)
-                Form8.lblMeasuredValue.Text = raw_temp & Chr(176) & " F"
+                Form8.lblMeasuredValue.Text = Math.Round((rawAmbient * 1.8) + 32, 1) & Chr(176) & " F"
             Else
                 Form8.lblMeasuredValue.Text = rawAmbient & Chr(176) & " C"
             End If
@@ -100,8 +90,6 @@ Partial Public Class Form1
 
             ' This must run before the window test so that sunrise and sunset are current.
             CalcSunset()
-
-            Dim timeOfDay As TimeSpan = Date.Now.TimeOfDay
 
             ' When the rounded darknessReading/8 is below 30 (for example 232/8 = 29), all three
             ' counters reset and no correction is applied. This lets each day's learning start

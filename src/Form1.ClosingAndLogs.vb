@@ -136,7 +136,7 @@ Partial Public Class Form1
 
 
             Dim directory As String
-            Dim LogText As String
+            Dim archiveDate As String
             Dim data_line As String
             Dim linesCount As Integer
             Dim lines As List(Of String)
@@ -194,7 +194,7 @@ Partial Public Class Form1
 
             directory = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Gallavex\DalvaZo\Weatherdata Files"
 
-            LogText = datenow.ToString("MM-dd-yyyy")
+            archiveDate = datenow.ToString("MM-dd-yyyy")
 
             timeSpan = DateTime.Now.TimeOfDay
 
@@ -207,11 +207,11 @@ Partial Public Class Form1
                 If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Gallavex\DalvaZo\weatherdatafiles.txt") Then
                     ' There is one archive per date, named MM-dd-yyyy.txt. Later calls in the same
                     ' window skip the copy.
-                    If My.Computer.FileSystem.FileExists(directory & "\" & LogText & ".txt") Then
+                    If My.Computer.FileSystem.FileExists(directory & "\" & archiveDate & ".txt") Then
                         'If file exists, do nothing 
                     Else
 
-                        My.Computer.FileSystem.CopyFile(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Gallavex\DalvaZo\weatherdatafiles.txt", directory & "\" & LogText & ".txt")
+                        My.Computer.FileSystem.CopyFile(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Gallavex\DalvaZo\weatherdatafiles.txt", directory & "\" & archiveDate & ".txt")
 
                     End If
                 End If

@@ -256,8 +256,7 @@ Partial Public Class Form1
             Dim portNames() As String = IO.Ports.SerialPort.GetPortNames
 
             For i As Integer = 0 To portNames.Length - 1
-                Dim portNameString As String = portNames(i)
-                Form4.ComPortCombo.Items.Add(portNameString)
+                Form4.ComPortCombo.Items.Add(portNames(i))
 
             Next
 
@@ -275,7 +274,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub timerMain_tick(sender As Object, e As EventArgs) Handles Timer_Main.Tick
+    Private Sub Timer_Main_Tick(sender As Object, e As EventArgs) Handles Timer_Main.Tick
 
         ' The interval is set again on every tick, so it stays at 20 seconds.
         Timer_Main.Interval = 20000

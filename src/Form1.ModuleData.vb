@@ -43,7 +43,7 @@ Partial Public Class Form1
             ' Lines must be read in the same order the module sends them: header, ambient, sky,
             ' dampness, darkness, humidity, wind.
             Try
-                dummy = myport.ReadLine
+                headerLine = myport.ReadLine
                 Ambient_Temperature = Val(myport.ReadLine)
                 Sky_Temperature = Val(myport.ReadLine)
                 dampnessReading = Val(myport.ReadLine)
@@ -54,10 +54,10 @@ Partial Public Class Form1
                 ' A "-" in the header marks the extended format. The firmware version is the text
                 ' after the last "-", and the format adds a power line and, from firmware 1.9, a
                 ' barometer line.
-                If dummy.Contains("-") Then
+                If headerLine.Contains("-") Then
                     extendedData = True
                     powerCheck = Val(myport.ReadLine)
-                    firmwareVersion = dummy.Substring(dummy.LastIndexOf("-") + 1)
+                    firmwareVersion = headerLine.Substring(headerLine.LastIndexOf("-") + 1)
                     ' fwv keeps only the first three characters for numeric comparison, so a
                     ' version of "1.95" compares as 1.9.
                     If firmwareVersion.Length > 3 Then
@@ -97,8 +97,8 @@ Partial Public Class Form1
                     End If
                     ' A Nothing header compares equal to "" here, so Contains is only reached on a
                     ' real header. The port is reset only when the last header was valid.
-                    If dummy <> "" Then
-                        If loopIteration > 2 And dummy.Contains("Data") And retryCount < 6 Then
+                    If headerLine <> "" Then
+                        If loopIteration > 2 And headerLine.Contains("Data") And retryCount < 6 Then
                             Reset_Port()
                         End If
                     End If
@@ -170,7 +170,7 @@ Partial Public Class Form1
                 If My.Computer.FileSystem.FileExists(RemoteLogFilePath) Then
                     Using readfile As New IO.StreamReader(RemoteLogFilePath)
                     With readfile
-                        dummy = .ReadLine()
+                        headerLine = .ReadLine()
                         Ambient_Temperature = Math.Round(Val(.ReadLine), 1)
                         Sky_Temperature = Math.Round(Val(.ReadLine), 1)
                         dampnessReading = .ReadLine
@@ -200,12 +200,12 @@ Partial Public Class Form1
                                 If scopeTemp <> 0 Then
                                     Form3.SensorLabel.Text = "Ext. Sensor:"
                                     If Form11.RbtnCelsius.Checked = True Then
-                                        Form3.ScopeTemp.Text = Val(Math.Round(scopeTemp, 2)) & Chr(176) & " C"
+                                        Form3.ScopeTemp.Text = Math.Round(scopeTemp, 2) & Chr(176) & " C"
                                     Else
                                         ' scopeTemp itself is replaced by the Fahrenheit value,
                                         ' e.g. 10 becomes 50.
-                                        scopeTemp = Math.Round(Val(scopeTemp) * 1.8 + 32, 1)
-                                        Form3.ScopeTemp.Text = Val(Math.Round(scopeTemp, 2)) & Chr(176) & " F"
+                                        scopeTemp = Math.Round(scopeTemp * 1.8 + 32, 1)
+                                        Form3.ScopeTemp.Text = Math.Round(scopeTemp, 2) & Chr(176) & " F"
                                     End If
                                 End If
                             End If
@@ -234,7 +234,7 @@ Partial Public Class Form1
 
                 ' Every valid header contains "Data". A missing marker warns from the second pass
                 ' on, and from the fourth pass it throws to reach the retry handling below.
-                If dummy.Contains("Data") = False And loopIteration > 1 Then
+                If headerLine.Contains("Data") = False And loopIteration > 1 Then
                     lblError.Text = "Check remote data"
                     Form3.AddNewPoint()
                 Else
@@ -242,7 +242,7 @@ Partial Public Class Form1
                     remoteRetryCounter = 0
                     remoteError = False
                 End If
-                If dummy.Contains("Data") = False And loopIteration > 3 Then
+                If headerLine.Contains("Data") = False And loopIteration > 3 Then
                     Throw New ApplicationException("Exception Occurred ")
                 End If
             Catch ex As Exception
@@ -356,8 +356,7 @@ Partial Public Class Form1
         Try
             Using client As WebClient = New WebClient()
                 client.Encoding = System.Text.Encoding.UTF8
-                Dim res As String = client.UploadString(address, uploadData)
-                wData = res
+                wData = client.UploadString(address, uploadData)
                 errCount = 0
                 reqError = False
             End Using
@@ -429,9 +428,9 @@ Partial Public Class Form1
             ' Removes empty entries left by repeated spaces, in place, so "A  1  2" becomes
             ' {"A","1","2"}. The earlier Trim check guarantees at least one field.
             Dim i As Integer = -1
-            itm = wData
-            If (itm.Trim <> String.Empty) Then
-                Dim Fields As String() = itm.Split(New [Char]() {" "c})
+            responseText = wData
+            If (responseText.Trim <> String.Empty) Then
+                Dim Fields As String() = responseText.Split(New [Char]() {" "c})
                 For ii As Integer = 0 To Fields.Length - 1
                     If Fields(ii) <> "" Then
                         i += 1
@@ -439,7 +438,7 @@ Partial Public Class Form1
                     End If
                 Next
                 ReDim Preserve Fields(i)
-                dummy = Fields(0)
+                headerLine = Fields(0)
                 ' Fields convert implicitly to Double. A short or non-numeric response throws
                 ' after earlier fields have already been updated, and the error is logged.
                 Ambient_Temperature = Fields(1)
@@ -449,7 +448,7 @@ Partial Public Class Form1
                 humidity = Fields(5)
                 windspeedReading = Fields(6)
                 powerCheck = Fields(7)
-                firmwareVersion = dummy.Substring(dummy.LastIndexOf("-") + 1)
+                firmwareVersion = headerLine.Substring(headerLine.LastIndexOf("-") + 1)
                 If firmwareVersion.Length > 3 Then
                     fwv = firmwareVersion.Substring(0, 3)
                 Else

@@ -68,13 +68,13 @@ Partial Public Class Form1
 
         Try
 
-            Dim temperatureF As Double
+            Dim displayTemperature As Double
             ' The Form4 cutoff is compared against this value, which goes through CtoF when
             ' Fahrenheit is chosen and is used as is otherwise.
             If Form11.RbtnFahrenheit.Checked = True Then
-                temperatureF = CtoF(Ambient_Temperature)
+                displayTemperature = CtoF(Ambient_Temperature)
             Else
-                temperatureF = Ambient_Temperature
+                displayTemperature = Ambient_Temperature
             End If
 
 
@@ -87,7 +87,7 @@ Partial Public Class Form1
                 humidityBoolean = False
             End If
 
-            If temperatureF <= cutOffTemp And Form4.ckbxTemperature.Checked = True Then
+            If displayTemperature <= cutOffTemp And Form4.ckbxTemperature.Checked = True Then
                 temperatureBoolean = True
             Else
                 temperatureBoolean = False
@@ -102,9 +102,9 @@ Partial Public Class Form1
             End If
 
             If Darkness = 3 And Form4.ckbxLightDark.Checked = True Then
-                lightDimDark = True
+                daylightBoolean = True
             Else
-                lightDimDark = False
+                daylightBoolean = False
             End If
 
             ' CheckSafe only ever sets dampness and rainFall to 2 and never lowers them. rainFall
@@ -124,7 +124,7 @@ Partial Public Class Form1
                 rainFall = 2
             End If
 
-            If CloudClear = 3 Or windLimit = 3 Or dampness = 2 Or humidityBoolean = True Or temperatureBoolean = True Or dewPointBoolean = True Or lightDimDark = True Then
+            If CloudClear = 3 Or windCondition = 3 Or dampness = 2 Or humidityBoolean = True Or temperatureBoolean = True Or dewPointBoolean = True Or daylightBoolean = True Then
                 Label_Alert.BackColor = Color.Red
                 Label_Alert.Text = "Unsafe"
                 wxAlert = 1
@@ -160,13 +160,13 @@ Partial Public Class Form1
             If dampness = 2 Then Form3.lblAlertCause.Text = "Moisture"
             If dewPointBoolean = True Then Form3.lblAlertCause.Text = "Dew"
 
-            If lightDimDark = True Then Form3.lblAlertCause.Text = "Daylight"
-            If windLimit = 3 Then Form3.lblAlertCause.Text = "Windy"
+            If daylightBoolean = True Then Form3.lblAlertCause.Text = "Daylight"
+            If windCondition = 3 Then Form3.lblAlertCause.Text = "Windy"
             If CloudClear = 3 Then Form3.lblAlertCause.Text = "Cloudy"
             If temperatureBoolean = True Then Form3.lblAlertCause.Text = "Temperature"
             If humidityBoolean = True Then Form3.lblAlertCause.Text = "Humidity"
             If hdwAlert = 1 Then Form3.lblAlertCause.Text = "Error"
-            If CloudClear <> 3 And windLimit <> 3 And dampness <> 2 And hdwAlert <> 1 And lightDimDark <> True And temperatureBoolean <> True And humidityBoolean <> True And dewPointBoolean <> True Then Form3.lblAlertCause.Text = ""
+            If CloudClear <> 3 And windCondition <> 3 And dampness <> 2 And hdwAlert <> 1 And daylightBoolean <> True And temperatureBoolean <> True And humidityBoolean <> True And dewPointBoolean <> True Then Form3.lblAlertCause.Text = ""
 
             'Extended Clarity
             If temperatureBoolean = True Then extendedClarity = "001"
@@ -174,9 +174,9 @@ Partial Public Class Form1
             ' leaves "000". As with the cause label, the last true line wins.
             If humidityBoolean = True Then extendedClarity = "002"
             If dewPointBoolean = True Then extendedClarity = "003"
-            If lightDimDark = True Then extendedClarity = "004"
+            If daylightBoolean = True Then extendedClarity = "004"
             If hdwAlert = 1 Then extendedClarity = "005"
-            If temperatureBoolean = False And humidityBoolean = False And dewPointBoolean = False And lightDimDark = False And hdwAlert = 0 Then extendedClarity = "000"
+            If temperatureBoolean = False And humidityBoolean = False And dewPointBoolean = False And daylightBoolean = False And hdwAlert = 0 Then extendedClarity = "000"
 
         Catch ex As Exception
 
@@ -192,7 +192,7 @@ Partial Public Class Form1
         ' colorChange runs LabelScaleChange first, so labels and scaled values are set before logs
         ' are written and the chart is captured.
         colorChange()
-        Check_Chart()
+        WriteDataFiles()
 
         If Form4.CheckBox_Savejpeg.Checked = True Then Copy_Chart_To_Bitmap()
 
@@ -208,7 +208,7 @@ Partial Public Class Form1
         GraphInitialize()
     End Sub
 
-    Public Sub Check_Chart()
+    Public Sub WriteDataFiles()
 
         If Form4.CreateWxCheckBox.Checked = True Then
             WriteWeatherFile()
@@ -247,7 +247,7 @@ Partial Public Class Form1
     End Sub
     Public Function CtoF(ByVal tempC As Double) As Double
         ' Example: 21.3 gives 70.34, rounded to 70.3.
-        CtoF = Math.Round(Val(tempC * 1.8 + 32), 1)
+        CtoF = Math.Round(tempC * 1.8 + 32, 1)
     End Function
     Public Sub LabelScaleChange() 'changes celcius to farenheit and sets the temperature and wind scale labels
         If Form11.RbtnFahrenheit.Checked = True Then
@@ -281,10 +281,10 @@ Partial Public Class Form1
 
         If Form11.RbtnCelsius.Checked = True Then
             weatherScale = "C"
-            Ambient_Label.Text = Math.Round(Val(Ambient_Temperature), 1) & Chr(176) & " C"
-            Form3.Label_Chart_Ambient.Text = Math.Round(Val(Ambient_Temperature), 1) & Chr(176) & " C"
-            SkyLabel.Text = Math.Round(Val(Sky_Temperature), 1) & Chr(176) & " C"
-            Form3.LabelSky.Text = Math.Round(Val(Sky_Temperature), 1) & Chr(176) & " C"
+            Ambient_Label.Text = Math.Round(Ambient_Temperature, 1) & Chr(176) & " C"
+            Form3.Label_Chart_Ambient.Text = Math.Round(Ambient_Temperature, 1) & Chr(176) & " C"
+            SkyLabel.Text = Math.Round(Sky_Temperature, 1) & Chr(176) & " C"
+            Form3.LabelSky.Text = Math.Round(Sky_Temperature, 1) & Chr(176) & " C"
             Form3.LblCloudDelta.Text = "∆= " & Math.Round(Form4.CloudClearNumericUpDown.Value) & Chr(176) & "C"
             Form8.lblVcOffsetScale.Text = Chr(176) & " C"
             'KeepF/CLabels alignment with label_alert
@@ -343,21 +343,21 @@ Partial Public Class Form1
             If PbarDew.Width > 100 Then PbarDew.Width = 100
             If PbarDew.Width < 1 Then PbarDew.Width = 1
 
-            Dim windPercent As Double
+            Dim displayWindspeed As Double
             If Form11.rbtnMph.Checked = True Then
-                windPercent = wind_speed
+                displayWindspeed = wind_speed
             Else
-                ' Converts mph to km/h so windPercent is in the unit of the user's limit. The bar
+                ' Converts mph to km/h so displayWindspeed is in the unit of the user's limit. The bar
                 ' width below still uses raw wind_speed, so 50 fills it.
-                windPercent = Math.Round(wind_speed * 1.609, 1)
+                displayWindspeed = Math.Round(wind_speed * 1.609, 1)
             End If
 
             PbarWind.Width = wind_speed * 2
             ' Order matters: yellow is set first and red overrides it. With a limit of 20, 15 is
             ' yellow (over 14) and 21 is red.
-            If windPercent > CDbl(Form4.WindLimitNumericUpDown.Value) * 0.7 Then PbarWind.BackColor = Color.Yellow 'changes the progress bar to yeloow if greater than 70 percent wind
-            If windPercent > CDbl(Form4.WindLimitNumericUpDown.Value) Then PbarWind.BackColor = Color.Red 'changes the progress bar to red if greater than 100% of userset wind speed
-            If windPercent <= CDbl(Form4.WindLimitNumericUpDown.Value) * 0.7 Then PbarWind.BackColor = Color.LimeGreen 'changes the progress bar to limegreen if 70 percent wind or less
+            If displayWindspeed > CDbl(Form4.WindLimitNumericUpDown.Value) * 0.7 Then PbarWind.BackColor = Color.Yellow 'changes the progress bar to yeloow if greater than 70 percent wind
+            If displayWindspeed > CDbl(Form4.WindLimitNumericUpDown.Value) Then PbarWind.BackColor = Color.Red 'changes the progress bar to red if greater than 100% of userset wind speed
+            If displayWindspeed <= CDbl(Form4.WindLimitNumericUpDown.Value) * 0.7 Then PbarWind.BackColor = Color.LimeGreen 'changes the progress bar to limegreen if 70 percent wind or less
 
             If PbarWind.Width > 100 Then PbarWind.Width = 100
             If PbarWind.Width < 1 Then PbarWind.Width = 1

@@ -135,7 +135,7 @@ Partial Public Class Form1
                 ' CloudClear at 93.
                 weatherString = weatherString.Insert(80, "0" + wxTime)
                 weatherString = weatherString.Insert(93, CloudClear.ToString)
-                weatherString = weatherString.Insert(95, windLimit.ToString)
+                weatherString = weatherString.Insert(95, windCondition.ToString)
                 weatherString = weatherString.Insert(97, (rainFall + 1).ToString)
                 weatherString = weatherString.Insert(99, Darkness.ToString)
                 weatherString = weatherString.Insert(101, roofCloseRequest.ToString) 'add roof close flag 
@@ -447,9 +447,9 @@ Partial Public Class Form1
     '**********************************************************************************************************************
     Private Sub ExitToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem1.Click
 
-        Dim reset_Response As DialogResult = MessageBox.Show("Are you sure you want to exit DalvaZo?",
+        Dim exit_Response As DialogResult = MessageBox.Show("Are you sure you want to exit DalvaZo?",
            "DalvaZo", MessageBoxButtons.OKCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
-        If reset_Response = Windows.Forms.DialogResult.OK Then
+        If exit_Response = Windows.Forms.DialogResult.OK Then
             ' Each port is closed in its own Try, so a failure on the first is logged and still
             ' lets the second close and the application exit. That includes a port that was never
             ' opened or is Nothing.
@@ -512,8 +512,7 @@ Partial Public Class Form1
         Try
             Dim filepath As String
             Dim logfilename As String
-            Dim fileweather As String
-            Dim weatherLogDirectoryName As String
+            Dim dailyLogFile As String
             Dim datRun As DateTime = DateTime.Now
 
             If My.Computer.FileSystem.DirectoryExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Gallavex\DalvaZo\Weather Logs") = False Then
@@ -523,9 +522,9 @@ Partial Public Class Form1
 
             filepath = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Gallavex\DalvaZo\Weather Logs"
 
-            weatherLogDirectoryName = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Gallavex\DalvaZo\Weather Logs" & "\daily.txt"
+            dailyLogFile = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Gallavex\DalvaZo\Weather Logs" & "\daily.txt"
 
-            Dim info As New IO.FileInfo(weatherLogDirectoryName)
+            Dim info As New IO.FileInfo(dailyLogFile)
 
             ' An entry is appended only if daily.txt was last written more than 10 minutes ago.
             ' For a missing file LastWriteTime reports a fixed early time, so the first entry is
@@ -597,13 +596,13 @@ Partial Public Class Form1
 
                 End If
 
-                My.Computer.FileSystem.WriteAllText(weatherLogDirectoryName, value, True)
+                My.Computer.FileSystem.WriteAllText(dailyLogFile, value, True)
 
                 Dim destination As String
                 ' The copy overwrites daily.txt beside the weather file. An empty WeatherFileName
                 ' makes this throw, and the day rollover below is then skipped for that call.
                 destination = My.Computer.FileSystem.GetParentPath(WeatherFileName)
-                My.Computer.FileSystem.CopyFile(weatherLogDirectoryName, destination & "\daily.txt", True)
+                My.Computer.FileSystem.CopyFile(dailyLogFile, destination & "\daily.txt", True)
 
             End If
 
@@ -614,9 +613,7 @@ Partial Public Class Form1
             ' Rollover needs a call strictly between 23:59:30 and 23:59:59. If no call falls in
             ' that window, daily.txt keeps growing into the next day.
             If (nowTime > DateTime.Parse("11:59:30 PM").TimeOfDay And nowTime < DateTime.Parse("11:59:59 PM").TimeOfDay) Then
-                fileweather = weatherLogDirectoryName
-
-                If My.Computer.FileSystem.FileExists(fileweather) = True Then
+                If My.Computer.FileSystem.FileExists(dailyLogFile) = True Then
 
                     ' If a log with today's name already exists, the rename is skipped and
                     ' daily.txt is left in place.

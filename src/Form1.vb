@@ -54,9 +54,9 @@ Partial Public Class Form1
     Public ClearCloudyTemperatureThreshold As Double
     Public elapsedSeconds As Integer
     Public CloudClear As Integer
-    Public windLimit As Integer
+    Public windCondition As Integer
     Public connected As Boolean
-    Public dummy As String
+    Public headerLine As String
     Public errorCount As Integer
     Public Shared LabelFormat As String
     Public dampnessReading As Double
@@ -175,7 +175,7 @@ Partial Public Class Form1
     Public humidityBoolean As Boolean
     Public temperatureBoolean As Boolean
     Public dewPointBoolean As Boolean
-    Public lightDimDark As Boolean
+    Public daylightBoolean As Boolean
     Public enetError As Boolean
     Public windCalSet As Boolean
     Public wcount As Integer
@@ -191,7 +191,7 @@ Partial Public Class Form1
     Public zeroWindOffset As Double
     Public ambientAtCalibration As Double
     Public wData As String
-    Public itm As String
+    Public responseText As String
     Public Shared errCount As Integer
     Public Shared reqError As Boolean
     Public wxCopyCounter As Integer

@@ -34,7 +34,7 @@ Friend Module Station
                        .Form4.RemoteRadioButton.Checked = True
                        .Form7.Timer_Shutdown.Enabled = False : .Form7.Visible = False : .Form2.Visible = False
                    End With
-                   f.loopIteration = 1 : f.autoZeroAdjust = 0 : f.windLimit = 1 : f.dummy = "" : f.humidityBoolean = False
+                   f.loopIteration = 1 : f.autoZeroAdjust = 0 : f.windCondition = 1 : f.headerLine = "" : f.humidityBoolean = False
                    f.hdwAlert = 0 : f.cancelAlert = False : f.powerCount = 0 : f.FileTimeError = False
                    f.currentLoopIteration = 0 : f.remoteRetryCounter = 0 : f.remoteErrorCounter = 0
                    f.Timer_Main.Enabled = False
