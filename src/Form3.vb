@@ -57,8 +57,7 @@ Public Class Form3
         ResizeForm()
         ' The thread is built here but not started; initializethread starts it. The delegate below
         ' must be assigned before that happens.
-        Dim myThreadDelegate = New ThreadStart(AddressOf addDataThreadLoop)
-        addDataRunner = New Thread(myThreadDelegate)
+        addDataRunner = New Thread(New ThreadStart(AddressOf addDataThreadLoop))
         addDataDel = New AddDataDelegate(AddressOf AddData)
 
     End Sub
@@ -1082,11 +1081,11 @@ Public Class Form3
             If Form4.Scope_Graph2.Checked = True Or Form4.Scope_Graph3.Checked = True Or Form4.Scope_Graph4.Checked = True Or Form4.Scope_Graph5.Checked = True Then
                 If Form11.RbtnFahrenheit.Checked = True Then
                     ' Converts Celsius to Fahrenheit, for example 20 C gives 68 F.
-                    graphScope = Math.Round(CDbl(Val(Form16.extTemp) * 1.8 + 32), 1)
-                    ScopeTemp.Text = Val(CDbl(Math.Round(graphScope, 2))) & Chr(176) & " F"
+                    graphScope = Math.Round(Form16.extTemp * 1.8 + 32, 1)
+                    ScopeTemp.Text = Math.Round(graphScope, 2) & Chr(176) & " F"
                 Else
                     graphScope = Form16.extTemp
-                    ScopeTemp.Text = CDbl(Math.Round(graphScope, 1)) & Chr(176) & " C"
+                    ScopeTemp.Text = Math.Round(graphScope, 1) & Chr(176) & " C"
                 End If
             End If
 
