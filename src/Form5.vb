@@ -4,7 +4,7 @@ Imports System.IO
 Public Class Form5
 #Region " Class Variables "
     Public Shared Hostname, Username, Password As String
-    Public TempHostName, TempText As String
+    Public CurrentFolderUrl, TempText As String
     Public SelectedString As String
     Public folder_counter As Integer
     Public HostConnected As Boolean
@@ -18,7 +18,7 @@ Public Class Form5
     Public UploadComplete As Boolean
     Public UploadFileName As String
     Public btnToggle As Boolean
-    Public FolderBoolean As Boolean
+    Public SavedFolderOpened As Boolean
     Public ext As String
     Public errorMessageDisplayed As Boolean
 #End Region
@@ -34,7 +34,7 @@ Public Class Form5
         Hostname = HostnameTextBox.Text
         Username = UsernameTextBox.Text
         Password = PasswordTextBox.Text
-        TempHostName = "ftp://" & HostnameTextBox.Text
+        CurrentFolderUrl = "ftp://" & HostnameTextBox.Text
         TargetPath = ServerPathTextBox.Text
 
         ' "Path to host" is the text box placeholder. Otherwise the last path segment becomes the
@@ -110,7 +110,7 @@ Public Class Form5
             ServerPathTextBox.Text = My.Settings.TargetPath
         End If
         TargetPath = ServerPathTextBox.Text
-        TempHostName = "ftp://" & HostnameTextBox.Text
+        CurrentFolderUrl = "ftp://" & HostnameTextBox.Text
 
         Try
             ' Both conditions are always evaluated (And, not AndAlso). The ping is skipped when
@@ -209,13 +209,13 @@ Public Class Form5
                 End If
             End If
 
-            Dim Request As FtpWebRequest = WebRequest.Create(TempHostName)
+            Dim Request As FtpWebRequest = WebRequest.Create(CurrentFolderUrl)
             Request.Credentials = New NetworkCredential(Username, Password)
             Request.Method = WebRequestMethods.Ftp.ListDirectory
             Dim Response As FtpWebResponse = CType(Request.GetResponse, FtpWebResponse)
             ' Me.Text holds the URL of the folder being shown. BackButton, UpOneLevel,
             ' Delete_Files, ChangeFileExtensions and SelectButton all build paths from it.
-            Me.Text = TempHostName
+            Me.Text = CurrentFolderUrl
             Dim Response_Stream As New System.IO.StreamReader(Request.GetResponse.GetResponseStream())
             Dim Line As String = Response_Stream.ReadLine
 
@@ -289,27 +289,27 @@ Public Class Form5
             Request = Nothing
 
             'Select path based on folder level if user selects existing folder
-            Dim Str As String = ServerPathTextBox.Text
-            Dim Count, slash_counter As Integer
+            Dim serverPath As String = ServerPathTextBox.Text
+            Dim thirdSlashIndex, slash_counter As Integer
 
-            For i = 0 To Str.Count() - 1
-                If Str(i) = "/" Then
+            For i = 0 To serverPath.Count() - 1
+                If serverPath(i) = "/" Then
                     slash_counter = slash_counter + 1
                     If slash_counter = 3 Then
-                        Count = i
+                        thirdSlashIndex = i
                     End If
                 End If
             Next i
             If slash_counter > 3 Then
-                Count = Count + 1
-                SelectedString = ServerPathTextBox.Text.Substring(Count)
+                thirdSlashIndex = thirdSlashIndex + 1
+                SelectedString = ServerPathTextBox.Text.Substring(thirdSlashIndex)
                 SelectedString = SelectedString.Remove(SelectedString.LastIndexOf("/"))
-                ' FolderBoolean is never cleared in this class, so the automatic descent into the
+                ' SavedFolderOpened is never cleared in this class, so the automatic descent into the
                 ' saved folder happens only once. Drill_Down acts only when folder_counter is 1 or
                 ' 2. Exit Sub skips the "Connected" labels because Drill_Down starts a new
                 ' listing.
-                If FolderBoolean = False Then
-                    FolderBoolean = True
+                If SavedFolderOpened = False Then
+                    SavedFolderOpened = True
                     folder_counter = folder_counter + 1
                     If folder_counter > 2 Then
                         folder_counter = 0
@@ -350,9 +350,9 @@ Public Class Form5
         Try
             ListView1.Items.Clear()
             If Me.Text <> ("ftp://" & Hostname) Then
-                TempHostName = Text.Remove(Me.Text.LastIndexOf("/"))
+                CurrentFolderUrl = Text.Remove(Me.Text.LastIndexOf("/"))
             Else
-                TempHostName = "ftp://" & Hostname
+                CurrentFolderUrl = "ftp://" & Hostname
             End If
             SelectedString = ""
             Get_Directory_List()
@@ -374,9 +374,9 @@ Public Class Form5
         Try
             ListView1.Items.Clear()
             If Me.Text <> ("ftp://" & Hostname) Then
-                TempHostName = Me.Text.Remove(Me.Text.LastIndexOf("/"))
+                CurrentFolderUrl = Me.Text.Remove(Me.Text.LastIndexOf("/"))
             Else
-                TempHostName = "ftp://" & Hostname
+                CurrentFolderUrl = "ftp://" & Hostname
             End If
             SelectedString = ""
             Get_Directory_List()
@@ -403,25 +403,25 @@ Public Class Form5
             BackgroundWorker1.WorkerReportsProgress = True
             BackgroundWorker1.ReportProgress(0)
 
-            Dim ps As FtpWebRequest = DirectCast(WebRequest.Create(TargetPath), FtpWebRequest)
-            ps.Credentials = New NetworkCredential(Username, Password)
-            ps.Method = WebRequestMethods.Ftp.UploadFile
+            Dim imageRequest As FtpWebRequest = DirectCast(WebRequest.Create(TargetPath), FtpWebRequest)
+            imageRequest.Credentials = New NetworkCredential(Username, Password)
+            imageRequest.Method = WebRequestMethods.Ftp.UploadFile
             ' Each upload closes its control connection when done, so the two requests do not
             ' share a session.
-            ps.KeepAlive = False
+            imageRequest.KeepAlive = False
             Dim FileContents() As Byte = IO.File.ReadAllBytes(Form1.Jpeg_Filename)
             BackgroundWorker1.ReportProgress(50)
-            Dim request As Stream = ps.GetRequestStream()
-            request.Write(FileContents, 0, FileContents.Length)
-            request.Close()
-            request.Dispose()
+            Dim imageStream As Stream = imageRequest.GetRequestStream()
+            imageStream.Write(FileContents, 0, FileContents.Length)
+            imageStream.Close()
+            imageStream.Dispose()
 
             ErrorMessage = ""
             'upload weather files
-            Dim str As String = My.Computer.FileSystem.GetName(Form1.WeatherFileName)
+            Dim weatherName As String = My.Computer.FileSystem.GetName(Form1.WeatherFileName)
 
-            Dim Nametemp As String = TargetPath.Remove(TargetPath.LastIndexOf("/"))
-            Dim WeatherTarget As String = Nametemp + "/" + str
+            Dim targetFolder As String = TargetPath.Remove(TargetPath.LastIndexOf("/"))
+            Dim WeatherTarget As String = targetFolder + "/" + weatherName
             Dim bytes() As Byte
             Dim requeststream As Stream
             BackgroundWorker1.ReportProgress(75)
@@ -480,14 +480,14 @@ Public Class Form5
         NewFolderName = Form6.Newfoldernametextbox.Text
         If Form6.Newfoldernametextbox.Text <> "" Then
             Try
-                Request = WebRequest.Create(TempHostName & "/" & NewFolderName)
+                Request = WebRequest.Create(CurrentFolderUrl & "/" & NewFolderName)
                 Request.Credentials = New NetworkCredential(Username, Password)
                 Request.Method = WebRequestMethods.Ftp.MakeDirectory
 
                 Response = CType(Request.GetResponse, FtpWebResponse)
-                TempHostName = TempHostName & "/" & NewFolderName
+                CurrentFolderUrl = CurrentFolderUrl & "/" & NewFolderName
                 Get_Directory_List()
-                Me.Text = TempHostName
+                Me.Text = CurrentFolderUrl
                 ' Remove(0, 3) drops the three-digit FTP reply code. Example: "257 created"
                 ' becomes " created".
                 ServerResponseLabel.Text = (Response.StatusDescription.Remove(0, 3))
@@ -535,7 +535,7 @@ Public Class Form5
             Exit Sub
         End If
         ' Delete URLs are built from Me.Text, so it is pointed at the folder being listed first.
-        Me.Text = TempHostName
+        Me.Text = CurrentFolderUrl
 
         For i As Integer = 0 To ListView1.Items.Count - 1
             If ListView1.Items(i).Selected = True Then
@@ -625,7 +625,7 @@ Public Class Form5
             If SelectedString.Contains(".") = False And folder_counter = 1 Then
                 Selected_TextBox.Text = SelectedString
                 folder_name = SelectedString.TrimEnd(" "c)
-                TempHostName = "ftp://" & Hostname & "/" & folder_name
+                CurrentFolderUrl = "ftp://" & Hostname & "/" & folder_name
                 Selected_TextBox.Text = ""
             End If
 
@@ -635,9 +635,9 @@ Public Class Form5
                     folder_name = ""
                 End If
                 If folder_name = "" Then
-                    TempHostName = "ftp://" & Hostname & "/" & Selected_TextBox.Text
+                    CurrentFolderUrl = "ftp://" & Hostname & "/" & Selected_TextBox.Text
                 Else
-                    TempHostName = "ftp://" & Hostname & "/" & folder_name & "/" & Selected_TextBox.Text
+                    CurrentFolderUrl = "ftp://" & Hostname & "/" & folder_name & "/" & Selected_TextBox.Text
                 End If
                 folder_counter = 0
                 Selected_TextBox.Text = ""
@@ -704,13 +704,13 @@ Public Class Form5
             NewFolderName = Selected_TextBox.Text
             If Selected_TextBox.Text <> "" Then
                 Try
-                    Request = WebRequest.Create(TempHostName & "/" & NewFolderName)
+                    Request = WebRequest.Create(CurrentFolderUrl & "/" & NewFolderName)
                     Request.Credentials = New NetworkCredential(Username, Password)
                     Request.Method = WebRequestMethods.Ftp.MakeDirectory
                     Response = CType(Request.GetResponse, FtpWebResponse)
-                    TempHostName = TempHostName & "/" & NewFolderName
+                    CurrentFolderUrl = CurrentFolderUrl & "/" & NewFolderName
                     Get_Directory_List()
-                    Me.Text = TempHostName
+                    Me.Text = CurrentFolderUrl
                     Selected_TextBox.Text = ""
                     ServerResponseLabel.Text = (Response.StatusDescription.Remove(0, 3))
                     WebserverResponseLabel.Text = ServerResponseLabel.Text
