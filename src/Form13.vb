@@ -78,7 +78,6 @@ Public Class Form13
                     lblMAC.Visible = True
                     lblPORT.Visible = True
                     macID = macID.Trim.Replace("-", ":")
-                    macID = macID.Insert(0, "")
                     lblMAC.Text = "MAC ID: " & macID
                     ' The MAC is saved only once it holds colons; "00-1A-2B" becomes "00:1A:2B".
                     If macID.Contains(":") Then My.Settings.macId = macID
@@ -157,7 +156,7 @@ Public Class Form13
     Private Sub ip1_KeyDown(sender As Object, e As KeyEventArgs) Handles ip1.KeyDown
         ' 110, 190 and 13 are numpad decimal, period and Enter; suppressing them keeps the dot out
         ' of the box.
-        If e.KeyValue = 110 Or e.KeyValue = 190 Or e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Decimal Or e.KeyValue = Keys.OemPeriod Or e.KeyValue = Keys.Enter Then
             e.SuppressKeyPress = True
             ip2.Focus()
 
@@ -182,7 +181,7 @@ Public Class Form13
 
 
     Private Sub ip2_KeyDown(sender As Object, e As KeyEventArgs) Handles ip2.KeyDown
-        If e.KeyValue = 110 Or e.KeyValue = 190 Or e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Decimal Or e.KeyValue = Keys.OemPeriod Or e.KeyValue = Keys.Enter Then
             e.SuppressKeyPress = True
             ip3.Focus()
 
@@ -205,7 +204,7 @@ Public Class Form13
 
 
     Private Sub ip3_KeyDown(sender As Object, e As KeyEventArgs) Handles ip3.KeyDown
-        If e.KeyValue = 110 Or e.KeyValue = 190 Or e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Decimal Or e.KeyValue = Keys.OemPeriod Or e.KeyValue = Keys.Enter Then
             e.SuppressKeyPress = True
             ip4.Focus()
 
@@ -228,7 +227,7 @@ Public Class Form13
 
     Private Sub ip4_KeyDown(sender As Object, e As KeyEventArgs) Handles ip4.KeyDown
         altIP = True
-        If e.KeyValue = 110 Or e.KeyValue = 190 Or e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Decimal Or e.KeyValue = Keys.OemPeriod Or e.KeyValue = Keys.Enter Then
             e.SuppressKeyPress = True
             btnOK.Focus()
 

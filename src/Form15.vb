@@ -2,7 +2,7 @@ Imports System.IO.Ports
 Public Class Form15
     Public myPort As New System.IO.Ports.SerialPort()
     Public ack As String
-    Public portNumber As String
+    Public foundPortName As String
     Public Com_connected As Boolean
 
     Private Sub CkbxEnet_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CkbxEnet.Click
@@ -56,7 +56,7 @@ Public Class Form15
                 'The sensor answers "temp#" with a reply containing a period.
                 'This is how the sensor will identify itself as a sensor.
                 If ack.Contains(".") Then
-                    portNumber = myPort.PortName
+                    foundPortName = myPort.PortName
                     Com_connected = True
                     Exit For
                 End If
@@ -66,10 +66,10 @@ Public Class Form15
         Next
         lblPort.Text = ""
         If Com_connected = True Then
-            lblPort.Text = "Sensor found on " & portNumber
-            My.Forms.Form1.ErrorMessage = "Successfully connected to temperature probe device on port " & portNumber
+            lblPort.Text = "Sensor found on " & foundPortName
+            My.Forms.Form1.ErrorMessage = "Successfully connected to temperature probe device on port " & foundPortName
             My.Forms.Form1.WriteErrorLog()
-            My.Settings.TempProbePortName = portNumber
+            My.Settings.TempProbePortName = foundPortName
             My.Settings.Save()
         Else
             ' The last port tried is closed, so the next reading opens the saved port.

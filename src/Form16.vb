@@ -20,7 +20,7 @@ Public Class Form16
         GetIP()
     End Sub
     Public Sub GetIP()
-        Dim myARRAY() As String
+        Dim ipArray() As String
         labelCount = 0
         connected = False
         IP_Address = ""
@@ -53,7 +53,6 @@ Public Class Form16
                     IP_Address = ack
                     IP_Address = IP_Address.Trim
                     macID = macID.Replace("-", ":")
-                    macID = macID.Insert(0, "")
                     If (lanPort <> "") Then
                         tBoxLanPort.Text = lanPort.Trim
                     End If
@@ -73,22 +72,22 @@ Public Class Form16
                 ' Empty parts are packed to the front, so "10..0.0.5" still fills the four boxes
                 ' with 10, 0, 0, 5. A reply with fewer than four non-empty parts leaves the last
                 ' boxes empty.
-                myARRAY = ack.Split(".")
-                Dim non As Integer = -1
-                For i = 0 To myARRAY.Length - 1
-                    If myARRAY(i) <> "" Then
-                        non += 1
-                        myARRAY(non) = myARRAY(i)
+                ipArray = ack.Split(".")
+                Dim count As Integer = -1
+                For i = 0 To ipArray.Length - 1
+                    If ipArray(i) <> "" Then
+                        count += 1
+                        ipArray(count) = ipArray(i)
                     End If
                 Next
 
-                ReDim Preserve myARRAY(non)
-                ReDim Preserve myARRAY(3)
+                ReDim Preserve ipArray(count)
+                ReDim Preserve ipArray(3)
 
-                tBoxIP1.Text = myARRAY(0)
-                tBoxIP2.Text = myARRAY(1)
-                tBoxIP3.Text = myARRAY(2)
-                tBoxIP4.Text = myARRAY(3)
+                tBoxIP1.Text = ipArray(0)
+                tBoxIP2.Text = ipArray(1)
+                tBoxIP3.Text = ipArray(2)
+                tBoxIP4.Text = ipArray(3)
 
             End If
             ' The address is rebuilt from the boxes, so what later code uses is what the boxes
@@ -135,15 +134,13 @@ Public Class Form16
     ''' a single space as the body.
     ''' </summary>
     Public Sub UploadStringEprobe(ByVal address As String)
-        Dim reply As String
-        Dim myWebRequest As WebClient
+        Dim client As WebClient
         Try
             Dim myParameters As String = " "
-            myWebRequest = New WebClient()
-            Using myWebRequest
-                myWebRequest.Encoding = System.Text.Encoding.UTF8
-                reply = myWebRequest.UploadString(address, myParameters)
-                wDataE = reply
+            client = New WebClient()
+            Using client
+                client.Encoding = System.Text.Encoding.UTF8
+                wDataE = client.UploadString(address, myParameters)
                 reqError = False
             End Using
         Catch ex As Exception
@@ -202,21 +199,21 @@ Public Class Form16
     ''' Dot, numpad decimal and Enter move focus to the next box. SuppressKeyPress keeps the dot out
     ''' of the text.
     ''' </summary>
-    Private Sub ip1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tBoxIP1.KeyDown
+    Private Sub tBoxIP1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tBoxIP1.KeyDown
         If ((e.KeyValue = Keys.Decimal) Or (e.KeyValue = Keys.OemPeriod) Or (e.KeyValue = Keys.Enter)) Then
             e.SuppressKeyPress = True
             tBoxIP2.Focus()
         End If
     End Sub
 
-    Private Sub ip1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tBoxIP1.KeyUp
+    Private Sub tBoxIP1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tBoxIP1.KeyUp
 
     End Sub
 
     ''' <summary>
     ''' Only digits and backspace are accepted from typing.
     ''' </summary>
-    Private Sub ip1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tBoxIP1.KeyPress
+    Private Sub tBoxIP1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tBoxIP1.KeyPress
         If Not Char.IsDigit(e.KeyChar) Then
             e.Handled = True
             If e.KeyChar = ChrW(Keys.Back) Then
@@ -224,15 +221,15 @@ Public Class Form16
             End If
         End If
     End Sub
-    Private Sub ip2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tBoxIP2.KeyDown
+    Private Sub tBoxIP2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tBoxIP2.KeyDown
         If ((e.KeyValue = Keys.Decimal) Or (e.KeyValue = Keys.OemPeriod) Or (e.KeyValue = Keys.Enter)) Then
             e.SuppressKeyPress = True
             tBoxIP3.Focus()
         End If
     End Sub
-    Private Sub ip2_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tBoxIP2.KeyUp
+    Private Sub tBoxIP2_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tBoxIP2.KeyUp
     End Sub
-    Private Sub ip2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tBoxIP2.KeyPress
+    Private Sub tBoxIP2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tBoxIP2.KeyPress
         If Not Char.IsDigit(e.KeyChar) Then
             e.Handled = True
             If e.KeyChar = ChrW(Keys.Back) Then
@@ -240,15 +237,15 @@ Public Class Form16
             End If
         End If
     End Sub
-    Private Sub ip3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tBoxIP3.KeyDown
+    Private Sub tBoxIP3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tBoxIP3.KeyDown
         If ((e.KeyValue = Keys.Decimal) Or (e.KeyValue = Keys.OemPeriod) Or (e.KeyValue = Keys.Enter)) Then
             e.SuppressKeyPress = True
             tBoxIP4.Focus()
         End If
     End Sub
-    Private Sub ip3_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tBoxIP3.KeyUp
+    Private Sub tBoxIP3_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tBoxIP3.KeyUp
     End Sub
-    Private Sub ip3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tBoxIP3.KeyPress
+    Private Sub tBoxIP3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tBoxIP3.KeyPress
         If Not Char.IsDigit(e.KeyChar) Then
             e.Handled = True
             If e.KeyChar = ChrW(Keys.Back) Then
@@ -259,14 +256,14 @@ Public Class Form16
     ''' <summary>
     ''' In the last box these keys are swallowed and focus stays here.
     ''' </summary>
-    Private Sub ip4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tBoxIP4.KeyDown
+    Private Sub tBoxIP4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tBoxIP4.KeyDown
         If ((e.KeyValue = Keys.Decimal) Or (e.KeyValue = Keys.OemPeriod) Or (e.KeyValue = Keys.Enter)) Then
             e.SuppressKeyPress = True
         End If
     End Sub
-    Private Sub ip4_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tBoxIP4.KeyUp
+    Private Sub tBoxIP4_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tBoxIP4.KeyUp
     End Sub
-    Private Sub ip4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tBoxIP4.KeyPress
+    Private Sub tBoxIP4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tBoxIP4.KeyPress
         If Not Char.IsDigit(e.KeyChar) Then
             e.Handled = True
             If e.KeyChar = ChrW(Keys.Back) Then
