@@ -7,7 +7,7 @@ Public Class UnitsTests
     <Fact>
     Public Sub UnitSwitchChangesShownUnitsAndRescalesCloudThresholds()
         RemotePass.Defaults()
-        Dim wx = Path.Combine(Path.GetTempPath(), "dalvazo-issue9-wx.txt")
+        Dim wx = Path.Combine(Path.GetTempPath(), "dalvazo-units-wx.txt")
         ' The thresholds as Customize and Calibrate Sensors show them (Form8 opened only when
         ' asked: it must keep a rescale made before it is first opened).
         Dim cloud = Function(open As Boolean) Ui.Run(Function()
